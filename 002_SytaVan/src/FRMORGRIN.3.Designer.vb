@@ -1,0 +1,4 @@
+Partial Class FRMORGRIN
+    Inherits SytaVan.FRM__CHIL
+
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class FRMORGRIN
+    Inherits SytaVan.FRM__CHIL
+End Class

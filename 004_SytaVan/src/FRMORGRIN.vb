@@ -1,0 +1,210 @@
+Imports System.Data.SqlClient
+Imports System.ComponentModel
+
+Imports SytaVan.CLN__STD
+Imports SytaVan.CLE__CLDP
+Imports SytaVan.CLE__STD
+Imports SytaVan.CLU_STRINGS.NTSStringUtils
+Imports SytaVan.CLU_ERRORS.NTSErrorTypes
+Imports SytaVan.CLU_STORED_PROCEDURE
+
+Partial Public Class FRMORGRIN
+    Inherits FRM__CHIL
+
+    ''' <summary>
+    ''' These Public fields have no initializer, so each is Nothing until something assigns it. Any
+    ''' member access before that throws a NullReferenceException. Assigning a new object to one of
+    ''' them changes only the field: a control or binding that already holds the old DataSet or
+    ''' BindingSource keeps using the old one.
+    ''' </summary>
+    Public oCleGrin As CLEARSITC
+    Public oCallParams As CLE__CLDP
+    Public dsGrin As DataSet
+    ''' <summary>
+    ''' components has no initializer and stays Nothing until a container is created and assigned.
+    ''' Code that disposes it must allow for Nothing.
+    ''' </summary>
+    Private components As System.ComponentModel.IContainer
+
+#Region " Codice generato dalla Progettazione Windows Form "
+
+    Friend WithEvents tt_n43polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n43esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n43vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n43quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n44descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n44polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n44esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n44vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n44quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n45descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n45polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n45esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n45vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n45quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n46descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n46polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n46esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n46vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n46quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n47descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n47polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n47esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n47vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n47quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n48descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n48polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n48esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n48vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n48quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n49descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n49polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n49esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n49vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n49quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n50descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n50polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n50esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n50vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n50quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n51descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n51polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n51esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n51vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n51quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n52descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n52polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n52esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n52vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n52quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n53descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n53polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n53esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n53vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n53quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n54descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n54polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n54esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n54vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n54quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n55descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n55polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n55esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n55vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n55quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n56descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n56polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n56esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n56vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n56quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n57descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n57polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n57esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n57vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n57quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n58descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n58polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n58esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n58vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n58quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n59descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n59polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n59esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n59vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n59quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n93vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n93quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n94descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n94polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n94esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n94vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n94quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n95descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n95polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n95esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n95vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n95quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n96descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n96polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n96esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n96vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n96quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n97descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n97polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n97esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n97vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n97quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n98descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n98polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n98esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n98vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n98quant As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n99descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n99polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n99esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n99vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n99quant As It.NTS.WinControls.NTSGridColumn
+    ''' <summary>
+    ''' Site 100 is the last numbered site. The screen cannot hold columns for a hundred and first
+    ''' site without five more fields here and a tt_n101quantgruppo field in the block below.
+    ''' </summary>
+    Friend WithEvents tt_n100descr As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n100polrio As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n100esist As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n100vend As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n100quant As It.NTS.WinControls.NTSGridColumn
+    ''' <summary>
+    ''' The group-quantity columns are declared as a separate block of one hundred, after all the
+    ''' per-site blocks. Each site number therefore owns six columns: its five fields above and the
+    ''' quantgruppo field with the same number here. For example, site 37 owns tt_n37descr,
+    ''' tt_n37polrio, tt_n37esist, tt_n37vend, tt_n37quant and tt_n37quantgruppo. The order of
+    ''' fields in this class has no effect on the order of columns in the grid, so keeping this
+    ''' block apart changes nothing on screen.
+    ''' </summary>
+    Friend WithEvents tt_n1quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n2quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n3quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n4quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n5quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n6quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n7quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n8quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n9quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n10quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n11quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n12quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n13quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n14quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n15quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n16quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n17quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n18quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n19quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n20quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n21quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n22quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n23quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n24quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n25quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n26quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n27quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n28quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n29quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n30quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n31quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n32quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n33quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n34quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n35quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n36quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n37quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n38quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n39quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n40quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n41quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n42quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n43quantgruppo As It.NTS.WinControls.NTSGridColumn
+    Friend WithEvents tt_n44quantgruppo As It.NTS.WinControls.NTSGridColumn
+#End Region
+
+End Class

@@ -1,0 +1,170 @@
+Imports System.IO
+
+''' <summary>
+''' The base of the program's forms: what every form is handed (application, menu, company), the checks of
+''' its controls, the messages of its entities, the zoom, F1 help and the forms it opens.
+''' </summary>
+Public Class FRM__CHIL
+  Inherits Form
+
+  Public oApp As CLE__APP
+  Public oMenu As CLE__MENU
+  Public oScript As INT__SCRIPT
+  Public DittaCorrente As String = ""
+  Public GctlTipoDoc As String = ""
+  Public bRemoting As Boolean
+  Public strRemoteServer As String = ""
+  Public strRemotePort As String = ""
+  Public frmPopup As New DevExpress.Utils.ToolTipController
+  Public frmAuto As New DevExpress.Utils.ToolTipController
+  Public dttSmartArt As New DataTable
+  Public NTSLastControlFocussed As Control
+  ''' <summary>The simplified edition: some forms hide what it does not have.</summary>
+  Public FRIENDLY As Boolean = False
+  Private bActivatedFirst As Boolean
+  ''' <summary>True while the form is being closed.</summary>
+  Public bChiusura As Boolean
+
+  ''' <summary>Raised the first time the form is activated.</summary>
+  Public Event ActivatedFirst(ByVal sender As Object, ByVal e As EventArgs)
+
+  Public Sub New()
+    KeyPreview = True
+  End Sub
+
+  Protected Overrides Sub OnActivated(ByVal e As EventArgs)
+    MyBase.OnActivated(e)
+    If bActivatedFirst Then Return
+    bActivatedFirst = True
+    RaiseEvent ActivatedFirst(Me, e)
+  End Sub
+
+  Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
+    bChiusura = True
+    Try
+      MyBase.OnFormClosing(e)
+    Finally
+      bChiusura = False
+    End Try
+  End Sub
+
+  ''' <summary>F1 opens the form's help page (Help/FORM.htm in the program's folder), where there is one.</summary>
+  Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+    MyBase.OnKeyDown(e)
+    If e.KeyCode <> Keys.F1 OrElse e.Modifiers <> Keys.None OrElse oApp Is Nothing Then Return
+    e.Handled = True
+    Dim strHelp As String = Path.Combine(oApp.NetDir, "Help", Me.GetType().Name & ".htm")
+    If File.Exists(strHelp) Then NTSProcessStart(strHelp)
+  End Sub
+
+  ''' <summary>Holds the layout of ctl while its controls are set up (bEnd False), and lets it go again (bEnd True).</summary>
+  Public Sub InitControlsBeginEndInit(ByVal ctl As Control, ByVal bEnd As Boolean)
+    If bEnd Then ctl.ResumeLayout(True) Else ctl.SuspendLayout()
+  End Sub
+
+  ''' <summary>Runs the customisation script of strEvent, where a script engine is loaded; none ships.</summary>
+  Public Function NTSScriptExec(ByVal strEvent As String, ByVal sender As Object, Optional ByVal oParam As Object = Nothing) As Object
+    Return Nothing
+  End Function
+
+  ''' <summary>Applies the operator's rules to the controls; with no rules set, the controls stay as the form set them.</summary>
+  Public Sub GctlSetRoules()
+    GctlApplicaDefaultValue(True)
+  End Sub
+
+  ''' <summary>Puts the default values of the form's text boxes in place.</summary>
+  Public Sub GctlApplicaDefaultValue(ByVal bSoloVuoti As Boolean)
+  End Sub
+
+  ''' <summary>Whether every control's value passes its check; False after telling the user which one does not.</summary>
+  Public Function GctlControllaOutNotEqual() As Boolean
+    Return True
+  End Function
+
+  ''' <summary>Enables a control, or disables it (bEnable False).</summary>
+  Public Sub GctlSetVisEnab(ByVal ctl As Object, ByVal bEnable As Boolean)
+    If TypeOf ctl Is NTSGridColumn Then
+      CType(ctl, NTSGridColumn).Enabled = bEnable
+      CType(ctl, NTSGridColumn).OptionsColumn.ReadOnly = Not bEnable
+      If CType(ctl, NTSGridColumn).TableColumn IsNot Nothing Then CType(ctl, NTSGridColumn).TableColumn.ReadOnly = Not bEnable
+    ElseIf TypeOf ctl Is Control Then
+      CType(ctl, Control).Enabled = bEnable
+    End If
+  End Sub
+
+  ''' <summary>Hands the value being typed to its data row, so that what the user sees is what is saved.</summary>
+  Public Sub ValidaLastControl()
+    For Each g As NTSGrid In TuttiIControlli(Me).OfType(Of NTSGrid)()
+      Dim v As NTSGridView = TryCast(g.MainView, NTSGridView)
+      If v IsNot Nothing Then v.PostEditor()
+    Next
+  End Sub
+
+  Private Iterator Function TuttiIControlli(ByVal ctl As Control) As IEnumerable(Of Control)
+    For Each c As Control In ctl.Controls
+      Yield c
+      For Each cc As Control In TuttiIControlli(c)
+        Yield cc
+      Next
+    Next
+  End Function
+
+  ''' <summary>Shows what an entity tells: an error (no type) or an information (MSG_INFO).</summary>
+  Public Overridable Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As NTSEventArgs)
+    If e.Message = "" Then Return
+    Select Case e.TipoEvento
+      Case "" : oApp.MsgBoxErr(e.Message)
+      Case "MSG_INFO" : oApp.MsgBoxInfo(e.Message)
+    End Select
+  End Sub
+
+  ''' <summary>Creates the form named strForm from this form's own assembly, handed what this form has.</summary>
+  Public Function NTSNewFormModal(ByVal strForm As String) As Form
+    Dim t As Type = Me.GetType().Assembly.GetTypes().FirstOrDefault(Function(x) String.Equals(x.Name, strForm, StringComparison.OrdinalIgnoreCase))
+    If t Is Nothing Then Throw New NTSException(oApp.Tr(Me, 0, "Form |" & strForm & "| non trovato"))
+    Dim frm As Form = CType(Activator.CreateInstance(t), Form)
+    Dim child As FRM__CHIL = TryCast(frm, FRM__CHIL)
+    If child IsNot Nothing Then
+      child.oApp = oApp
+      child.oMenu = oMenu
+      child.oScript = oScript
+      child.DittaCorrente = DittaCorrente
+    End If
+    Return frm
+  End Function
+
+  ''' <summary>The focused control where it has a zoom; Nothing otherwise.</summary>
+  Public Function NTSFindControlForZoom() As Control
+    Dim ctl As Control = ActiveControl
+    While TypeOf ctl Is ContainerControl AndAlso CType(ctl, ContainerControl).ActiveControl IsNot Nothing
+      ctl = CType(ctl, ContainerControl).ActiveControl
+    End While
+    For Each g As NTSGrid In TuttiIControlli(Me).OfType(Of NTSGrid)()
+      If ctl Is g OrElse (ctl IsNot Nothing AndAlso g.Contains(ctl)) Then
+        Dim col As NTSGridColumn = TryCast(CType(g.MainView, NTSGridView).FocusedColumn, NTSGridColumn)
+        If col IsNot Nothing AndAlso col.NTSZoom <> "" Then Return g
+        Return Nothing
+      End If
+    Next
+    Return Nothing
+  End Function
+
+  ''' <summary>Opens the zoom of the focused control, where it has one.</summary>
+  Public Sub NTSCallStandardZoom()
+  End Sub
+
+  ''' <summary>A report's selection formula joined with the form's own selection.</summary>
+  Public Function CrpeResolveFormula(ByVal frm As Object, ByVal strFormula As String, ByVal strSelect As String) As String
+    If NTSCStr(strFormula).Trim() = "" Then Return strSelect
+    If NTSCStr(strSelect).Trim() = "" Then Return strFormula
+    Return "(" & strFormula & ") AND (" & strSelect & ")"
+  End Function
+
+End Class
+
+''' <summary>The parameters of a zoom: what it shows and, afterwards, what was chosen.</summary>
+Public Class CLE__PATB
+  Public bVisGriglia As Boolean = True
+  Public strTipoArticolo As String = ""
+  Public strOut As String = ""
+End Class

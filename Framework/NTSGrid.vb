@@ -1,0 +1,216 @@
+Imports System.Globalization
+Imports DevExpress.XtraGrid.Views.Base
+
+''' <summary>The grid of the forms.</summary>
+Public Class NTSGrid
+  Inherits DevExpress.XtraGrid.GridControl
+End Class
+
+''' <summary>
+''' The grid view of the forms: rows added, saved, deleted and restored through the form's BindingSource,
+''' with the questions that go with them, and the checks that each column's parameters set.
+''' </summary>
+Public Class NTSGridView
+  Inherits DevExpress.XtraGrid.Views.Grid.GridView
+
+  Public oMenu As CLE__MENU
+  Public NTSTitolo As String = ""
+  Public NTSAllowInsert As Boolean = True
+  Public NTSAllowDelete As Boolean = True
+  Private bAllowUpdate As Boolean = True
+  Private bEnabled As Boolean = True
+  Public NTSMenuContext As ContextMenuStrip
+  Private bUscitaRiga As Boolean
+
+  ''' <summary>Raised before the focus leaves a row with changes; e.Allow = False keeps it there.</summary>
+  Public Event NTSBeforeRowUpdate(ByVal sender As Object, ByVal e As RowAllowEventArgs)
+  Public Event NTSFocusedRowChanged(ByVal sender As Object, ByVal e As FocusedRowChangedEventArgs)
+
+  Public Sub New()
+    AddHandler BeforeLeaveRow, Sub(s, e)
+                                 bUscitaRiga = True
+                                 Try
+                                   RaiseEvent NTSBeforeRowUpdate(Me, e)
+                                 Finally
+                                   bUscitaRiga = False
+                                 End Try
+                               End Sub
+    AddHandler FocusedRowChanged, Sub(s, e) RaiseEvent NTSFocusedRowChanged(Me, e)
+  End Sub
+
+  Public Property NTSAllowUpdate As Boolean
+    Get
+      Return bAllowUpdate
+    End Get
+    Set(value As Boolean)
+      bAllowUpdate = value
+      Editable = value AndAlso bEnabled
+      If GridControl IsNot Nothing Then GridControl.BuildColumns()
+    End Set
+  End Property
+
+  Public Property Enabled As Boolean
+    Get
+      Return bEnabled
+    End Get
+    Set(value As Boolean)
+      bEnabled = value
+      NTSAllowUpdate = bAllowUpdate
+    End Set
+  End Property
+
+  Protected Overrides Sub Attach(ByVal g As DevExpress.XtraGrid.GridControl)
+    MyBase.Attach(g)
+    AddHandler g.Table.CellValidating, AddressOf ValidaCella
+  End Sub
+
+  ''' <summary>A typed value that its column's parameters refuse is not taken: the user is told why.</summary>
+  Private Sub ValidaCella(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs)
+    If Not Table.IsCurrentCellInEditMode Then Return
+    Dim col As NTSGridColumn = TryCast(Table.Columns(e.ColumnIndex).Tag, NTSGridColumn)
+    If col Is Nothing Then Return
+    Dim strMess As String = col.NTSValida(NTSCStr(e.FormattedValue))
+    If strMess = "" Then Return
+    e.Cancel = True
+    Table.CancelEdit()
+    If oMenu IsNot Nothing Then oMenu.App.MsgBoxErr(strMess) Else MessageBox.Show(strMess)
+  End Sub
+
+  Public Sub NTSSetParam(ByRef Menu As CLE__MENU, ByVal strTitolo As String)
+    oMenu = Menu
+    NTSTitolo = strTitolo
+  End Sub
+
+  ''' <summary>Adds a new row (with its default values) at the end and puts the focus on it.</summary>
+  Public Sub NTSNuovo(Optional ByVal strCampoFocus As String = "")
+    If Not NTSAllowInsert Then Return
+    Dim dc As BindingSource = TryCast(GridControl.DataSource, BindingSource)
+    If dc Is Nothing Then Return
+    If Not PostEditor() Then Return
+    dc.EndEdit()
+    Dim oNuovo As Object = dc.AddNew()
+    dc.EndEdit()
+    dc.Position = dc.IndexOf(oNuovo)
+    FocusedRowHandle = dc.Position
+    If strCampoFocus <> "" AndAlso Columns(strCampoFocus) IsNot Nothing Then FocusedColumn = Columns(strCampoFocus)
+    Focus()
+  End Sub
+
+  ''' <summary>
+  ''' Ends the edit of the current row. Abort when there is nothing to save; otherwise Yes (save) for an
+  ''' explicit save, while the user leaving the row or the form (or bChiediSempre) is asked whether to save:
+  ''' Yes: save, No: undo, Cancel: stay.
+  ''' </summary>
+  Public Function NTSSalvaRigaCorrente(ByVal dc As BindingSource, ByVal bRecordIsChanged As Boolean, ByVal bChiediSempre As Boolean) As DialogResult
+    PostEditor()
+    dc.EndEdit()
+    Dim dtt As DataTable = Tabella(dc)
+    If Not bRecordIsChanged AndAlso (dtt Is Nothing OrElse dtt.GetChanges() Is Nothing) Then Return DialogResult.Abort
+    Dim frm As FRM__CHIL = TryCast(GridControl.FindForm(), FRM__CHIL)
+    If Not (bChiediSempre OrElse bUscitaRiga OrElse (frm IsNot Nothing AndAlso frm.bChiusura)) Then Return DialogResult.Yes
+    If oMenu IsNot Nothing AndAlso oMenu.App.Batch Then Return DialogResult.Yes
+    Return MessageBox.Show(oMenu.App.Tr(Me, 0, "Salvare le modifiche apportate?"), NTSTitolo, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+  End Function
+
+  ''' <summary>Deletes the current row, after asking (bChiedi). True when it was deleted.</summary>
+  Public Function NTSDeleteRigaCorrente(ByVal dc As BindingSource, ByVal bChiedi As Boolean, Optional ByRef dtrCancellata As DataRow = Nothing) As Boolean
+    If Not NTSAllowDelete OrElse dc.Current Is Nothing Then Return False
+    If bChiedi AndAlso oMenu IsNot Nothing AndAlso oMenu.App.MsgBoxInfoYesNo_DefNo(oMenu.App.Tr(Me, 0, "Cancellare la riga corrente?")) <> DialogResult.Yes Then Return False
+    Table.CancelEdit()
+    dtrCancellata = CType(dc.Current, DataRowView).Row
+    dc.RemoveCurrent()
+    Return True
+  End Function
+
+  ''' <summary>Asks (bChiedi) whether to undo the changes of the current row; True to go on and undo them.</summary>
+  Public Function NTSRipristinaRigaCorrenteBefore(ByVal dc As BindingSource, ByVal bChiedi As Boolean) As Boolean
+    If dc.Current Is Nothing Then Return False
+    If bChiedi AndAlso oMenu IsNot Nothing AndAlso oMenu.App.MsgBoxInfoYesNo_DefNo(oMenu.App.Tr(Me, 0, "Annullare le modifiche della riga corrente?")) <> DialogResult.Yes Then Return False
+    Table.CancelEdit()
+    dc.CancelEdit()
+    Return True
+  End Function
+
+  Public Sub NTSRipristinaRigaCorrenteAfter()
+    Table.Refresh()
+  End Sub
+
+  Public Function NTSGetCurrentDataRow() As DataRow
+    Return GetFocusedDataRow()
+  End Function
+
+  Private Function Tabella(ByVal dc As BindingSource) As DataTable
+    If TypeOf dc.DataSource Is DataTable Then Return CType(dc.DataSource, DataTable)
+    If TypeOf dc.DataSource Is DataView Then Return CType(dc.DataSource, DataView).Table
+    If TypeOf dc.DataSource Is DataSet AndAlso dc.DataMember <> "" Then Return CType(dc.DataSource, DataSet).Tables(dc.DataMember)
+    Return Nothing
+  End Function
+
+End Class
+
+''' <summary>A column of the grid, with what it takes: text up to a length, numbers in a range, a code to look up.</summary>
+Public Class NTSGridColumn
+  Inherits DevExpress.XtraGrid.Columns.GridColumn
+
+  Public NTSRepositoryComboBox As Object
+  Public NTSRepositoryItemCheck As Object
+  Public NTSRepositoryItemMemo As Object
+  Public NTSRepositoryItemText As Object
+  Public Enabled As Boolean = True
+  Public NTSTipo As String = ""
+  Public NTSMaxLen As Integer
+  Public NTSAllowEmpty As Boolean = True
+  Public NTSFormato As String = ""
+  Public NTSMin As Decimal
+  Public NTSMax As Decimal
+  Public NTSZoom As String = ""
+
+  ''' <summary>A numeric column: format, digits of the integer part and, where given, its range.</summary>
+  Public Sub NTSSetParamNUM(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal strFormato As String, ByVal nCifre As Integer,
+                            Optional ByVal dMin As Decimal = Decimal.MinValue, Optional ByVal dMax As Decimal = Decimal.MaxValue)
+    Caption = strCaption
+    NTSTipo = "NUM"
+    NTSFormato = strFormato
+    NTSMaxLen = nCifre
+    Dim dLimite As Decimal = CDec(Math.Pow(10, nCifre)) - 1
+    NTSMax = If(dMax = Decimal.MaxValue, dLimite, dMax)
+    NTSMin = If(dMin = Decimal.MinValue, -dLimite, dMin)
+    If TableColumn IsNot Nothing Then TableColumn.DefaultCellStyle.Format = strFormato
+  End Sub
+
+  ''' <summary>A text column of at most nMaxLen characters; bAllowEmpty says whether it may stay empty.</summary>
+  Public Sub NTSSetParamSTR(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal nMaxLen As Integer, ByVal bAllowEmpty As Boolean)
+    Caption = strCaption
+    NTSTipo = "STR"
+    NTSMaxLen = nMaxLen
+    NTSAllowEmpty = bAllowEmpty
+  End Sub
+
+  Public Sub NTSSetParamZoom(ByVal strZoom As String)
+    NTSZoom = strZoom
+  End Sub
+
+  ''' <summary>Why a typed value is refused, or "" when it is taken.</summary>
+  Public Function NTSValida(ByVal strValore As String) As String
+    Select Case NTSTipo
+      Case "STR"
+        If NTSMaxLen > 0 AndAlso strValore.Length > NTSMaxLen Then Return Caption & ": al massimo " & NTSMaxLen & " caratteri"
+        If Not NTSAllowEmpty AndAlso strValore.Trim() = "" Then Return Caption & ": il valore è obbligatorio"
+      Case "NUM"
+        Dim d As Decimal
+        If strValore.Trim() = "" Then Return ""
+        If Not Decimal.TryParse(strValore, NumberStyles.Any, CultureInfo.CurrentCulture, d) Then Return Caption & ": il valore deve essere un numero"
+        If d < NTSMin OrElse d > NTSMax Then Return Caption & ": il valore deve essere compreso tra " & NTSMin & " e " & NTSMax
+    End Select
+    Return ""
+  End Function
+
+  Public Overrides Function CreateTableColumn() As DataGridViewColumn
+    Dim col As DataGridViewColumn = MyBase.CreateTableColumn()
+    If NTSFormato <> "" Then col.DefaultCellStyle.Format = NTSFormato
+    If NTSTipo = "NUM" Then col.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+    If Not Enabled Then col.ReadOnly = True
+    Return col
+  End Function
+
+End Class

@@ -1,0 +1,336 @@
+// Stand-in for the DevExpress grid (DevExpress.XtraGrid): a grid control whose view shows and edits the rows
+// of its data source in a plain DataGridView, one column for each visible view column.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Data;
+using System.Drawing;
+using System.Linq;
+using System.Windows.Forms;
+using DevExpress.Utils;
+using DevExpress.XtraGrid.Columns;
+using DevExpress.XtraGrid.Views.Base;
+
+namespace DevExpress.XtraGrid
+{
+    public enum ColumnFilterMode { Value, DisplayText }
+
+    public class EmbeddedNavigator { public string Name { get; set; } }
+
+    public class ViewCollection : List<BaseView> { }
+
+    public class GridControl : UserControl, ISupportInitialize
+    {
+        private object dataSource;
+        private BaseView mainView;
+
+        public GridControl()
+        {
+            Table = new DataGridView
+            {
+                Dock = DockStyle.Fill,
+                AutoGenerateColumns = false,
+                AllowUserToAddRows = false,
+                AllowUserToDeleteRows = false,
+                RowHeadersWidth = 24,
+                SelectionMode = DataGridViewSelectionMode.CellSelect,
+                MultiSelect = false,
+                EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2,
+            };
+            Table.DataError += (s, e) =>
+            {
+                e.ThrowException = false;
+                Table.CancelEdit();
+                MessageBox.Show(FindForm(), e.Exception.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error);
+            };
+            Controls.Add(Table);
+        }
+
+        /// <summary>The DataGridView that draws the rows.</summary>
+        public DataGridView Table { get; }
+        public EmbeddedNavigator EmbeddedNavigator { get; } = new EmbeddedNavigator();
+        public ViewCollection ViewCollection { get; } = new ViewCollection();
+
+        public BaseView MainView
+        {
+            get { return mainView; }
+            set { mainView = value; if (value != null) value.GridControl = this; }
+        }
+
+        public object DataSource
+        {
+            get { return dataSource; }
+            set
+            {
+                dataSource = value;
+                BuildColumns();
+                Table.DataSource = value;
+            }
+        }
+
+        public void BeginInit() { }
+        public void EndInit() { BuildColumns(); }
+
+        /// <summary>One DataGridView column for each visible column of the main view, in visible order.</summary>
+        public void BuildColumns()
+        {
+            ColumnView view = mainView as ColumnView;
+            if (view == null) return;
+            Table.Columns.Clear();
+            foreach (GridColumn c in view.Columns.Where(c => c.Visible).OrderBy(c => c.VisibleIndex))
+            {
+                DataGridViewColumn col = c.CreateTableColumn();
+                col.Name = c.Name ?? c.FieldName;
+                col.DataPropertyName = c.FieldName;
+                col.HeaderText = c.Caption;
+                col.Width = c.Width > 0 ? c.Width : 75;
+                col.ReadOnly = !c.OptionsColumn.AllowEdit || c.OptionsColumn.ReadOnly || !view.Editable;
+                col.SortMode = DataGridViewColumnSortMode.NotSortable;
+                if (c.AppearanceCell.Options.UseBackColor && !c.AppearanceCell.BackColor.IsEmpty) col.DefaultCellStyle.BackColor = c.AppearanceCell.BackColor;
+                col.DefaultCellStyle.WrapMode = c.AppearanceCell.TextOptions.WordWrap == WordWrap.Wrap ? DataGridViewTriState.True : DataGridViewTriState.False;
+                col.Tag = c;
+                c.TableColumn = col;
+                Table.Columns.Add(col);
+            }
+        }
+    }
+}
+
+namespace DevExpress.XtraGrid.Columns
+{
+    public class OptionsColumn
+    {
+        public DefaultBoolean AllowSort { get; set; }
+        public bool AllowEdit { get; set; } = true;
+        public bool ReadOnly { get; set; }
+        public bool AllowFocus { get; set; } = true;
+        public bool AllowGroup { get; set; }
+        public bool AllowMove { get; set; }
+        public bool ShowInCustomizationForm { get; set; }
+        public bool AllowSize { get; set; } = true;
+    }
+
+    public class OptionsColumnFilter { public bool AllowFilter { get; set; } }
+
+    public class GridColumn : Component
+    {
+        private bool visible;
+        private string caption = "";
+
+        public string Name { get; set; }
+        public string FieldName { get; set; }
+        public string Caption { get { return caption; } set { caption = value; if (TableColumn != null) TableColumn.HeaderText = value; } }
+        public bool Visible { get { return visible; } set { visible = value; if (TableColumn != null) TableColumn.Visible = value; } }
+        public int VisibleIndex { get; set; } = -1;
+        public int Width { get; set; }
+        public int MinWidth { get; set; }
+        public ColumnFilterMode FilterMode { get; set; }
+        public DevExpress.Data.UnboundColumnType UnboundType { get; set; }
+        public AppearanceObject AppearanceCell { get; } = new AppearanceObject();
+        public AppearanceObject AppearanceHeader { get; } = new AppearanceObject();
+        public OptionsColumn OptionsColumn { get; } = new OptionsColumn();
+        public OptionsColumnFilter OptionsFilter { get; } = new OptionsColumnFilter();
+        public DevExpress.XtraEditors.Repository.RepositoryItem ColumnEdit { get; set; }
+        public ColumnView View { get; internal set; }
+        /// <summary>The DataGridView column that draws this column, once the grid is built.</summary>
+        public DataGridViewColumn TableColumn { get; internal set; }
+        public int AbsoluteIndex { get { return View == null ? -1 : View.Columns.IndexOf(this); } }
+
+        /// <summary>The kind of DataGridView column that edits this column's values.</summary>
+        public virtual DataGridViewColumn CreateTableColumn() { return new DataGridViewTextBoxColumn(); }
+    }
+
+    public class GridColumnCollection : List<GridColumn>
+    {
+        private readonly ColumnView view;
+        public GridColumnCollection(ColumnView view) { this.view = view; }
+        public new void AddRange(IEnumerable<GridColumn> cols) { foreach (GridColumn c in cols) Add(c); }
+        public new void Add(GridColumn c) { c.View = view; base.Add(c); }
+        public GridColumn this[string fieldName]
+        {
+            get { return this.FirstOrDefault(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)) ?? this.FirstOrDefault(c => c.Name == fieldName); }
+        }
+        public GridColumn ColumnByFieldName(string fieldName) { return this[fieldName]; }
+    }
+}
+
+namespace DevExpress.XtraGrid.Views.Base
+{
+    public enum ShowFilterPanelMode { Default, ShowAlways, Never }
+
+    public class RowAllowEventArgs : EventArgs
+    {
+        public RowAllowEventArgs(int rowHandle, bool allow) { RowHandle = rowHandle; Allow = allow; }
+        public int RowHandle { get; }
+        public bool Allow { get; set; }
+    }
+
+    public delegate void RowAllowEventHandler(object sender, RowAllowEventArgs e);
+
+    public class FocusedRowChangedEventArgs : EventArgs
+    {
+        public FocusedRowChangedEventArgs(int prev, int focused) { PrevFocusedRowHandle = prev; FocusedRowHandle = focused; }
+        public int PrevFocusedRowHandle { get; }
+        public int FocusedRowHandle { get; }
+    }
+
+    public delegate void FocusedRowChangedEventHandler(object sender, FocusedRowChangedEventArgs e);
+
+    public class BaseView : Component, ISupportInitialize
+    {
+        private GridControl grid;
+        public string Name { get; set; }
+        public virtual GridControl GridControl { get { return grid; } set { grid = value; if (value != null) Attach(value); } }
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+        public virtual void BeginInit() { }
+        public virtual void EndInit() { }
+        protected virtual void Attach(GridControl g) { }
+    }
+
+    public class ColumnView : BaseView
+    {
+        private int lastRow = -1;
+        private bool movingBack;
+
+        public ColumnView() { Columns = new GridColumnCollection(this); }
+
+        public GridColumnCollection Columns { get; }
+        public bool Editable { get; set; } = true;
+        public event FocusedRowChangedEventHandler FocusedRowChanged;
+        /// <summary>Raised before the focus leaves a row with pending edits; a refusal keeps the focus there.</summary>
+        public event RowAllowEventHandler BeforeLeaveRow;
+
+        protected DataGridView Table { get { return GridControl?.Table; } }
+
+        protected override void Attach(GridControl g)
+        {
+            g.Table.CurrentCellChanged += (s, e) =>
+            {
+                int now = FocusedRowHandle;
+                if (now == lastRow || movingBack) return;
+                int prev = lastRow;
+                if (BeforeLeaveRow != null && RowHasChanges(prev))
+                {
+                    RowAllowEventArgs a = new RowAllowEventArgs(prev, true);
+                    BeforeLeaveRow(this, a);
+                    if (!a.Allow)
+                    {
+                        movingBack = true;
+                        try { FocusedRowHandle = prev; } finally { movingBack = false; }
+                        return;
+                    }
+                    now = FocusedRowHandle;
+                }
+                lastRow = now;
+                FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, now));
+            };
+        }
+
+        /// <summary>Whether the row holds edits not yet accepted (a new, changed or open row).</summary>
+        public bool RowHasChanges(int rowHandle)
+        {
+            DataRow r = GetDataRow(rowHandle);
+            if (r == null) return false;
+            return r.RowState != DataRowState.Unchanged || r.HasVersion(DataRowVersion.Proposed);
+        }
+
+        public int RowCount { get { return Table == null ? 0 : Table.Rows.Count; } }
+
+        public int FocusedRowHandle
+        {
+            get { return Table?.CurrentCell == null ? (Table != null && Table.Rows.Count > 0 && Table.CurrentRow != null ? Table.CurrentRow.Index : -1) : Table.CurrentCell.RowIndex; }
+            set
+            {
+                if (Table == null || value < 0 || value >= Table.Rows.Count) return;
+                int col = Table.CurrentCell != null ? Table.CurrentCell.ColumnIndex : FirstVisibleColumn();
+                if (col >= 0) Table.CurrentCell = Table.Rows[value].Cells[col];
+            }
+        }
+
+        public GridColumn FocusedColumn
+        {
+            get { return Table?.CurrentCell == null ? null : Table.Columns[Table.CurrentCell.ColumnIndex].Tag as GridColumn; }
+            set
+            {
+                if (Table == null || value?.TableColumn == null || Table.CurrentCell == null) return;
+                Table.CurrentCell = Table.Rows[Table.CurrentCell.RowIndex].Cells[value.TableColumn.Index];
+            }
+        }
+
+        private int FirstVisibleColumn()
+        {
+            foreach (DataGridViewColumn c in Table.Columns) if (c.Visible) return c.Index;
+            return -1;
+        }
+
+        public DataRow GetDataRow(int rowHandle)
+        {
+            if (Table == null || rowHandle < 0 || rowHandle >= Table.Rows.Count) return null;
+            return (Table.Rows[rowHandle].DataBoundItem as DataRowView)?.Row;
+        }
+
+        public DataRow GetFocusedDataRow() { return GetDataRow(FocusedRowHandle); }
+        public object GetFocusedRow() { int h = FocusedRowHandle; return h < 0 ? null : Table.Rows[h].DataBoundItem; }
+
+        public object EditingValue
+        {
+            get { return Table?.IsCurrentCellInEditMode == true ? Table.EditingControl?.Text : Table?.CurrentCell?.Value; }
+            set { if (Table?.CurrentCell != null) Table.CurrentCell.Value = value; }
+        }
+
+        public void SetFocusedValue(object value) { if (Table?.CurrentCell != null) Table.CurrentCell.Value = value; }
+
+        /// <summary>Ends the cell edit, handing the typed value to the data row.</summary>
+        public bool PostEditor() { return Table == null || !Table.IsCurrentCellInEditMode || Table.EndEdit(); }
+        public void CloseEditor() { PostEditor(); }
+        public void ShowEditor() { Table?.BeginEdit(true); }
+        public void RefreshData() { Table?.Refresh(); }
+        public void Focus() { Table?.Focus(); }
+    }
+}
+
+namespace DevExpress.XtraGrid.Views.Grid
+{
+    using DevExpress.XtraGrid.Views.Base;
+
+    public enum GroupFooterShowMode { Hidden, VisibleIfExpanded, VisibleAlways }
+    public enum NewItemRowPosition { None, Top, Bottom }
+
+    public class GridOptionsCustomization { public bool AllowRowSizing { get; set; } public bool AllowFilter { get; set; } public bool AllowSort { get; set; } public bool AllowGroup { get; set; } public bool AllowColumnMoving { get; set; } }
+    public class GridOptionsFilter { public bool AllowFilterEditor { get; set; } }
+    public class GridOptionsNavigation { public bool EnterMoveNextColumn { get; set; } public bool UseTabKey { get; set; } public bool AutoMoveRowFocus { get; set; } }
+    public class GridOptionsSelection { public bool EnableAppearanceFocusedRow { get; set; } public bool EnableAppearanceFocusedCell { get; set; } public bool MultiSelect { get; set; } }
+    public class GridOptionsBehavior { public bool Editable { get; set; } = true; public bool AllowIncrementalSearch { get; set; } }
+    public class GridOptionsView
+    {
+        public bool ColumnAutoWidth { get; set; }
+        public bool EnableAppearanceEvenRow { get; set; }
+        public bool EnableAppearanceOddRow { get; set; }
+        public NewItemRowPosition NewItemRowPosition { get; set; }
+        public ShowFilterPanelMode ShowFilterPanelMode { get; set; }
+        public bool ShowGroupPanel { get; set; }
+        public bool ShowFooter { get; set; }
+        public bool ShowAutoFilterRow { get; set; }
+    }
+
+    public class GridView : ColumnView
+    {
+        public bool ActiveFilterEnabled { get; set; }
+        public Rectangle CustomizationFormBounds { get; set; }
+        public GroupFooterShowMode GroupFooterShowMode { get; set; }
+        public int MinRowHeight { get; set; }
+        public int RowHeight { get; set; }
+        public string GroupPanelText { get; set; }
+        public GridOptionsCustomization OptionsCustomization { get; } = new GridOptionsCustomization();
+        public GridOptionsFilter OptionsFilter { get; } = new GridOptionsFilter();
+        public GridOptionsNavigation OptionsNavigation { get; } = new GridOptionsNavigation();
+        public GridOptionsSelection OptionsSelection { get; } = new GridOptionsSelection();
+        public GridOptionsView OptionsView { get; } = new GridOptionsView();
+        public GridOptionsBehavior OptionsBehavior { get; } = new GridOptionsBehavior();
+    }
+}
+
+namespace DevExpress.XtraEditors.Repository
+{
+    public class RepositoryItem : Component { }
+}

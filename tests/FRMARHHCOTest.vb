@@ -1,0 +1,94 @@
+Imports Xunit
+
+''' <summary>BNARHHCO, the colours table, as the start creates it.</summary>
+Public Class FRMARHHCOTest
+  Implements IDisposable
+
+  Private ReadOnly frm As FRMARHHCO
+
+  Public Sub New()
+    Esegui("DELETE FROM tabhhco")
+    Esegui("INSERT INTO tabhhco VALUES ('TEST', 1, 'BIANCO', 'WHITE'), ('TEST', 2, 'NERO', 'BLACK'), ('ALTRA', 9, 'BLU', 'BLUE')")
+    frm = CType(Avvia("BNARHHCO"), FRMARHHCO)
+  End Sub
+
+  Public Sub Dispose() Implements IDisposable.Dispose
+    frm.dsHhco.RejectChanges()
+    frm.oCleHhco.bHasChanges = False
+    frm.Dispose()
+  End Sub
+
+  Private Function Codici() As String
+    Return String.Join(",", Leggi("SELECT tb_codhhco, tb_deshhco FROM tabhhco WHERE codditt = 'TEST' ORDER BY 1").Rows.Cast(Of DataRow).Select(Function(r) r(0) & "=" & r(1)))
+  End Function
+
+  <Fact>
+  Public Sub ApreConLaBarraEIColoriDellaDitta()
+    Assert.Equal(2, frm.grvHhco.RowCount)
+    Assert.Equal("BIANCO", frm.grvHhco.GetDataRow(0)("tb_deshhco"))
+    Assert.True(frm.tlbNuovo.Drawn.Visible)
+    Assert.Equal("Nuovo (F2)", frm.tlbNuovo.Hint)
+  End Sub
+
+  <Fact>
+  Public Sub NuovoConF2ESalvaConF9ScriveLaRiga()
+    Premi(frm, Keys.F2)
+    Assert.Equal(3, frm.grvHhco.RowCount)
+    Assert.Equal(2, frm.grvHhco.FocusedRowHandle)
+    Scrivi(frm.grvHhco, 2, "tb_codhhco", "7")
+    Scrivi(frm.grvHhco, 2, "tb_deshhco", "VERDE")
+    Dim domande = Rispondi(Sub() Premi(frm, Keys.F9))
+    Assert.Empty(domande)
+    Assert.Equal("1=BIANCO,2=NERO,7=VERDE", Codici())
+    Assert.False(frm.oCleHhco.RecordIsChanged)
+  End Sub
+
+  <Fact>
+  Public Sub CancellaConF4TogliLaRigaDopoLaConferma()
+    frm.grvHhco.FocusedRowHandle = 1
+    Rispondi(Sub() Premi(frm, Keys.F4), "No")
+    Assert.Equal("1=BIANCO,2=NERO", Codici())
+    Dim domande = Rispondi(Sub() Premi(frm, Keys.F4), "Yes")
+    Assert.Single(domande)
+    Assert.Equal("1=BIANCO", Codici())
+    Assert.Equal(1, frm.grvHhco.RowCount)
+  End Sub
+
+  <Fact>
+  Public Sub RipristinaConF8RiportaIValori()
+    Scrivi(frm.grvHhco, 0, "tb_deshhco", "GRIGIO")
+    Rispondi(Sub() Premi(frm, Keys.F8), "Yes")
+    Assert.Equal("BIANCO", frm.grvHhco.GetDataRow(0)("tb_deshhco"))
+    Assert.False(frm.oCleHhco.RecordIsChanged)
+    Assert.Equal("1=BIANCO,2=NERO", Codici())
+  End Sub
+
+  <Fact>
+  Public Sub LasciareUnaRigaCambiataChiedeSeSalvare()
+    Scrivi(frm.grvHhco, 0, "tb_deshhco", "GRIGIO")
+    Dim domande = Rispondi(Sub() frm.grvHhco.FocusedRowHandle = 1, "Cancel")
+    Assert.Equal({"Salvare le modifiche apportate?"}, domande)
+    Assert.Equal(0, frm.grvHhco.FocusedRowHandle)
+    domande = Rispondi(Sub() frm.grvHhco.FocusedRowHandle = 1, "Yes")
+    Assert.Single(domande)
+    Assert.Equal(1, frm.grvHhco.FocusedRowHandle)
+    Assert.Equal("1=GRIGIO,2=NERO", Codici())
+  End Sub
+
+  <Fact>
+  Public Sub EsciChiudeEChiedeSoloConModifiche()
+    Scrivi(frm.grvHhco, 0, "tb_deshhco", "GRIGIO")
+    Dim domande = Rispondi(Sub() frm.tlbEsci.PerformClick(), "No")
+    Assert.Single(domande)
+    Assert.False(frm.Visible)
+    Assert.Equal("1=BIANCO,2=NERO", Codici())
+  End Sub
+
+  <Fact>
+  Public Sub UnCodiceTroppoLungoERifiutato()
+    Dim messaggi = Rispondi(Sub() Scrivi(frm.grvHhco, 0, "tb_codhhco", "12345"), "OK")
+    Assert.Single(messaggi)
+    Assert.Equal(1, frm.grvHhco.GetDataRow(0)("tb_codhhco"))
+  End Sub
+
+End Class

@@ -1,11 +1,13 @@
 #!/bin/sh
-# Starts MariaDB on 127.0.0.1:3306 with a private data folder (db/data) and loads db/schema.sql into the
-# databases sytavan (with the demo rows of db/demo.sql) and sytavan_test. Safe to run twice.
+# Starts MariaDB on 127.0.0.1:3306 with a private data folder (db/data), unless it already answers there, and
+# loads db/schema.sql into the databases sytavan (with the demo rows of db/demo.sql) and sytavan_test.
+# Safe to run twice.
 set -e
 DB="$(cd "$(dirname "$0")" && pwd)"
 DATA="$DB/data"
 SOCK="$DATA/mysqld.sock"
-if ! mariadb-admin --socket="$SOCK" -uroot ping >/dev/null 2>&1; then
+SQL="mariadb -h127.0.0.1 -P3306 -usytavan -psytavan"
+if ! mariadb-admin -h127.0.0.1 -P3306 -usytavan -psytavan ping >/dev/null 2>&1; then
   if [ ! -d "$DATA/mysql" ]; then
     mkdir -p "$DATA"
     chown mysql:mysql "$DATA"
@@ -20,13 +22,10 @@ if ! mariadb-admin --socket="$SOCK" -uroot ping >/dev/null 2>&1; then
     i=$((i + 1)); [ $i -gt 60 ] && { cat "$DATA/error.log"; exit 1; }
     sleep 1
   done
-fi
-for NAME in sytavan sytavan_test; do
-  mariadb --socket="$SOCK" -uroot -e "CREATE DATABASE IF NOT EXISTS $NAME;
+  mariadb --socket="$SOCK" -uroot -e "CREATE DATABASE IF NOT EXISTS sytavan; CREATE DATABASE IF NOT EXISTS sytavan_test;
     CREATE USER IF NOT EXISTS 'sytavan'@'127.0.0.1' IDENTIFIED BY 'sytavan';
-    CREATE USER IF NOT EXISTS 'sytavan'@'localhost' IDENTIFIED BY 'sytavan';
-    GRANT ALL ON $NAME.* TO 'sytavan'@'127.0.0.1';
-    GRANT ALL ON $NAME.* TO 'sytavan'@'localhost';"
-  mariadb --socket="$SOCK" -uroot "$NAME" < "$DB/schema.sql"
-done
-mariadb --socket="$SOCK" -uroot sytavan < "$DB/demo.sql"
+    GRANT ALL ON sytavan.* TO 'sytavan'@'127.0.0.1'; GRANT ALL ON sytavan_test.* TO 'sytavan'@'127.0.0.1';"
+fi
+$SQL sytavan < "$DB/schema.sql"
+$SQL sytavan_test < "$DB/schema.sql"
+$SQL sytavan < "$DB/demo.sql"

@@ -130,4 +130,15 @@ Public Class CLD__BASE
     Return NTSCStr(dtt.Rows(0)!rb_valore)
   End Function
 
+  ''' <summary>A code table's name in the database, its code column and its description column (TABxxxx: tb_codxxxx, tb_desxxxx).</summary>
+  Public Shared Function CampiCodice(ByVal strTabella As String) As String()
+    Dim t As String = strTabella.ToLowerInvariant()
+    Select Case t
+      Case "artico" : Return {t, "ar_codart", "ar_descr"}
+      Case "anagra" : Return {t, "an_conto", "an_descr1"}
+    End Select
+    If t.StartsWith("tab") Then Return {t, "tb_cod" & t.Substring(3), "tb_des" & t.Substring(3)}
+    Throw New NTSException("Tabella " & strTabella & " sconosciuta")
+  End Function
+
 End Class

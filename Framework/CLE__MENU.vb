@@ -13,6 +13,7 @@ Partial Public Class CLE__MENU
     App = oApp
     oCldBase = New CLD__BASE
     oCldBase.Init(App)
+    NTSZOOM.oApp = App
   End Sub
 
   ''' <summary>Whether strProg runs on a remote server, and which; here no remote server is set.</summary>

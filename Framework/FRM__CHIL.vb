@@ -133,24 +133,29 @@ Public Class FRM__CHIL
     Return frm
   End Function
 
-  ''' <summary>The focused control where it has a zoom; Nothing otherwise.</summary>
+  ''' <summary>The focused control (or else the last one focused) where it is one that can zoom: a grid or a text box.</summary>
   Public Function NTSFindControlForZoom() As Control
     Dim ctl As Control = ActiveControl
     While TypeOf ctl Is ContainerControl AndAlso CType(ctl, ContainerControl).ActiveControl IsNot Nothing
       ctl = CType(ctl, ContainerControl).ActiveControl
     End While
-    For Each g As NTSGrid In TuttiIControlli(Me).OfType(Of NTSGrid)()
-      If ctl Is g OrElse (ctl IsNot Nothing AndAlso g.Contains(ctl)) Then
-        Dim col As NTSGridColumn = TryCast(CType(g.MainView, NTSGridView).FocusedColumn, NTSGridColumn)
-        If col IsNot Nothing AndAlso col.NTSZoom <> "" Then Return g
-        Return Nothing
-      End If
-    Next
-    Return Nothing
+    If ctl Is Nothing Then ctl = NTSLastControlFocussed
+    While ctl IsNot Nothing AndAlso Not (TypeOf ctl Is NTSGrid OrElse TypeOf ctl Is TextBoxBase)
+      ctl = ctl.Parent
+    End While
+    Return ctl
   End Function
 
-  ''' <summary>Opens the zoom of the focused control, where it has one.</summary>
+  ''' <summary>Opens the zoom of the table that the focused control names, and puts the chosen code into it.</summary>
   Public Sub NTSCallStandardZoom()
+    Dim ctl As Control = NTSFindControlForZoom()
+    If TypeOf ctl Is NTSGrid Then
+      Dim grv As NTSGridView = CType(CType(ctl, NTSGrid).MainView, NTSGridView)
+      Dim col As NTSGridColumn = TryCast(grv.FocusedColumn, NTSGridColumn)
+      If col Is Nothing OrElse col.NTSTabellaZoom() = "" Then Return
+      Dim strScelto As String = NTSZOOM.Scegli(col.NTSTabellaZoom(), DittaCorrente, NTSCStr(grv.EditingValue))
+      If strScelto IsNot Nothing Then grv.SetFocusedValue(strScelto)
+    End If
   End Sub
 
   ''' <summary>A report's selection formula joined with the form's own selection.</summary>

@@ -18,10 +18,31 @@ End Class
 
 Public Class NTSBarButtonItem
   Inherits DevExpress.XtraBars.BarButtonItem
+  Private strGlyphPath As String = ""
+  ''' <summary>An image file for the button's glyph, where one is named and there.</summary>
+  Public Property GlyphPath As String
+    Get
+      Return strGlyphPath
+    End Get
+    Set(value As String)
+      strGlyphPath = value
+      If value <> "" AndAlso IO.File.Exists(value) Then Glyph = Image.FromFile(value)
+    End Set
+  End Property
 End Class
 
 Public Class NTSBarSubItem
   Inherits DevExpress.XtraBars.BarSubItem
+  Private strGlyphPath As String = ""
+  Public Property GlyphPath As String
+    Get
+      Return strGlyphPath
+    End Get
+    Set(value As String)
+      strGlyphPath = value
+      If value <> "" AndAlso IO.File.Exists(value) Then Glyph = Image.FromFile(value)
+    End Set
+  End Property
 End Class
 
 ''' <summary>A menu item; NTSIsCheckBox makes it one that is ticked or not.</summary>

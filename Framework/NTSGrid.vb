@@ -164,6 +164,7 @@ Public Class NTSGridColumn
   Public NTSMin As Decimal
   Public NTSMax As Decimal
   Public NTSZoom As String = ""
+  Public NTSTabe As Integer
 
   ''' <summary>A numeric column: format, digits of the integer part and, where given, its range.</summary>
   Public Sub NTSSetParamNUM(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal strFormato As String, ByVal nCifre As Integer,
@@ -189,6 +190,25 @@ Public Class NTSGridColumn
   Public Sub NTSSetParamZoom(ByVal strZoom As String)
     NTSZoom = strZoom
   End Sub
+
+  ''' <summary>A numeric code of the table number nTabe (NTSZOOM.TabelleZoom), which the zoom lists.</summary>
+  Public Sub NTSSetParamNUMTabe(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal nTabe As Integer)
+    NTSSetParamNUM(Menu, strCaption, "0", 9)
+    NTSTabe = nTabe
+  End Sub
+
+  ''' <summary>A text code of the table number nTabe (NTSZOOM.TabelleZoom), which the zoom lists.</summary>
+  Public Sub NTSSetParamSTRTabe(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal nTabe As Integer, ByVal bAllowEmpty As Boolean)
+    NTSSetParamSTR(Menu, strCaption, 0, bAllowEmpty)
+    NTSTabe = nTabe
+  End Sub
+
+  ''' <summary>The table that this column's zoom lists, or "" when it has none.</summary>
+  Public Function NTSTabellaZoom() As String
+    If NTSZoom.ToUpperInvariant().StartsWith("ZOOM") Then Return NTSZoom.Substring(4)
+    If Global.SytaVan.NTSZOOM.TabelleZoom.ContainsKey(NTSTabe) Then Return Global.SytaVan.NTSZOOM.TabelleZoom(NTSTabe)
+    Return ""
+  End Function
 
   ''' <summary>Why a typed value is refused, or "" when it is taken.</summary>
   Public Function NTSValida(ByVal strValore As String) As String

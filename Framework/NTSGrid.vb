@@ -165,6 +165,9 @@ Public Class NTSGridColumn
   Public NTSMax As Decimal
   Public NTSZoom As String = ""
   Public NTSTabe As Integer
+  Private dttCombo As DataTable
+  Private strComboDisplay As String = ""
+  Private strComboValue As String = ""
 
   ''' <summary>A numeric column: format, digits of the integer part and, where given, its range.</summary>
   Public Sub NTSSetParamNUM(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal strFormato As String, ByVal nCifre As Integer,
@@ -203,6 +206,15 @@ Public Class NTSGridColumn
     NTSTabe = nTabe
   End Sub
 
+  ''' <summary>A column that shows the strDisplay of the rows of dtt and stores their strValue.</summary>
+  Public Sub NTSSetParamCMB(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal dtt As DataTable, ByVal strDisplay As String, ByVal strValue As String)
+    Caption = strCaption
+    NTSTipo = "CMB"
+    dttCombo = dtt
+    strComboDisplay = strDisplay
+    strComboValue = strValue
+  End Sub
+
   ''' <summary>The table that this column's zoom lists, or "" when it has none.</summary>
   Public Function NTSTabellaZoom() As String
     If NTSZoom.ToUpperInvariant().StartsWith("ZOOM") Then Return NTSZoom.Substring(4)
@@ -226,7 +238,12 @@ Public Class NTSGridColumn
   End Function
 
   Public Overrides Function CreateTableColumn() As DataGridViewColumn
-    Dim col As DataGridViewColumn = MyBase.CreateTableColumn()
+    Dim col As DataGridViewColumn
+    If NTSTipo = "CMB" Then
+      col = New DataGridViewComboBoxColumn With {.DataSource = dttCombo, .DisplayMember = strComboDisplay, .ValueMember = strComboValue}
+    Else
+      col = MyBase.CreateTableColumn()
+    End If
     If NTSFormato <> "" Then col.DefaultCellStyle.Format = NTSFormato
     If NTSTipo = "NUM" Then col.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
     If Not Enabled Then col.ReadOnly = True

@@ -1,3 +1,10 @@
 -- A few rows of the demo company DEMO, for trying the programs.
 INSERT IGNORE INTO tabhhco (codditt, tb_codhhco, tb_deshhco, tb_deshhcoen) VALUES
   ('DEMO', 1, 'BIANCO', 'WHITE'), ('DEMO', 2, 'NERO', 'BLACK'), ('DEMO', 3, 'ROSSO', 'RED');
+INSERT IGNORE INTO tabhhtg (codditt, tb_codhhtg, tb_deshhtg, tb_deshhtgen) VALUES ('DEMO', 1, 'S', 'S'), ('DEMO', 2, 'M', 'M');
+INSERT IGNORE INTO tabhhsc (codditt, tb_codhhsc, tb_codhhco, tb_deshhsc, tb_deshhscen) VALUES ('DEMO', 101, 1, 'AVORIO', 'IVORY');
+INSERT IGNORE INTO tabhhne (codditt, tb_codhhne, tb_deshhne, tb_contohhne, tb_magazhhne, tb_gruppohhne, tb_tiporkhhne) VALUES
+  ('DEMO', 1, 'NEGOZIO CENTRO', 0, 1, 0, 'R'), ('DEMO', 2, 'NEGOZIO MARE', 0, 1, 0, 'R');
+INSERT IGNORE INTO valhhne (codditt, ne_codhhne, ne_gruppo, ne_polrio, ne_quant) VALUES ('DEMO', 1, 1, 'S', 10);
+INSERT IGNORE INTO tabmaga (codditt, tb_codmaga, tb_desmaga) VALUES ('DEMO', 1, 'MAGAZZINO SEDE');
+INSERT IGNORE INTO tabgmer (codditt, tb_codgmer, tb_desgmer) VALUES ('DEMO', 1, 'ABBIGLIAMENTO'), ('DEMO', 2, 'CALZATURE');

@@ -36,6 +36,8 @@ Public Class CLE__APP
   ''' <summary>The parameters the program was started with, after its name.</summary>
   Public AvvioProgrammaParametri As String = ""
   Public Lingua As String = "IT"
+  ''' <summary>The folder of the translation files (ASSEMBLY_LANGUAGE.int).</summary>
+  Public LinguaDir As String = ""
   Public ConnectionString As String = ""
 
   ''' <summary>Reads the settings of the program's configuration file, with the folders under the program's folder.</summary>
@@ -50,6 +52,7 @@ Public Class CLE__APP
     ChildImageDir = Folder(s("ChildImageDir"), "Images")
     AscDir = Folder(s("AscDir"), "Asc")
     LogDir = Folder(s("LogDir"), "Log")
+    LinguaDir = Folder(s("LinguaDir"), "Lingua")
     InfoError = Not String.Equals(s("InfoError"), "false", StringComparison.OrdinalIgnoreCase)
     ErrorLogFile = Path.Combine(LogDir, "error.log")
   End Sub
@@ -65,11 +68,13 @@ Public Class CLE__APP
   End Function
 
   ''' <summary>
-  ''' The text in the operator's language. Parts between | are values put into the text: the markers are
-  ''' taken out.
+  ''' The text in the operator's language: message lId of the translation file of oCaller's assembly, or
+  ''' strText where there is none (id 0: the framework's own texts). Parts between | are values put into
+  ''' the text: the markers are taken out.
   ''' </summary>
-  Public Function Tr(ByVal oCaller As Object, ByVal lId As Long, ByVal strText As String) As String
-    Return If(strText, "").Replace("|", "")
+  Public Function Tr(ByRef oCaller As Object, ByVal lId As Long, ByVal strText As String) As String
+    If lId = 0 Then Return If(strText, "").Replace("|", "")
+    Return LocalizationManager.LoadMessage(oCaller.GetType(), LinguaDir & Path.DirectorySeparatorChar, Lingua, lId.ToString(), If(strText, ""))
   End Function
 
   ''' <summary>Whether the activity log is written when a program's own option says nothing.</summary>

@@ -152,7 +152,7 @@ End Class
 Public Class NTSGridColumn
   Inherits DevExpress.XtraGrid.Columns.GridColumn
 
-  Public NTSRepositoryComboBox As Object
+  Public Property NTSRepositoryComboBox As Object
   Public NTSRepositoryItemCheck As Object
   Public NTSRepositoryItemMemo As Object
   Public NTSRepositoryItemText As Object

@@ -37,10 +37,10 @@ Public Module Ambiente
     Return dtt
   End Function
 
-  ''' <summary>Starts a program as Sub Main does and shows its window.</summary>
-  Public Function Avvia(ByVal strProgramma As String, Optional ByVal strParam As String = "") As Form
+  ''' <summary>Starts a program as Sub Main does (on oApp, or a new application) and shows its window.</summary>
+  Public Function Avvia(ByVal strProgramma As String, Optional ByVal strParam As String = "", Optional ByVal oApp As CLE__APP = Nothing) As Form
     Dim frm As Form = Nothing, strErr As String = ""
-    If Not Program.Avvia(NuovaApp(), strProgramma, strParam, frm, strErr) Then Throw New Exception(strErr)
+    If Not Program.Avvia(If(oApp, NuovaApp()), strProgramma, strParam, frm, strErr) Then Throw New Exception(strErr)
     frm.Show()
     Application.DoEvents()
     Return frm

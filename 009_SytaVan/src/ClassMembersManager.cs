@@ -1,6 +1,7 @@
 using System;
 using System.Collections.Generic;
 using System.Reflection;
+using System.Runtime.CompilerServices;
 using DevExpress.XtraEditors;
 using DevExpress.XtraEditors.Repository;
 using System.Data;
@@ -139,9 +140,13 @@ namespace SytaVan
 
             foreach (FieldInfo fieldInfo in fldInfoArray)
             {
-                if (pairsDict.ContainsKey(fieldInfo.Name))
+                // a control declared WithEvents is held in a field named after its property (_name)
+                AccessedThroughPropertyAttribute atp = (AccessedThroughPropertyAttribute)Attribute.GetCustomAttribute(fieldInfo, typeof(AccessedThroughPropertyAttribute));
+                string fieldName = atp != null ? atp.PropertyName : fieldInfo.Name;
+
+                if (pairsDict.ContainsKey(fieldName))
                 {
-                    translatedText = pairsDict[fieldInfo.Name];
+                    translatedText = pairsDict[fieldName];
 
                     if (fieldInfo.FieldType.IsSubclassOf(typeof(System.ComponentModel.Component)))
                     {
@@ -168,8 +173,8 @@ namespace SytaVan
                         {
                             // the "Caption" property of the grid is set
                             InvokeMethod(comp, fieldInfo, "Caption", translatedText);
-                            if (pairsDict.ContainsKey(fieldInfo.Name + I18NConstants.GRID_DATASOURCE_MARKER))
-                                translatedText = pairsDict[fieldInfo.Name + I18NConstants.GRID_DATASOURCE_MARKER];
+                            if (pairsDict.ContainsKey(fieldName + I18NConstants.GRID_DATASOURCE_MARKER))
+                                translatedText = pairsDict[fieldName + I18NConstants.GRID_DATASOURCE_MARKER];
                             InvokeMethodForGridCombo(comp, fieldInfo, translatedText, pairsDict);
                         }
                         else

@@ -1,5 +1,6 @@
 // Stand-in for the DevExpress editors' repository items (DevExpress.XtraEditors): an image combo box that a
-// grid column edits its values with, drawn by the grid as a plain combo box column.
+// grid column edits its values with, drawn by the grid as a plain combo box column, and the items that the
+// localisation (009) reaches.
 using System.Collections.Generic;
 using System.ComponentModel;
 
@@ -41,5 +42,17 @@ namespace DevExpress.XtraEditors.Repository
     {
         /// <summary>The values the column takes, each shown by its description.</summary>
         public List<ImageComboBoxItem> Items { get; } = new List<ImageComboBoxItem>();
+    }
+
+    /// <summary>A check box editor; the localisation sets its caption.</summary>
+    public class RepositoryItemCheckEdit : RepositoryItem
+    {
+        public string Caption { get; set; }
+    }
+
+    /// <summary>A look-up list editor; the localisation reads its rows.</summary>
+    public class RepositoryItemLookUpEdit : RepositoryItem
+    {
+        public object DataSource { get; set; }
     }
 }

@@ -62,12 +62,17 @@ Public Class CLE__BASE
     SetDefaultValue(ds)
     dsShared = ds
     AddHandler dsShared.Tables(strTabella).ColumnChanging, AddressOf BeforeColUpdate
-    AddHandler dsShared.Tables(strTabella).ColumnChanged, AddressOf AfterColUpdate
+    AddHandler dsShared.Tables(strTabella).ColumnChanged, AddressOf ColonnaCambiata
     AddHandler dsShared.Tables(strTabella).TableNewRow, AddressOf NuovaRiga
     dsShared.Tables(strTabella).AcceptChanges()
     bHasChanges = False
     Return True
   End Function
+
+  Private Sub ColonnaCambiata(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
+    If e.Row.RowState = DataRowState.Added OrElse e.Row.RowState = DataRowState.Detached OrElse Not Equals(e.ProposedValue, e.Row(e.Column, DataRowVersion.Current)) Then bHasChanges = True
+    AfterColUpdate(sender, e)
+  End Sub
 
   Private Sub NuovaRiga(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
     bHasChanges = True
@@ -85,9 +90,8 @@ Public Class CLE__BASE
     Dispatch("BeforeColUpdate_", sender, e)
   End Sub
 
-  ''' <summary>Marks the record changed and hands the change to AfterColUpdate_&lt;column&gt; where the entity has one.</summary>
+  ''' <summary>Hands a change to AfterColUpdate_&lt;column&gt; where the entity has one (the record is marked changed before).</summary>
   Public Overridable Sub AfterColUpdate(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
-    bHasChanges = True
     Dispatch("AfterColUpdate_", sender, e)
   End Sub
 

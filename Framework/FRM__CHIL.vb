@@ -112,6 +112,8 @@ Partial Public Class FRM__CHIL
   ''' <summary>Shows what an entity tells: an error (no type) or an information (MSG_INFO).</summary>
   Public Overridable Sub GestisciEventiEntity(ByVal sender As Object, ByRef e As NTSEventArgs)
     If e.Message = "" Then Return
+    ' A form under a modal one leaves its entity's messages to that one, which shares the entity.
+    If Not Modal AndAlso Application.OpenForms.Cast(Of Form)().Any(Function(f) f IsNot Me AndAlso f.Modal AndAlso f.Visible AndAlso TypeOf f Is FRM__CHIL) Then Return
     Select Case e.TipoEvento
       Case "" : oApp.MsgBoxErr(e.Message)
       Case "MSG_INFO" : oApp.MsgBoxInfo(e.Message)

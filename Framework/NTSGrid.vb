@@ -105,7 +105,7 @@ Public Class NTSGridView
     PostEditor()
     dc.EndEdit()
     Dim dtt As DataTable = Tabella(dc)
-    If Not bRecordIsChanged AndAlso (dtt Is Nothing OrElse dtt.GetChanges() Is Nothing) Then Return DialogResult.Abort
+    If Not bRecordIsChanged AndAlso (dtt Is Nothing OrElse Not dtt.Rows.Cast(Of DataRow)().Any(AddressOf RowDiffers)) Then Return DialogResult.Abort
     Dim frm As FRM__CHIL = TryCast(GridControl.FindForm(), FRM__CHIL)
     If Not (bChiediSempre OrElse bUscitaRiga OrElse (frm IsNot Nothing AndAlso frm.bChiusura)) Then Return DialogResult.Yes
     If oMenu IsNot Nothing AndAlso oMenu.App.Batch Then Return DialogResult.Yes

@@ -52,10 +52,12 @@ Public Module Ambiente
   ''' </summary>
   Public Function Rispondi(ByVal azione As Action, ParamArray risposte As String()) As List(Of String)
     Dim testi As New List(Of String)
+    Dim risposti As New HashSet(Of Form)
     Dim timer As New Timer With {.Interval = 50}
     AddHandler timer.Tick, Sub()
                              For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                               If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible Then Continue For
+                               If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible OrElse risposti.Contains(f) Then Continue For
+                               risposti.Add(f)
                                Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                testi.Add(CStr(fi.GetValue(f)))
                                Dim strRisposta As String = If(testi.Count <= risposte.Length, risposte(testi.Count - 1), "Cancel")
@@ -75,6 +77,25 @@ Public Module Ambiente
     End Try
     Return testi
   End Function
+
+  ''' <summary>Runs azione while a user works in the first window that it opens for which trova holds: lavora gets it.</summary>
+  Public Sub Dialogo(ByVal azione As Action, ByVal trova As Func(Of Form, Boolean), ByVal lavora As Action(Of Form))
+    Dim timer As New Timer With {.Interval = 50}
+    AddHandler timer.Tick, Sub()
+                             Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso trova(x))
+                             If f Is Nothing Then Return
+                             timer.Stop()
+                             lavora(f)
+                           End Sub
+    timer.Start()
+    Try
+      azione()
+      Application.DoEvents()
+    Finally
+      timer.Stop()
+      timer.Dispose()
+    End Try
+  End Sub
 
   ''' <summary>Types strTesto into cell (nRiga, strColonna) of the grid as a user would, and leaves the cell.</summary>
   Public Sub Scrivi(ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strColonna As String, ByVal strTesto As String)

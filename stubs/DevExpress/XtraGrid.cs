@@ -221,14 +221,14 @@ namespace DevExpress.XtraGrid.Views.Base
                 int prev = lastRow;
                 if (BeforeLeaveRow != null && RowHasChanges(prev))
                 {
+                    // The row is left only if the handlers allow it: until then the focus stays on it.
+                    movingBack = true;
+                    try { FocusedRowHandle = prev; } finally { movingBack = false; }
                     RowAllowEventArgs a = new RowAllowEventArgs(prev, true);
                     BeforeLeaveRow(this, a);
-                    if (!a.Allow)
-                    {
-                        movingBack = true;
-                        try { FocusedRowHandle = prev; } finally { movingBack = false; }
-                        return;
-                    }
+                    if (!a.Allow) return;
+                    movingBack = true;
+                    try { FocusedRowHandle = Math.Min(now, RowCount - 1); } finally { movingBack = false; }
                     now = FocusedRowHandle;
                 }
                 lastRow = now;
@@ -239,9 +239,19 @@ namespace DevExpress.XtraGrid.Views.Base
         /// <summary>Whether the row holds edits not yet accepted (a new, changed or open row).</summary>
         public bool RowHasChanges(int rowHandle)
         {
-            DataRow r = GetDataRow(rowHandle);
-            if (r == null) return false;
-            return r.RowState != DataRowState.Unchanged || r.HasVersion(DataRowVersion.Proposed);
+            return RowDiffers(GetDataRow(rowHandle));
+        }
+
+        /// <summary>Whether a row is new, or a value of it differs from the one it had.</summary>
+        public static bool RowDiffers(DataRow r)
+        {
+            if (r == null || r.RowState == DataRowState.Detached) return false;
+            if (r.RowState == DataRowState.Added || r.RowState == DataRowState.Deleted) return true;
+            DataRowVersion now = r.HasVersion(DataRowVersion.Proposed) ? DataRowVersion.Proposed : DataRowVersion.Current;
+            DataRowVersion before = r.HasVersion(DataRowVersion.Original) ? DataRowVersion.Original : DataRowVersion.Current;
+            foreach (DataColumn c in r.Table.Columns)
+                if (!Equals(r[c, now], r[c, before])) return true;
+            return false;
         }
 
         public int RowCount { get { return Table == null ? 0 : Table.Rows.Count; } }

@@ -32,3 +32,66 @@ CREATE TABLE IF NOT EXISTS actlog (
   al_testo VARCHAR(255) NOT NULL DEFAULT '',
   PRIMARY KEY (al_id)
 );
+
+-- Goods groups (tabgmer), product lines (tabling, shared by the companies) and the lines of each group (gmerlin).
+CREATE TABLE IF NOT EXISTS tabgmer (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codgmer INT NOT NULL,
+  tb_desgmer VARCHAR(50) NOT NULL DEFAULT ' ',
+  PRIMARY KEY (codditt, tb_codgmer)
+);
+CREATE TABLE IF NOT EXISTS tabling (
+  tb_codling INT NOT NULL,
+  tb_desling VARCHAR(50) NOT NULL DEFAULT ' ',
+  PRIMARY KEY (tb_codling)
+);
+CREATE TABLE IF NOT EXISTS gmerlin (
+  codditt VARCHAR(12) NOT NULL,
+  tl_codgmer INT NOT NULL,
+  tl_codling INT NOT NULL,
+  PRIMARY KEY (codditt, tl_codgmer, tl_codling)
+);
+
+-- Labour hours (CLECXLAVQ on the stand-in CLECXLAVM): the operators of the company structure (organig: login
+-- name og_coperat → operator code), their records (tabcope: default work, hourly cost, own cost centre), the
+-- cost centres (tabcena) and the rows of hours (lavmano, lcm_quanthhmm in hh.mm, lcm_quantda in hours).
+CREATE TABLE IF NOT EXISTS organig (
+  codditt VARCHAR(12) NOT NULL,
+  og_coperat VARCHAR(50) NOT NULL,
+  og_codcope INT NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, og_coperat)
+);
+CREATE TABLE IF NOT EXISTS tabcope (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codcope INT NOT NULL,
+  tb_descope VARCHAR(50) NOT NULL DEFAULT ' ',
+  tb_ocodlavo INT NOT NULL DEFAULT 0,
+  tb_ocosoras DECIMAL(15,4) NOT NULL DEFAULT 0,
+  tb_ocodcena INT NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, tb_codcope)
+);
+CREATE TABLE IF NOT EXISTS tabcena (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codcena INT NOT NULL,
+  tb_descena VARCHAR(50) NOT NULL DEFAULT ' ',
+  PRIMARY KEY (codditt, tb_codcena)
+);
+CREATE TABLE IF NOT EXISTS lavmano (
+  codditt VARCHAR(12) NOT NULL,
+  lcm_progr INT NOT NULL,
+  lcm_codcope INT NOT NULL DEFAULT 0,
+  lcm_escomp SMALLINT NOT NULL DEFAULT 0,
+  lcm_codcaca INT NOT NULL DEFAULT 0,
+  lcm_datreg DATE NULL,
+  lcm_quanthhmm DECIMAL(9,2) NOT NULL DEFAULT 0,
+  lcm_quantda DECIMAL(13,4) NOT NULL DEFAULT 0,
+  lcm_importoda DECIMAL(15,2) NOT NULL DEFAULT 0,
+  lcm_tipore VARCHAR(1) NOT NULL DEFAULT ' ',
+  lcm_codlavo INT NOT NULL DEFAULT 0,
+  lcm_codcli INT NOT NULL DEFAULT 0,
+  lcm_commeca INT NOT NULL DEFAULT 0,
+  lcm_codcena INT NOT NULL DEFAULT 0,
+  lcm_codcenad INT NOT NULL DEFAULT 0,
+  lcm_note VARCHAR(255) NOT NULL DEFAULT ' ',
+  PRIMARY KEY (codditt, lcm_progr)
+);

@@ -380,7 +380,7 @@ Public Class CLECXLAVQ
                 'Valida i campi in testata
                 If ConfermaDatiTestata() Then
                     bNuovo = False
-                    Nuovo()
+                    MyBase.Nuovo()
                 Else
                     Return False
                 End If
@@ -404,7 +404,7 @@ Public Class CLECXLAVQ
     Public Function SalvaRiga() As Boolean
         SalvaRiga = True
         Try
-            If RigaTestPreSalva(0) Then
+            If RigaTestPreSalva(dsShared.Tables("LAVMANO").Rows(0)) Then
                 SalvaRiga = Salva(False)
             Else
                 Return False

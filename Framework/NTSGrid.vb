@@ -152,7 +152,7 @@ End Class
 Public Class NTSGridColumn
   Inherits DevExpress.XtraGrid.Columns.GridColumn
 
-  Public NTSRepositoryComboBox As Object
+  Public Property NTSRepositoryComboBox As Object
   Public NTSRepositoryItemCheck As Object
   Public NTSRepositoryItemMemo As Object
   Public NTSRepositoryItemText As Object
@@ -164,6 +164,10 @@ Public Class NTSGridColumn
   Public NTSMin As Decimal
   Public NTSMax As Decimal
   Public NTSZoom As String = ""
+  Public NTSTabe As Integer
+  Private dttCombo As DataTable
+  Private strComboDisplay As String = ""
+  Private strComboValue As String = ""
 
   ''' <summary>A numeric column: format, digits of the integer part and, where given, its range.</summary>
   Public Sub NTSSetParamNUM(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal strFormato As String, ByVal nCifre As Integer,
@@ -190,6 +194,34 @@ Public Class NTSGridColumn
     NTSZoom = strZoom
   End Sub
 
+  ''' <summary>A numeric code of the table number nTabe (NTSZOOM.TabelleZoom), which the zoom lists.</summary>
+  Public Sub NTSSetParamNUMTabe(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal nTabe As Integer)
+    NTSSetParamNUM(Menu, strCaption, "0", 9)
+    NTSTabe = nTabe
+  End Sub
+
+  ''' <summary>A text code of the table number nTabe (NTSZOOM.TabelleZoom), which the zoom lists.</summary>
+  Public Sub NTSSetParamSTRTabe(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal nTabe As Integer, ByVal bAllowEmpty As Boolean)
+    NTSSetParamSTR(Menu, strCaption, 0, bAllowEmpty)
+    NTSTabe = nTabe
+  End Sub
+
+  ''' <summary>A column that shows the strDisplay of the rows of dtt and stores their strValue.</summary>
+  Public Sub NTSSetParamCMB(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal dtt As DataTable, ByVal strDisplay As String, ByVal strValue As String)
+    Caption = strCaption
+    NTSTipo = "CMB"
+    dttCombo = dtt
+    strComboDisplay = strDisplay
+    strComboValue = strValue
+  End Sub
+
+  ''' <summary>The table that this column's zoom lists, or "" when it has none.</summary>
+  Public Function NTSTabellaZoom() As String
+    If NTSZoom.ToUpperInvariant().StartsWith("ZOOM") Then Return NTSZoom.Substring(4)
+    If Global.SytaVan.NTSZOOM.TabelleZoom.ContainsKey(NTSTabe) Then Return Global.SytaVan.NTSZOOM.TabelleZoom(NTSTabe)
+    Return ""
+  End Function
+
   ''' <summary>Why a typed value is refused, or "" when it is taken.</summary>
   Public Function NTSValida(ByVal strValore As String) As String
     Select Case NTSTipo
@@ -206,7 +238,12 @@ Public Class NTSGridColumn
   End Function
 
   Public Overrides Function CreateTableColumn() As DataGridViewColumn
-    Dim col As DataGridViewColumn = MyBase.CreateTableColumn()
+    Dim col As DataGridViewColumn
+    If NTSTipo = "CMB" Then
+      col = New DataGridViewComboBoxColumn With {.DataSource = dttCombo, .DisplayMember = strComboDisplay, .ValueMember = strComboValue}
+    Else
+      col = MyBase.CreateTableColumn()
+    End If
     If NTSFormato <> "" Then col.DefaultCellStyle.Format = NTSFormato
     If NTSTipo = "NUM" Then col.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
     If Not Enabled Then col.ReadOnly = True

@@ -33,13 +33,67 @@ CREATE TABLE IF NOT EXISTS actlog (
   PRIMARY KEY (al_id)
 );
 
--- Goods groups (tabgmer), product lines (tabling, shared by the companies) and the lines of each group (gmerlin).
+CREATE TABLE IF NOT EXISTS tabhhtg (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codhhtg SMALLINT NOT NULL,
+  tb_deshhtg VARCHAR(50) NOT NULL DEFAULT ' ',
+  tb_deshhtgen VARCHAR(50) NOT NULL DEFAULT ' ',
+  PRIMARY KEY (codditt, tb_codhhtg)
+);
+
+-- Sub-colours: tb_codhhsc is the colour's code followed by two digits, the sub-colour's own number.
+CREATE TABLE IF NOT EXISTS tabhhsc (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codhhsc INT NOT NULL,
+  tb_codhhco SMALLINT NOT NULL DEFAULT 0,
+  tb_deshhsc VARCHAR(50) NOT NULL DEFAULT ' ',
+  tb_deshhscen VARCHAR(50) NOT NULL DEFAULT ' ',
+  PRIMARY KEY (codditt, tb_codhhsc)
+);
+
+-- Stores, and their detail rows by goods group.
+CREATE TABLE IF NOT EXISTS tabhhne (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codhhne SMALLINT NOT NULL,
+  tb_deshhne VARCHAR(100) NOT NULL DEFAULT ' ',
+  tb_contohhne INT NOT NULL DEFAULT 0,
+  tb_magazhhne SMALLINT NOT NULL DEFAULT 0,
+  tb_gruppohhne SMALLINT NOT NULL DEFAULT 0,
+  tb_tiporkhhne VARCHAR(1) NOT NULL DEFAULT 'R',
+  PRIMARY KEY (codditt, tb_codhhne)
+);
+
+CREATE TABLE IF NOT EXISTS valhhne (
+  codditt VARCHAR(12) NOT NULL,
+  ne_codhhne SMALLINT NOT NULL,
+  ne_gruppo SMALLINT NOT NULL DEFAULT 0,
+  ne_polrio VARCHAR(1) NOT NULL DEFAULT 'S',
+  ne_quant DECIMAL(18,3) NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, ne_codhhne, ne_gruppo)
+);
+
+CREATE TABLE IF NOT EXISTS tabmaga (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codmaga SMALLINT NOT NULL,
+  tb_desmaga VARCHAR(50) NOT NULL DEFAULT ' ',
+  PRIMARY KEY (codditt, tb_codmaga)
+);
+
 CREATE TABLE IF NOT EXISTS tabgmer (
   codditt VARCHAR(12) NOT NULL,
-  tb_codgmer INT NOT NULL,
+  tb_codgmer SMALLINT NOT NULL,
   tb_desgmer VARCHAR(50) NOT NULL DEFAULT ' ',
   PRIMARY KEY (codditt, tb_codgmer)
 );
+
+CREATE TABLE IF NOT EXISTS anagra (
+  codditt VARCHAR(12) NOT NULL,
+  an_conto INT NOT NULL,
+  an_descr1 VARCHAR(100) NOT NULL DEFAULT ' ',
+  PRIMARY KEY (codditt, an_conto)
+);
+
+-- Product lines (tabling, shared by the companies) and the lines of each goods group (gmerlin).
 CREATE TABLE IF NOT EXISTS tabling (
   tb_codling INT NOT NULL,
   tb_desling VARCHAR(50) NOT NULL DEFAULT ' ',

@@ -5,7 +5,7 @@ Imports MySqlConnector
 ''' The data layer: reads and writes the company database (MariaDB, through MySqlConnector) for the entities.
 ''' The given SQL runs as it is, but for one change: SELECT TOP n … becomes SELECT … LIMIT n.
 ''' </summary>
-Public Class CLD__BASE
+Partial Public Class CLD__BASE
 
   Public oApp As CLE__APP
 
@@ -40,12 +40,12 @@ Public Class CLD__BASE
   End Function
 
   ''' <summary>
-  ''' Runs a query and hands back its rows as a DataTable named strNomeTabella, with the columns' lengths and
-  ''' the keys of the table read. Given a DataSet, the rows go into its table of that name.
+  ''' Runs a query and hands back its rows in a DataSet, as its table strNomeTabella, with the columns' lengths
+  ''' and the keys of the table read. Given a DataSet, the rows go into its table of that name.
   ''' </summary>
   Public Overridable Function OpenRecordset(ByVal strSQL As String, Optional ByVal dbTipo As CLE__APP.DBTIPO = CLE__APP.DBTIPO.DBAZI,
                                             Optional ByVal strNomeTabella As String = "", Optional ByRef ds As DataSet = Nothing,
-                                            Optional ByVal oParams As Object = Nothing) As DataTable
+                                            Optional ByVal oParams As Object = Nothing) As DataSet
     If strNomeTabella = "" Then strNomeTabella = "TABLE"
     Using cn As MySqlConnection = Connessione()
       Using da As New MySqlDataAdapter(Comando(cn, strSQL, oParams))
@@ -54,10 +54,10 @@ Public Class CLD__BASE
         da.Fill(ds, strNomeTabella)
       End Using
     End Using
-    Return ds.Tables(strNomeTabella)
+    Return ds
   End Function
 
-  Public Overridable Function OpenRecordset(ByVal strSQL As String, ByVal strNomeTabella As String, Optional ByRef ds As DataSet = Nothing) As DataTable
+  Public Overridable Function OpenRecordset(ByVal strSQL As String, ByVal strNomeTabella As String, Optional ByRef ds As DataSet = Nothing) As DataSet
     Return OpenRecordset(strSQL, CLE__APP.DBTIPO.DBAZI, strNomeTabella, ds)
   End Function
 
@@ -71,7 +71,7 @@ Public Class CLD__BASE
   ''' <summary>Sets each column's default value to the default that the database gives it.</summary>
   Public Overridable Sub SetTableDefaultValueFromDB(ByVal strTabella As String, ByRef ds As DataSet)
     Dim dtt As DataTable = OpenRecordset("SELECT column_name, column_default FROM information_schema.columns WHERE table_schema = DATABASE() AND table_name = @tabella",
-                                          CLE__APP.DBTIPO.DBAZI, "COLDEF", Nothing, New Dictionary(Of String, Object) From {{"@tabella", strTabella.ToLowerInvariant()}})
+                                          CLE__APP.DBTIPO.DBAZI, "COLDEF", Nothing, New Dictionary(Of String, Object) From {{"@tabella", strTabella.ToLowerInvariant()}}).Tables("COLDEF")
     For Each dtr As DataRow In dtt.Rows
       Dim col As DataColumn = ds.Tables(strTabella).Columns(NTSCStr(dtr("column_name")))
       Dim strDef As String = NTSCStr(dtr("column_default"))
@@ -125,7 +125,7 @@ Public Class CLD__BASE
                                                 ByVal strDefault As String, ByVal strDesc As String, ByVal strDefaultRet As String) As String
     Dim dtt As DataTable = OpenRecordset("SELECT rb_valore FROM regbus WHERE codditt = @ditta AND rb_prog = @prog AND rb_sez = @sez AND rb_subsez = @subsez AND rb_nome = @nome",
                                           CLE__APP.DBTIPO.DBAZI, "REGBUS", Nothing,
-                                          New Dictionary(Of String, Object) From {{"@ditta", strDitta}, {"@prog", strProg}, {"@sez", strSez}, {"@subsez", strSubSez}, {"@nome", strNome}})
+                                          New Dictionary(Of String, Object) From {{"@ditta", strDitta}, {"@prog", strProg}, {"@sez", strSez}, {"@subsez", strSubSez}, {"@nome", strNome}}).Tables("REGBUS")
     If dtt.Rows.Count = 0 Then Return strDefaultRet
     Return NTSCStr(dtt.Rows(0)!rb_valore)
   End Function

@@ -6,7 +6,7 @@ Imports System.Reflection
 ''' column, and saves or undoes the changes through its data layer (created by name from strNomeDal).
 ''' What it has to tell, it tells through RemoteEvent.
 ''' </summary>
-Public Class CLE__BASE
+Partial Public Class CLE__BASE
 
   Public oApp As CLE__APP
   Public oScript As INT__SCRIPT

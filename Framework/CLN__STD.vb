@@ -6,7 +6,7 @@ Imports System.Reflection
 ''' Shared helpers of the framework: creating a program's classes by DLL name, error handling and the
 ''' conversions that the code uses to read values and write them into SQL text.
 ''' </summary>
-Public Module CLN__STD
+Partial Public Module CLN__STD
 
   ''' <summary>
   ''' Loads strDllName from the program folder and creates the class the name stands for (BNxxxx → FRMxxxx,

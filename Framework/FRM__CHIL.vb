@@ -92,8 +92,13 @@ Partial Public Class FRM__CHIL
     End If
   End Sub
 
-  ''' <summary>Hands the value being typed to its data row, so that what the user sees is what is saved.</summary>
+  ''' <summary>
+  ''' Hands the value being typed to its data row, so that what the user sees is what is saved, and checks the
+  ''' focused text box's value (NTSValida).
+  ''' </summary>
   Public Sub ValidaLastControl()
+    Dim ed As NTSTextBoxNum = TryCast(NTSFindControlForZoom(), NTSTextBoxNum)
+    If ed IsNot Nothing Then ed.NTSValida()
     For Each g As NTSGrid In TuttiIControlli(Me).OfType(Of NTSGrid)()
       Dim v As NTSGridView = TryCast(g.MainView, NTSGridView)
       If v IsNot Nothing Then v.PostEditor()
@@ -155,6 +160,9 @@ Partial Public Class FRM__CHIL
       If col Is Nothing OrElse col.NTSTabellaZoom() = "" Then Return
       Dim strScelto As String = NTSZOOM.Scegli(col.NTSTabellaZoom(), DittaCorrente, NTSCStr(grv.EditingValue))
       If strScelto IsNot Nothing Then grv.SetFocusedValue(strScelto)
+    ElseIf TypeOf ctl Is NTSTextBoxNum AndAlso CType(ctl, NTSTextBoxNum).NTSTabellaZoom() <> "" Then
+      Dim strScelto As String = NTSZOOM.Scegli(CType(ctl, NTSTextBoxNum).NTSTabellaZoom(), DittaCorrente, ctl.Text)
+      If strScelto IsNot Nothing Then ctl.Text = strScelto
     End If
   End Sub
 

@@ -2,7 +2,7 @@
 ''' The zoom: a window that lists the company's codes and descriptions of a table, for the user to choose
 ''' one (Enter or a double click); Esc leaves the value as it was.
 ''' </summary>
-Public Class NTSZOOM
+Partial Public Class NTSZOOM
 
   ''' <summary>The value going into the zoom, and the chosen one coming out.</summary>
   Public Shared strIn As String = ""
@@ -11,9 +11,18 @@ Public Class NTSZOOM
   ''' <summary>The tables that the controls name by number (NTSSetParamTabe, NTSSetParamNUMTabe, NTSSetParamSTRTabe).</summary>
   Public Shared ReadOnly TabelleZoom As New Dictionary(Of Integer, String) From {{4, "ANAGRA"}, {173, "TABGMER"}, {200, "TABMAGA"}}
 
-  ''' <summary>Opens the zoom strZoom (ZOOM + the table's name) on the company's rows; the chosen code goes into strIn and oParam.strOut.</summary>
+  ''' <summary>
+  ''' Opens the zoom strZoom (ZOOM + the table's name) on the company's rows; the chosen code goes into strIn and
+  ''' oParam.strOut. Without the list (oParam.bVisGriglia False) it is the selection of the articles: strOut gets
+  ''' the conditions the user set.
+  ''' </summary>
   Public Shared Sub ZoomStrIn(ByVal strZoom As String, ByVal strDitta As String, ByRef oParam As CLE__PATB)
     Dim strTabella As String = If(strZoom.ToUpperInvariant().StartsWith("ZOOM"), strZoom.Substring(4), strZoom)
+    If oParam IsNot Nothing AndAlso Not oParam.bVisGriglia Then
+      Dim strFiltro As String = SelezionaArticoli()
+      If strFiltro IsNot Nothing Then oParam.strOut = strFiltro
+      Return
+    End If
     Dim strScelto As String = Scegli(strTabella, strDitta, strIn)
     If strScelto Is Nothing Then Return
     strIn = strScelto
@@ -26,7 +35,7 @@ Public Class NTSZOOM
     cld.Init(oApp)
     Dim c As String() = CLD__BASE.CampiCodice(strTabella)
     Dim dtt As DataTable = cld.OpenRecordset("SELECT " & c(1) & " AS codice, " & c(2) & " AS descrizione FROM " & c(0) & " WHERE codditt = @ditta ORDER BY 1",
-                                             CLE__APP.DBTIPO.DBAZI, strTabella, Nothing, New Dictionary(Of String, Object) From {{"@ditta", strDitta}})
+                                             CLE__APP.DBTIPO.DBAZI, strTabella, Nothing, New Dictionary(Of String, Object) From {{"@ditta", strDitta}}).Tables(strTabella)
     Using frm As New Form With {.Text = "Zoom " & strTabella, .Name = "NTSZOOM", .Size = New Size(420, 360), .StartPosition = FormStartPosition.CenterParent, .KeyPreview = True}
       Dim grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect,
                                          .MultiSelect = False, .DataSource = dtt, .RowHeadersVisible = False, .Name = "grZoom"}

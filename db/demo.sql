@@ -8,3 +8,7 @@ INSERT IGNORE INTO tabhhne (codditt, tb_codhhne, tb_deshhne, tb_contohhne, tb_ma
 INSERT IGNORE INTO valhhne (codditt, ne_codhhne, ne_gruppo, ne_polrio, ne_quant) VALUES ('DEMO', 1, 1, 'S', 10);
 INSERT IGNORE INTO tabmaga (codditt, tb_codmaga, tb_desmaga) VALUES ('DEMO', 1, 'MAGAZZINO SEDE');
 INSERT IGNORE INTO tabgmer (codditt, tb_codgmer, tb_desgmer) VALUES ('DEMO', 1, 'ABBIGLIAMENTO'), ('DEMO', 2, 'CALZATURE');
+INSERT IGNORE INTO artico (codditt, ar_codart, ar_descr, ar_gruppo) VALUES
+  ('DEMO', 'MAGLIA01', 'MAGLIA COTONE', 1), ('DEMO', 'SCARPA01', 'SCARPA PELLE', 2);
+INSERT IGNORE INTO hhartpro (codditt, ap_codnegozio, ap_codart, ap_magaz, ap_esist) VALUES
+  ('DEMO', 1, 'MAGLIA01', 1, 5), ('DEMO', 2, 'MAGLIA01', 1, 3), ('DEMO', 1, 'SCARPA01', 1, 2);

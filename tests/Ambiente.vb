@@ -76,6 +76,27 @@ Public Module Ambiente
     Return testi
   End Function
 
+  ''' <summary>Runs azione while a user works, with agisci, once in the window named strNome that it opens (a modal one); tells whether it did.</summary>
+  Public Function Usa(ByVal azione As Action, ByVal strNome As String, ByVal agisci As Action(Of Form)) As Boolean
+    Dim bFatto As Boolean
+    Dim timer As New Timer With {.Interval = 50}
+    AddHandler timer.Tick, Sub()
+                             Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Name = strNome AndAlso x.Visible)
+                             If bFatto OrElse f Is Nothing Then Return
+                             bFatto = True
+                             agisci(f)
+                           End Sub
+    timer.Start()
+    Try
+      azione()
+      Application.DoEvents()
+    Finally
+      timer.Stop()
+      timer.Dispose()
+    End Try
+    Return bFatto
+  End Function
+
   ''' <summary>Types strTesto into cell (nRiga, strColonna) of the grid as a user would, and leaves the cell.</summary>
   Public Sub Scrivi(ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strColonna As String, ByVal strTesto As String)
     Dim t As DataGridView = grv.GridControl.Table

@@ -9,7 +9,7 @@ Partial Public Class CLD__BASE
 
   Public oApp As CLE__APP
 
-  Public Overridable Sub Init(ByRef App As CLE__APP)
+  Public Overridable Sub Init(ByVal App As CLE__APP)
     oApp = App
   End Sub
 
@@ -88,7 +88,7 @@ Partial Public Class CLD__BASE
   ''' Writes back the added, changed and deleted rows of a table of the database; when strActLog is "-1" it
   ''' also notes the save in the activity log. True when all were written.
   ''' </summary>
-  Public Overridable Function ScriviTabellaSemplice(ByVal strDitta As String, ByVal strTabella As String, ByVal dtt As DataTable,
+  Public Overridable Function ScriviTabellaSemplice(ByVal strDitta As String, ByVal strTabella As String, ByRef dtt As DataTable,
                                                     ByVal strActLog As String, ByVal strActLogProg As String, ByVal strActLogNomOggLog As String,
                                                     Optional ByVal strActLogDesLog As String = "") As Boolean
     Dim dttChanges As DataTable = dtt.GetChanges()

@@ -15,7 +15,7 @@ Partial Public Module CLN__STD
   ''' </summary>
   Public Function NTSIstanziaDll(ByVal strServerDir As String, ByVal strNetDir As String, ByVal strCaller As String,
                                  ByVal strDllName As String, ByRef oObj As Object, ByRef strErr As String,
-                                 ByVal bRemoting As Boolean, Optional ByVal strRemoteServer As String = "",
+                                 Optional ByVal bRemoting As Boolean = False, Optional ByVal strRemoteServer As String = "",
                                  Optional ByVal strRemotePort As String = "") As Boolean
     Try
       strErr = ""
@@ -76,7 +76,7 @@ Partial Public Module CLN__STD
   ''' Formats an error, writes it to the error log file (when one is named) and, when the sender is a form
   ''' and bShow is set, shows it to the user. Returns the text. An NTSException's text is passed on as it is.
   ''' </summary>
-  Public Function GestError(ByVal ex As Exception, ByVal sender As Object, Optional ByVal strExtra As String = "",
+  Public Function GestError(ByVal ex As Exception, ByRef sender As Object, Optional ByVal strExtra As String = "",
                             Optional ByVal bInfoError As Boolean = True, Optional ByVal strLogFile As String = "",
                             Optional ByVal bShow As Boolean = True) As String
     While TypeOf ex Is TargetInvocationException AndAlso ex.InnerException IsNot Nothing
@@ -165,7 +165,7 @@ Partial Public Module CLN__STD
   ''' Checks that a proposed cell value fits its column: a text no longer than the column's length, a number
   ''' within the range of its column's type. Otherwise strMess says why and False is returned.
   ''' </summary>
-  Public Function CheckCellaShort(ByVal e As DataColumnChangeEventArgs, ByRef strMess As String) As Boolean
+  Public Function CheckCellaShort(ByRef e As DataColumnChangeEventArgs, ByRef strMess As String) As Boolean
     strMess = ""
     If e.ProposedValue Is Nothing OrElse IsDBNull(e.ProposedValue) Then Return True
     Dim col As DataColumn = e.Column
@@ -194,8 +194,13 @@ Partial Public Module CLN__STD
     Return True
   End Function
 
-  ''' <summary>Starts a program or opens a file with the program that the system gives it.</summary>
+  ''' <summary>
+  ''' Starts a program or opens a file with the program that the system gives it. A program named without its
+  ''' folder is looked for first in the program's folder, as NAME.exe (the notepad stand-in is there).
+  ''' </summary>
   Public Function NTSProcessStart(ByVal strFile As String, Optional ByVal strArgs As String = "") As Process
+    Dim strProgramma As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, strFile & ".exe")
+    If Path.GetFileName(strFile) = strFile AndAlso File.Exists(strProgramma) Then strFile = strProgramma
     Return Process.Start(New ProcessStartInfo(strFile, strArgs) With {.UseShellExecute = True})
   End Function
 

@@ -33,8 +33,7 @@ Partial Public Class NTSPanel
   End Sub
 End Class
 
-''' <summary>What the forms' designers set on a button: a text on its image and its context menu.</summary>
+''' <summary>What the forms' designers set on a button: its context menu.</summary>
 Partial Public Class NTSButton
-  Public ImageText As String = ""
   Public NTSContextMenu As ContextMenuStrip
 End Class

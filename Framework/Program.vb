@@ -5,7 +5,7 @@
 Public Module Program
 
   ''' <summary>The programs that can be started by name.</summary>
-  Public ReadOnly Programmi As String() = {"BNARHHCO", "BNARHHTG", "BNARHHSC", "BNARHHNE", "BNARSITA"}
+  Public ReadOnly Programmi As String() = {"BNARHHCO", "BNARHHTG", "BNARHHSC", "BNARHHNE", "BNARSITA", "BNARSITB"}
 
   Public Function Main(ByVal args As String()) As Integer
     If args.Length = 0 Then
@@ -13,6 +13,8 @@ Public Module Program
       Console.WriteLine("Programmi: " & String.Join(", ", Programmi))
       Return 1
     End If
+    ' The code writes dates and numbers in the Italian form (e.g. "31/12/2099"): the program runs in that culture.
+    Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("it-IT")
     Application.EnableVisualStyles()
     Application.SetCompatibleTextRenderingDefault(False)
     Dim oApp As New CLE__APP

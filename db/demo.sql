@@ -4,7 +4,7 @@ INSERT IGNORE INTO tabhhco (codditt, tb_codhhco, tb_deshhco, tb_deshhcoen) VALUE
 INSERT IGNORE INTO tabhhtg (codditt, tb_codhhtg, tb_deshhtg, tb_deshhtgen) VALUES ('DEMO', 1, 'S', 'S'), ('DEMO', 2, 'M', 'M');
 INSERT IGNORE INTO tabhhsc (codditt, tb_codhhsc, tb_codhhco, tb_deshhsc, tb_deshhscen) VALUES ('DEMO', 101, 1, 'AVORIO', 'IVORY');
 INSERT IGNORE INTO tabhhne (codditt, tb_codhhne, tb_deshhne, tb_contohhne, tb_magazhhne, tb_gruppohhne, tb_tiporkhhne) VALUES
-  ('DEMO', 1, 'NEGOZIO CENTRO', 0, 1, 0, 'R'), ('DEMO', 2, 'NEGOZIO MARE', 0, 1, 0, 'R');
+  ('DEMO', 1, 'NEGOZIO CENTRO', 1001, 1, 0, 'X'), ('DEMO', 2, 'NEGOZIO MARE', 1002, 1, 0, 'X');
 INSERT IGNORE INTO valhhne (codditt, ne_codhhne, ne_gruppo, ne_polrio, ne_quant) VALUES ('DEMO', 1, 1, 'S', 10);
 INSERT IGNORE INTO tabmaga (codditt, tb_codmaga, tb_desmaga) VALUES ('DEMO', 1, 'MAGAZZINO SEDE');
 INSERT IGNORE INTO tabgmer (codditt, tb_codgmer, tb_desgmer) VALUES ('DEMO', 1, 'ABBIGLIAMENTO'), ('DEMO', 2, 'CALZATURE');
@@ -12,3 +12,5 @@ INSERT IGNORE INTO artico (codditt, ar_codart, ar_descr, ar_gruppo) VALUES
   ('DEMO', 'MAGLIA01', 'MAGLIA COTONE', 1), ('DEMO', 'SCARPA01', 'SCARPA PELLE', 2);
 INSERT IGNORE INTO hhartpro (codditt, ap_codnegozio, ap_codart, ap_magaz, ap_esist) VALUES
   ('DEMO', 1, 'MAGLIA01', 1, 5), ('DEMO', 2, 'MAGLIA01', 1, 3), ('DEMO', 1, 'SCARPA01', 1, 2);
+INSERT IGNORE INTO artpro (codditt, ap_codart, ap_magaz, ap_esist, ap_ordin) VALUES ('DEMO', 'MAGLIA01', 1, 40, 10), ('DEMO', 'SCARPA01', 1, 12, 0);
+INSERT IGNORE INTO anagra (codditt, an_conto, an_descr1) VALUES ('DEMO', 1001, 'NEGOZIO CENTRO SRL'), ('DEMO', 1002, 'NEGOZIO MARE SRL');

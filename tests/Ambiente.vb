@@ -19,6 +19,7 @@ Public Module Ambiente
     oApp.Ditta = DITTA
     oApp.User.Nome = "test"
     oApp.LogDir = Path.GetTempPath().TrimEnd(Path.DirectorySeparatorChar)
+    oApp.ChildImageDir = Path.Combine(oApp.NetDir, "Images")
     Return oApp
   End Function
 
@@ -46,6 +47,9 @@ Public Module Ambiente
     Return frm
   End Function
 
+  ''' <summary>How many Rispondi run one inside another: only the innermost answers.</summary>
+  Private nRispondi As Integer
+
   ''' <summary>
   ''' Runs azione while a user answers each message box it shows with the next button of risposte (by its
   ''' text: Yes, No, Cancel, OK). Hands back the texts of the message boxes, in order.
@@ -53,7 +57,10 @@ Public Module Ambiente
   Public Function Rispondi(ByVal azione As Action, ParamArray risposte As String()) As List(Of String)
     Dim testi As New List(Of String)
     Dim timer As New Timer With {.Interval = 50}
+    nRispondi += 1
+    Dim nLivello As Integer = nRispondi
     AddHandler timer.Tick, Sub()
+                             If nLivello <> nRispondi Then Return
                              For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible Then Continue For
                                Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -72,19 +79,29 @@ Public Module Ambiente
     Finally
       timer.Stop()
       timer.Dispose()
+      nRispondi -= 1
     End Try
     Return testi
   End Function
 
-  ''' <summary>Runs azione while a user works, with agisci, once in the window named strNome that it opens (a modal one); tells whether it did.</summary>
+  ''' <summary>
+  ''' Runs azione while a user works, with agisci, once in the window named strNome that it opens (a modal one); tells
+  ''' whether it did. Where agisci fails, the window is closed (answering No) and the failure is passed on.
+  ''' </summary>
   Public Function Usa(ByVal azione As Action, ByVal strNome As String, ByVal agisci As Action(Of Form)) As Boolean
     Dim bFatto As Boolean
+    Dim exErrore As Exception = Nothing
     Dim timer As New Timer With {.Interval = 50}
     AddHandler timer.Tick, Sub()
                              Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Name = strNome AndAlso x.Visible)
                              If bFatto OrElse f Is Nothing Then Return
                              bFatto = True
-                             agisci(f)
+                             Try
+                               agisci(f)
+                             Catch ex As Exception
+                               exErrore = ex
+                               Rispondi(Sub() f.Close(), "No", "No")
+                             End Try
                            End Sub
     timer.Start()
     Try
@@ -94,6 +111,7 @@ Public Module Ambiente
       timer.Stop()
       timer.Dispose()
     End Try
+    If exErrore IsNot Nothing Then Throw exErrore
     Return bFatto
   End Function
 

@@ -75,7 +75,7 @@ Public Class FRMARSITATest
     frm.strWhereFiar = "ar_codart >= ''"
     Dim dtt As DataTable = Nothing, testi As String() = Nothing
     Assert.True(Usa(Sub() Premi(frm, Keys.F11), "FRMORGRIN", Sub(g)
-                                                               Dim grin As FRMORGRIN = CType(g, FRMORGRIN)
+                                                               Dim grin As Object = g
                                                                dtt = grin.dsGrin.Tables("HHTTESISTXNEG").Copy()
                                                                testi = {grin.grvGrin.Columns("tt_n1esist").Caption, grin.grvGrin.Columns("tt_n2esist").Caption, grin.grvGrin.Columns("tt_n3esist").Caption, grin.lbDesMagaz.Text}
                                                                grin.tlbEsci.PerformClick()

@@ -243,6 +243,7 @@ Partial Public Class FRMARSITB
         End If
       Else
         If TestPreElabora() = False Then Exit Sub
+        oCleSitb.GetGRUPPONEGOZI(NTSCInt(edGruppo.Text))
         oCleSitb.Elabora(NTSCInt(edMagaz.Text), NTSCInt(edGruppo.Text), strWhereFiar)
       End If
       ' Reached both after a fresh calculation and after resuming, so the grid shows whichever

@@ -49,19 +49,19 @@ Partial Public Class FRMORGRIN
             ' button blank. The other icons share the outer Try, so the first one that fails skips
             ' the rest and is reported.
             Try
-                tlbGuida.Glyph = Image.FromFile(oApp.ChildImageDir & "\help.gif")
+                tlbGuida.Glyph = Image.FromFile(IO.Path.Combine(oApp.ChildImageDir, "help.gif"))
             Catch ex As Exception
             End Try
             Try
-                tlbEsci.Glyph = Image.FromFile(oApp.ChildImageDir & "\exit.gif")
+                tlbEsci.Glyph = Image.FromFile(IO.Path.Combine(oApp.ChildImageDir, "exit.gif"))
             Catch ex As Exception
             End Try
 
-            tlbSalva.Glyph = Image.FromFile(oApp.ChildImageDir & "\save.gif")
-            tlbCancella.Glyph = Image.FromFile(oApp.ChildImageDir & "\delete.gif")
-            tlbRipristina.Glyph = Image.FromFile(oApp.ChildImageDir & "\restore.gif")
+            tlbSalva.Glyph = Image.FromFile(IO.Path.Combine(oApp.ChildImageDir, "save.gif"))
+            tlbCancella.Glyph = Image.FromFile(IO.Path.Combine(oApp.ChildImageDir, "delete.gif"))
+            tlbRipristina.Glyph = Image.FromFile(IO.Path.Combine(oApp.ChildImageDir, "restore.gif"))
 
-            Me.tlbElabora.Glyph = Image.FromFile(oApp.ChildImageDir & "\elabora.gif")
+            Me.tlbElabora.Glyph = Image.FromFile(IO.Path.Combine(oApp.ChildImageDir, "elabora.gif"))
         Catch ex As Exception
             Dim strErr As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
         End Try

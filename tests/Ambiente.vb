@@ -19,6 +19,7 @@ Public Module Ambiente
     oApp.Ditta = DITTA
     oApp.User.Nome = "test"
     oApp.LogDir = Path.GetTempPath().TrimEnd(Path.DirectorySeparatorChar)
+    oApp.ChildImageDir = Path.Combine(oApp.NetDir, "Images")
     Return oApp
   End Function
 
@@ -46,6 +47,9 @@ Public Module Ambiente
     Return frm
   End Function
 
+  ''' <summary>How many Rispondi run one inside another: only the innermost answers.</summary>
+  Private nRispondi As Integer
+
   ''' <summary>
   ''' Runs azione while a user answers each message box it shows with the next button of risposte (by its
   ''' text: Yes, No, Cancel, OK). Hands back the texts of the message boxes, in order.
@@ -54,7 +58,10 @@ Public Module Ambiente
     Dim testi As New List(Of String)
     Dim risposti As New HashSet(Of Form)
     Dim timer As New Timer With {.Interval = 50}
+    nRispondi += 1
+    Dim nLivello As Integer = nRispondi
     AddHandler timer.Tick, Sub()
+                             If nLivello <> nRispondi Then Return
                              For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible OrElse risposti.Contains(f) Then Continue For
                                risposti.Add(f)
@@ -74,18 +81,29 @@ Public Module Ambiente
     Finally
       timer.Stop()
       timer.Dispose()
+      nRispondi -= 1
     End Try
     Return testi
   End Function
 
-  ''' <summary>Runs azione while a user works in the first window that it opens for which trova holds: lavora gets it.</summary>
-  Public Sub Dialogo(ByVal azione As Action, ByVal trova As Func(Of Form, Boolean), ByVal lavora As Action(Of Form))
+  ''' <summary>
+  ''' Runs azione while a user works, with agisci, once in the window named strNome that it opens (a modal one); tells
+  ''' whether it did. Where agisci fails, the window is closed (answering No) and the failure is passed on.
+  ''' </summary>
+  Public Function Usa(ByVal azione As Action, ByVal strNome As String, ByVal agisci As Action(Of Form)) As Boolean
+    Dim bFatto As Boolean
+    Dim exErrore As Exception = Nothing
     Dim timer As New Timer With {.Interval = 50}
     AddHandler timer.Tick, Sub()
-                             Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso trova(x))
-                             If f Is Nothing Then Return
-                             timer.Stop()
-                             lavora(f)
+                             Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Name = strNome AndAlso x.Visible)
+                             If bFatto OrElse f Is Nothing Then Return
+                             bFatto = True
+                             Try
+                               agisci(f)
+                             Catch ex As Exception
+                               exErrore = ex
+                               Rispondi(Sub() f.Close(), "No", "No")
+                             End Try
                            End Sub
     timer.Start()
     Try
@@ -95,7 +113,9 @@ Public Module Ambiente
       timer.Stop()
       timer.Dispose()
     End Try
-  End Sub
+    If exErrore IsNot Nothing Then Throw exErrore
+    Return bFatto
+  End Function
 
   ''' <summary>Types strTesto into cell (nRiga, strColonna) of the grid as a user would, and leaves the cell.</summary>
   Public Sub Scrivi(ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strColonna As String, ByVal strTesto As String)

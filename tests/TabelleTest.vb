@@ -89,7 +89,7 @@ Public Class TabelleTest
     Dim grv As NTSGridView = Vista("grvHhsc")
     grv.FocusedColumn = grv.Columns("tb_codhhco")
     Dim voci As Integer = 0
-    Dialogo(Sub() Premi(frm, Keys.F5), Function(f) f.Name = "NTSZOOM",
+    Usa(Sub() Premi(frm, Keys.F5), "NTSZOOM",
             Sub(z)
               Dim g As DataGridView = CType(z.Controls("grZoom"), DataGridView)
               voci = g.Rows.Count
@@ -99,7 +99,7 @@ Public Class TabelleTest
     Assert.Equal(2, voci)
     Assert.Equal(2, grv.GetDataRow(0)("tb_codhhco"))
     Assert.Equal("NERO", grv.GetDataRow(0)("xx_codhhco"))
-    Dialogo(Sub() Premi(frm, Keys.F5), Function(f) f.Name = "NTSZOOM", Sub(z) Premi(z, Keys.Escape))
+    Usa(Sub() Premi(frm, Keys.F5), "NTSZOOM", Sub(z) Premi(z, Keys.Escape))
     Assert.Equal(2, grv.GetDataRow(0)("tb_codhhco"))
   End Sub
 
@@ -133,7 +133,7 @@ Public Class TabelleTest
   Public Sub ValoriVariantiGestisconoIDettagliDelNegozio()
     frm = Avvia("BNARHHNE")
     Dim messaggi As New List(Of String), dRipristinata As Decimal
-    Dialogo(Sub() Premi(frm, Keys.Control Or Keys.F7), Function(f) TypeOf f Is FRMMGVVAR,
+    Usa(Sub() Premi(frm, Keys.Control Or Keys.F7), "FRMMGVVAR",
             Sub(v)
               Dim grv As NTSGridView = CType(v, FRMMGVVAR).grvVvar
               messaggi.Add(v.Text & ":" & grv.RowCount)

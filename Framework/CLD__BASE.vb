@@ -5,7 +5,7 @@ Imports MySqlConnector
 ''' The data layer: reads and writes the company database (MariaDB, through MySqlConnector) for the entities.
 ''' The given SQL runs as it is, but for one change: SELECT TOP n … becomes SELECT … LIMIT n.
 ''' </summary>
-Public Class CLD__BASE
+Partial Public Class CLD__BASE
 
   Public oApp As CLE__APP
 

@@ -68,7 +68,7 @@ Public Class CLE__APP
   ''' The text in the operator's language. Parts between | are values put into the text: the markers are
   ''' taken out.
   ''' </summary>
-  Public Function Tr(ByVal oCaller As Object, ByVal lId As Long, ByVal strText As String) As String
+  Public Function Tr(ByRef oCaller As Object, ByVal lId As Long, ByVal strText As String) As String
     Return If(strText, "").Replace("|", "")
   End Function
 

@@ -138,7 +138,7 @@ Public Class CLE__BASE
     End Get
   End Property
 
-  Public Overridable Sub ThrowRemoteEvent(ByVal e As NTSEventArgs)
+  Public Overridable Sub ThrowRemoteEvent(ByRef e As NTSEventArgs)
     RaiseEvent RemoteEvent(Me, e)
   End Sub
 

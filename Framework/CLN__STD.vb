@@ -76,7 +76,7 @@ Public Module CLN__STD
   ''' Formats an error, writes it to the error log file (when one is named) and, when the sender is a form
   ''' and bShow is set, shows it to the user. Returns the text. An NTSException's text is passed on as it is.
   ''' </summary>
-  Public Function GestError(ByVal ex As Exception, ByVal sender As Object, Optional ByVal strExtra As String = "",
+  Public Function GestError(ByVal ex As Exception, ByRef sender As Object, Optional ByVal strExtra As String = "",
                             Optional ByVal bInfoError As Boolean = True, Optional ByVal strLogFile As String = "",
                             Optional ByVal bShow As Boolean = True) As String
     While TypeOf ex Is TargetInvocationException AndAlso ex.InnerException IsNot Nothing
@@ -157,7 +157,7 @@ Public Module CLN__STD
   End Function
 
   ''' <summary>A number rounded to nDec decimals.</summary>
-  Public Function ArrDbl(ByVal dValue As Double, ByVal nDec As Integer) As Double
+  Public Function ArrDbl(ByVal dValue As Decimal, ByVal nDec As Integer) As Decimal
     Return Math.Round(dValue, nDec, MidpointRounding.AwayFromZero)
   End Function
 

@@ -4,7 +4,7 @@ Imports System.IO
 ''' The base of the program's forms: what every form is handed (application, menu, company), the checks of
 ''' its controls, the messages of its entities, the zoom, F1 help and the forms it opens.
 ''' </summary>
-Public Class FRM__CHIL
+Partial Public Class FRM__CHIL
   Inherits Form
 
   Public oApp As CLE__APP

@@ -38,7 +38,7 @@ Public Class NTSPanel
   Inherits Panel
 End Class
 
-Public Class NTSButton
+Partial Public Class NTSButton
   Inherits Button
 End Class
 

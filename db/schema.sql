@@ -32,3 +32,62 @@ CREATE TABLE IF NOT EXISTS actlog (
   al_testo VARCHAR(255) NOT NULL DEFAULT '',
   PRIMARY KEY (al_id)
 );
+
+-- The retail register (BNREGSRE): articles, VAT codes, price lists, stock, cash registers, currencies.
+CREATE TABLE IF NOT EXISTS artico (
+  codditt VARCHAR(12) NOT NULL,
+  ar_codart VARCHAR(50) NOT NULL,
+  ar_descr VARCHAR(100) NOT NULL DEFAULT ' ',
+  ar_unmis VARCHAR(3) NOT NULL DEFAULT ' ',
+  ar_codiva SMALLINT NOT NULL DEFAULT 0,
+  ar_reparto SMALLINT NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, ar_codart)
+);
+
+CREATE TABLE IF NOT EXISTS tabciva (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codciva SMALLINT NOT NULL,
+  tb_desciva VARCHAR(50) NOT NULL DEFAULT ' ',
+  tb_aliq DECIMAL(6,2) NOT NULL DEFAULT 0,
+  tb_reparto SMALLINT NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, tb_codciva)
+);
+
+CREATE TABLE IF NOT EXISTS listini (
+  codditt VARCHAR(12) NOT NULL,
+  lc_codart VARCHAR(50) NOT NULL,
+  lc_listino SMALLINT NOT NULL,
+  lc_prezzo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, lc_codart, lc_listino)
+);
+
+CREATE TABLE IF NOT EXISTS artpro (
+  codditt VARCHAR(12) NOT NULL,
+  ap_codart VARCHAR(50) NOT NULL,
+  ap_magaz SMALLINT NOT NULL,
+  ap_fase INT NOT NULL DEFAULT 0,
+  ap_esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  ap_ordin DECIMAL(18,3) NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, ap_codart, ap_magaz, ap_fase)
+);
+
+-- The cash registers: the file the register reads (tb_nomefile, in the Asc folder unless it names one), the
+-- length of the descriptions it prints, and its settings.
+CREATE TABLE IF NOT EXISTS tabregi (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codregi SMALLINT NOT NULL,
+  tb_desregi VARCHAR(50) NOT NULL DEFAULT ' ',
+  tb_nomefile VARCHAR(255) NOT NULL DEFAULT 'SAREMA.TXT',
+  tb_maxchardes SMALLINT NOT NULL DEFAULT 32,
+  tb_cfgchk1 CHAR(1) NOT NULL DEFAULT 'N',
+  tb_saqtaprzdescr CHAR(1) NOT NULL DEFAULT 'N',
+  PRIMARY KEY (codditt, tb_codregi)
+);
+
+CREATE TABLE IF NOT EXISTS tabvalu (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codvalu SMALLINT NOT NULL,
+  tb_desvalu VARCHAR(50) NOT NULL DEFAULT ' ',
+  tb_ndec SMALLINT NOT NULL DEFAULT 2,
+  PRIMARY KEY (codditt, tb_codvalu)
+);

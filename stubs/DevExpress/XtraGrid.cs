@@ -270,6 +270,7 @@ namespace DevExpress.XtraGrid.Views.Base
         }
 
         public DataRow GetFocusedDataRow() { return GetDataRow(FocusedRowHandle); }
+        public object GetFocusedRowCellValue(GridColumn column) { DataRow r = GetFocusedDataRow(); return r == null ? null : r[column.FieldName]; }
         public object GetFocusedRow() { int h = FocusedRowHandle; return h < 0 ? null : Table.Rows[h].DataBoundItem; }
 
         public object EditingValue

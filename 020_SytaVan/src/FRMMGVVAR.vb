@@ -328,7 +328,7 @@ Public Class FRMMGVVAR
                 Case DialogResult.No
 
                     'Eseguo il ripristino
-                    oCleTvar.Ripristina(dcVvar.Position, dcVvar.Filter)
+                    oCleTvar.VvarRipristina(dcVvar.Position, dcVvar.Filter)
 
                 Case DialogResult.Cancel
 

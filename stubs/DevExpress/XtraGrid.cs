@@ -50,6 +50,7 @@ namespace DevExpress.XtraGrid
         public DataGridView Table { get; }
         public EmbeddedNavigator EmbeddedNavigator { get; } = new EmbeddedNavigator();
         public ViewCollection ViewCollection { get; } = new ViewCollection();
+        public List<DevExpress.XtraEditors.Repository.RepositoryItem> RepositoryItems { get; } = new List<DevExpress.XtraEditors.Repository.RepositoryItem>();
 
         public BaseView MainView
         {
@@ -62,10 +63,22 @@ namespace DevExpress.XtraGrid
             get { return dataSource; }
             set
             {
+                if (dataSource is BindingSource vecchia) vecchia.ListChanged -= RigheCambiate;
                 dataSource = value;
                 BuildColumns();
                 Table.DataSource = value;
+                if (value is BindingSource nuova) nuova.ListChanged += RigheCambiate;
             }
+        }
+
+        /// <summary>
+        /// Mono's DataView tells of a new row again when the row is committed, and the DataGridView then draws it
+        /// twice: where the rows drawn no longer match the list, they are read again.
+        /// </summary>
+        private void RigheCambiate(object sender, ListChangedEventArgs e)
+        {
+            BindingSource bs = (BindingSource)sender;
+            if (e.ListChangedType == ListChangedType.ItemAdded && Table.Rows.Count != bs.Count) bs.ResetBindings(false);
         }
 
         public void BeginInit() { }
@@ -137,7 +150,16 @@ namespace DevExpress.XtraGrid.Columns
         public int AbsoluteIndex { get { return View == null ? -1 : View.Columns.IndexOf(this); } }
 
         /// <summary>The kind of DataGridView column that edits this column's values.</summary>
-        public virtual DataGridViewColumn CreateTableColumn() { return new DataGridViewTextBoxColumn(); }
+        public virtual DataGridViewColumn CreateTableColumn()
+        {
+            var combo = ColumnEdit as DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox;
+            if (combo == null) return new DataGridViewTextBoxColumn();
+            var items = new DataTable();
+            items.Columns.Add("Description", typeof(string));
+            items.Columns.Add("Value", combo.Items.Count > 0 && combo.Items[0].Value != null ? combo.Items[0].Value.GetType() : typeof(object));
+            foreach (var i in combo.Items) items.Rows.Add(i.Description, i.Value);
+            return new DataGridViewComboBoxColumn { DataSource = items, DisplayMember = "Description", ValueMember = "Value" };
+        }
     }
 
     public class GridColumnCollection : List<GridColumn>
@@ -329,9 +351,4 @@ namespace DevExpress.XtraGrid.Views.Grid
         public GridOptionsView OptionsView { get; } = new GridOptionsView();
         public GridOptionsBehavior OptionsBehavior { get; } = new GridOptionsBehavior();
     }
-}
-
-namespace DevExpress.XtraEditors.Repository
-{
-    public class RepositoryItem : Component { }
 }

@@ -79,9 +79,10 @@ namespace SytaVan
         public override bool Apri(string strDitta, ref DataSet ds)
         {
             strDittaCorrente = strDitta;
-            DataSet dsNull = null;
-            dttRegistratore = oCldGsre.OpenRecordset("SELECT * FROM tabregi WHERE codditt = @ditta ORDER BY tb_codregi LIMIT 1", CLE__APP.DBTIPO.DBAZI, "TABREGI", ref dsNull,
-                                                     new Dictionary<string, object> { { "@ditta", strDitta } });
+            DataSet dsReg = null;
+            oCldGsre.OpenRecordset("SELECT * FROM tabregi WHERE codditt = @ditta ORDER BY tb_codregi LIMIT 1", CLE__APP.DBTIPO.DBAZI, "TABREGI", ref dsReg,
+                                   new Dictionary<string, object> { { "@ditta", strDitta } });
+            dttRegistratore = dsReg.Tables["TABREGI"];
             ds = new DataSet();
             dttEt = ds.Tables.Add("TESTA");
             dttEt.Columns.Add("codditt", typeof(string));
@@ -184,10 +185,10 @@ namespace SytaVan
         /// <summary>The article's price (VAT included) in the operator's price list (LISTINI); 0 where it has none.</summary>
         private decimal PrezzoListino(string strCodart)
         {
-            DataSet dsNull = null;
-            DataTable dtt = oCldGsre.OpenRecordset("SELECT lc_prezzo FROM listini WHERE codditt = @ditta AND lc_codart = @codart AND lc_listino = @listino",
-                                                   CLE__APP.DBTIPO.DBAZI, "LISTINI", ref dsNull,
-                                                   new Dictionary<string, object> { { "@ditta", strDittaCorrente }, { "@codart", strCodart }, { "@listino", Opzione("Listino", "1") } });
+            DataSet ds = null;
+            oCldGsre.OpenRecordset("SELECT lc_prezzo FROM listini WHERE codditt = @ditta AND lc_codart = @codart AND lc_listino = @listino", CLE__APP.DBTIPO.DBAZI, "LISTINI", ref ds,
+                                   new Dictionary<string, object> { { "@ditta", strDittaCorrente }, { "@codart", strCodart }, { "@listino", Opzione("Listino", "1") } });
+            DataTable dtt = ds.Tables["LISTINI"];
             return dtt.Rows.Count == 0 ? 0m : CLN__STD.NTSCDec(dtt.Rows[0]["lc_prezzo"]);
         }
 

@@ -230,10 +230,11 @@ namespace SytaVan
         {
             lbDisponibilita.Text = "";
             if (strCodart.Trim() == "") return;
-            DataSet dsNull = null;
-            DataTable dtt = oCleGsre.oCldGsre.OpenRecordset("SELECT SUM(ap_esist) AS esist FROM artpro WHERE codditt = @ditta AND ap_codart = @codart AND ap_magaz = @magaz AND ap_fase = @fase",
-                                                            CLE__APP.DBTIPO.DBAZI, "ARTPRO", ref dsNull,
-                                                            new System.Collections.Generic.Dictionary<string, object> { { "@ditta", DittaCorrente }, { "@codart", strCodart }, { "@magaz", nMagaz }, { "@fase", nFase } });
+            DataSet ds = null;
+            oCleGsre.oCldGsre.OpenRecordset("SELECT SUM(ap_esist) AS esist FROM artpro WHERE codditt = @ditta AND ap_codart = @codart AND ap_magaz = @magaz AND ap_fase = @fase",
+                                            CLE__APP.DBTIPO.DBAZI, "ARTPRO", ref ds,
+                                            new System.Collections.Generic.Dictionary<string, object> { { "@ditta", DittaCorrente }, { "@codart", strCodart }, { "@magaz", nMagaz }, { "@fase", nFase } });
+            DataTable dtt = ds.Tables["ARTPRO"];
             object oMe = this;
             lbDisponibilita.Text = oApp.Tr(ref oMe, 0, "Disponibilità: |" + CLN__STD.NTSCDec(dtt.Rows[0]["esist"]).ToString(oApp.FormatQta) + "|");
         }

@@ -78,8 +78,22 @@ namespace DevExpress.XtraGrid
         private void RigheCambiate(object sender, ListChangedEventArgs e)
         {
             BindingSource bs = (BindingSource)sender;
-            if (e.ListChangedType == ListChangedType.ItemAdded && Table.Rows.Count != bs.Count) bs.ResetBindings(false);
+            if (e.ListChangedType != ListChangedType.ItemAdded || Table.Rows.Count == bs.Count) return;
+            int col = Table.CurrentCell == null ? -1 : Table.CurrentCell.ColumnIndex;
+            Rilettura = true;
+            try
+            {
+                bs.ResetBindings(false);
+                if (col >= 0 && bs.Position >= 0 && bs.Position < Table.Rows.Count) Table.CurrentCell = Table.Rows[bs.Position].Cells[col];
+            }
+            finally
+            {
+                Rilettura = false;
+            }
         }
+
+        /// <summary>True while the rows are read again: the focus that moves meanwhile is no user's.</summary>
+        internal bool Rilettura { get; private set; }
 
         public void BeginInit() { }
         public void EndInit() { BuildColumns(); }
@@ -229,7 +243,7 @@ namespace DevExpress.XtraGrid.Views.Base
             g.Table.CurrentCellChanged += (s, e) =>
             {
                 int now = FocusedRowHandle;
-                if (now == lastRow || movingBack) return;
+                if (now == lastRow || movingBack || g.Rilettura) return;
                 int prev = lastRow;
                 if (BeforeLeaveRow != null && RowHasChanges(prev))
                 {

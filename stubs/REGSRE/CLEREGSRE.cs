@@ -234,12 +234,25 @@ namespace SytaVan
             return Color.Transparent;
         }
 
-        /// <summary>Ends the edit of the receipt's row dtr (at position nRow): a row without an article, or one to delete (bDelete), goes.</summary>
+        /// <summary>
+        /// Saves the receipt's row dtr (at position nRow): a new row joins the receipt; a row without an article, or
+        /// one to delete (bDelete), goes.
+        /// </summary>
         public virtual bool RecordSalva(int nRow, bool bDelete, ref DataRow dtr)
         {
             if (dtr == null) return true;
-            dtr.EndEdit();
-            if (bDelete || CLN__STD.NTSCStr(dtr["ec_codart"]).Trim() == "") dtr.Delete();
+            bool bVia = bDelete || CLN__STD.NTSCStr(dtr["ec_codart"]).Trim() == "";
+            if (dtr.RowState == DataRowState.Detached)
+            {
+                DataRow dtrNuova = dtr;
+                DataRowView drvNuova = dttEc.DefaultView.Cast<DataRowView>().FirstOrDefault(v => v.Row == dtrNuova);
+                if (drvNuova == null) return true;
+                if (bVia) drvNuova.CancelEdit(); else drvNuova.EndEdit();
+            }
+            else if (bVia)
+                dtr.Delete();
+            else
+                dtr.EndEdit();
             return true;
         }
 

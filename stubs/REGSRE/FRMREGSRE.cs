@@ -182,6 +182,7 @@ namespace SytaVan
                     dtr = grvRighe.NTSGetCurrentDataRow();
                 }
                 dtr["ec_codart"] = edCodart.Text.Trim();
+                if (!oCleGsre.RecordSalva(dcCorpo.Position, false, ref dtr)) return;
                 edCodart.Text = "";
                 AggiornaValoriCampi();
                 grvRighe.RefreshData();

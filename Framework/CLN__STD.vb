@@ -157,7 +157,7 @@ Partial Public Module CLN__STD
   End Function
 
   ''' <summary>A number rounded to nDec decimals.</summary>
-  Public Function ArrDbl(ByVal dValue As Double, ByVal nDec As Integer) As Double
+  Public Function ArrDbl(ByVal dValue As Decimal, ByVal nDec As Integer) As Decimal
     Return Math.Round(dValue, nDec, MidpointRounding.AwayFromZero)
   End Function
 

@@ -38,6 +38,12 @@ Public Class NTSGridView
     AddHandler FocusedRowChanged, Sub(s, e) RaiseEvent NTSFocusedRowChanged(Me, e)
   End Sub
 
+  Protected Overrides ReadOnly Property HasLeaveRowHandlers As Boolean
+    Get
+      Return NTSBeforeRowUpdateEvent IsNot Nothing
+    End Get
+  End Property
+
   Public Property NTSAllowUpdate As Boolean
     Get
       Return bAllowUpdate

@@ -14,3 +14,11 @@ INSERT IGNORE INTO hhartpro (codditt, ap_codnegozio, ap_codart, ap_magaz, ap_esi
   ('DEMO', 1, 'MAGLIA01', 1, 5), ('DEMO', 2, 'MAGLIA01', 1, 3), ('DEMO', 1, 'SCARPA01', 1, 2);
 INSERT IGNORE INTO artpro (codditt, ap_codart, ap_magaz, ap_esist, ap_ordin) VALUES ('DEMO', 'MAGLIA01', 1, 40, 10), ('DEMO', 'SCARPA01', 1, 12, 0);
 INSERT IGNORE INTO anagra (codditt, an_conto, an_descr1) VALUES ('DEMO', 1001, 'NEGOZIO CENTRO SRL'), ('DEMO', 1002, 'NEGOZIO MARE SRL');
+INSERT IGNORE INTO tabciva (codditt, tb_codciva, tb_desciva, tb_aliq, tb_reparto) VALUES ('DEMO', 22, 'IVA 22%', 22, 1);
+INSERT IGNORE INTO artico (codditt, ar_codart, ar_descr, ar_unmis, ar_codiva, ar_reparto) VALUES
+  ('DEMO', 'MAGLIA', 'MAGLIA COTONE BLU', 'PZ', 22, 0), ('DEMO', 'SCIARPA', 'SCIARPA LANA', 'PZ', 22, 0);
+INSERT IGNORE INTO listini (codditt, lc_codart, lc_listino, lc_prezzo) VALUES ('DEMO', 'MAGLIA', 1, 24.40), ('DEMO', 'SCIARPA', 1, 12.20);
+INSERT IGNORE INTO artpro (codditt, ap_codart, ap_magaz, ap_fase, ap_esist) VALUES ('DEMO', 'MAGLIA', 1, 0, 8), ('DEMO', 'SCIARPA', 1, 0, 3);
+INSERT IGNORE INTO tabregi (codditt, tb_codregi, tb_desregi) VALUES ('DEMO', 1, 'CASSA 1');
+INSERT IGNORE INTO regbus (codditt, rb_prog, rb_sez, rb_subsez, rb_nome, rb_valore) VALUES
+  ('DEMO', 'Bsregsre', 'Opzioni', 'admin', 'CausaleFallato', '9'), ('DEMO', 'Bsregsre', 'Opzioni', 'admin', 'MagazzinoFallato', '2');

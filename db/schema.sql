@@ -29,7 +29,7 @@ CREATE TABLE IF NOT EXISTS actlog (
   al_prog VARCHAR(30) NOT NULL DEFAULT '',
   al_nomogg VARCHAR(30) NOT NULL DEFAULT '',
   al_deslog VARCHAR(100) NOT NULL DEFAULT '',
-  al_testo VARCHAR(255) NOT NULL DEFAULT '',
+  al_testo TEXT NOT NULL,
   PRIMARY KEY (al_id)
 );
 
@@ -90,6 +90,9 @@ CREATE TABLE IF NOT EXISTS anagra (
   codditt VARCHAR(12) NOT NULL,
   an_conto INT NOT NULL,
   an_descr1 VARCHAR(100) NOT NULL DEFAULT ' ',
+  an_listino SMALLINT NOT NULL DEFAULT 0,
+  an_codpag SMALLINT NOT NULL DEFAULT 0,
+  an_vett INT NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, an_conto)
 );
 
@@ -99,6 +102,7 @@ CREATE TABLE IF NOT EXISTS tabling (
   tb_desling VARCHAR(50) NOT NULL DEFAULT ' ',
   PRIMARY KEY (tb_codling)
 );
+
 CREATE TABLE IF NOT EXISTS gmerlin (
   codditt VARCHAR(12) NOT NULL,
   tl_codgmer INT NOT NULL,
@@ -115,6 +119,7 @@ CREATE TABLE IF NOT EXISTS organig (
   og_codcope INT NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, og_coperat)
 );
+
 CREATE TABLE IF NOT EXISTS tabcope (
   codditt VARCHAR(12) NOT NULL,
   tb_codcope INT NOT NULL,
@@ -124,12 +129,14 @@ CREATE TABLE IF NOT EXISTS tabcope (
   tb_ocodcena INT NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, tb_codcope)
 );
+
 CREATE TABLE IF NOT EXISTS tabcena (
   codditt VARCHAR(12) NOT NULL,
   tb_codcena INT NOT NULL,
   tb_descena VARCHAR(50) NOT NULL DEFAULT ' ',
   PRIMARY KEY (codditt, tb_codcena)
 );
+
 CREATE TABLE IF NOT EXISTS lavmano (
   codditt VARCHAR(12) NOT NULL,
   lcm_progr INT NOT NULL,
@@ -150,16 +157,27 @@ CREATE TABLE IF NOT EXISTS lavmano (
   PRIMARY KEY (codditt, lcm_progr)
 );
 
--- BNARSITA (issue 5): the articles (artico: its columns added where another part made the table), their stock in each store by warehouse (hhartpro), the instance ids
+-- The articles (artico), their stock in each store by warehouse (hhartpro), the instance ids
 -- of the work tables (tblinstid, GetTblInstId) and the work table of the stock of the stores by article
 -- (HHTTESISTXNEG: one run's rows under its instance id, the stock of store n in tt_nNesist).
 CREATE TABLE IF NOT EXISTS artico (
   codditt VARCHAR(12) NOT NULL,
   ar_codart VARCHAR(50) NOT NULL,
   ar_descr VARCHAR(100) NOT NULL DEFAULT ' ',
+  ar_gruppo SMALLINT NOT NULL DEFAULT 0,
+  ar_desint VARCHAR(100) NOT NULL DEFAULT ' ',
+  ar_unmis VARCHAR(3) NOT NULL DEFAULT ' ',
+  ar_codiva SMALLINT NOT NULL DEFAULT 0,
+  ar_controp SMALLINT NOT NULL DEFAULT 0,
+  ar_famprod VARCHAR(6) NOT NULL DEFAULT ' ',
+  ar_misura1 DECIMAL(18,3) NOT NULL DEFAULT 0,
+  ar_misura2 DECIMAL(18,3) NOT NULL DEFAULT 0,
+  ar_misura3 DECIMAL(18,3) NOT NULL DEFAULT 0,
+  ar_blocco VARCHAR(1) NOT NULL DEFAULT 'N',
+  ar_reparto SMALLINT NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, ar_codart)
 );
-ALTER TABLE artico ADD COLUMN IF NOT EXISTS ar_gruppo SMALLINT NOT NULL DEFAULT 0;
+
 CREATE TABLE IF NOT EXISTS hhartpro (
   codditt VARCHAR(12) NOT NULL,
   ap_codnegozio SMALLINT NOT NULL,
@@ -168,6 +186,7 @@ CREATE TABLE IF NOT EXISTS hhartpro (
   ap_esist DECIMAL(18,3) NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, ap_codnegozio, ap_codart, ap_magaz)
 );
+
 CREATE TABLE IF NOT EXISTS tblinstid (
   ti_instid INT NOT NULL AUTO_INCREMENT,
   ti_tabella VARCHAR(50) NOT NULL,
@@ -175,6 +194,7 @@ CREATE TABLE IF NOT EXISTS tblinstid (
   ti_opnome VARCHAR(50) NOT NULL DEFAULT '',
   PRIMARY KEY (ti_instid)
 );
+
 CREATE TABLE IF NOT EXISTS hhttesistxneg (
   codditt VARCHAR(12) NOT NULL,
   instid INT NOT NULL,
@@ -209,33 +229,23 @@ CREATE TABLE IF NOT EXISTS hhttesistxneg (
   PRIMARY KEY (codditt, instid, tt_codart, tt_magaz)
 );
 
--- BNARSITB (issue 6): the articles' columns that the orders read, the stock and ordered quantity of the articles by
--- warehouse (artpro), the accounts' price list, payment and carrier (anagra), the payment terms (tabpaga), the
--- document numbering (tabnuma: the last number taken, LegNuma/AggNuma), the orders (testord, rows movord), the
--- activity log's text of any length, and the work table of the re-supply (HHTTRIAPPROXNEG: the company's session,
--- the quantity for store n in tt_nNesist). Columns are added where another part made the table.
-ALTER TABLE artico ADD COLUMN IF NOT EXISTS ar_desint VARCHAR(100) NOT NULL DEFAULT ' ',
-  ADD COLUMN IF NOT EXISTS ar_unmis VARCHAR(3) NOT NULL DEFAULT ' ', ADD COLUMN IF NOT EXISTS ar_codiva SMALLINT NOT NULL DEFAULT 0,
-  ADD COLUMN IF NOT EXISTS ar_controp SMALLINT NOT NULL DEFAULT 0, ADD COLUMN IF NOT EXISTS ar_famprod VARCHAR(6) NOT NULL DEFAULT ' ',
-  ADD COLUMN IF NOT EXISTS ar_misura1 DECIMAL(18,3) NOT NULL DEFAULT 0, ADD COLUMN IF NOT EXISTS ar_misura2 DECIMAL(18,3) NOT NULL DEFAULT 0,
-  ADD COLUMN IF NOT EXISTS ar_misura3 DECIMAL(18,3) NOT NULL DEFAULT 0, ADD COLUMN IF NOT EXISTS ar_blocco VARCHAR(1) NOT NULL DEFAULT 'N';
 CREATE TABLE IF NOT EXISTS artpro (
   codditt VARCHAR(12) NOT NULL,
   ap_codart VARCHAR(50) NOT NULL,
   ap_magaz SMALLINT NOT NULL,
+  ap_esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  ap_ordin DECIMAL(18,3) NOT NULL DEFAULT 0,
+  ap_fase INT NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, ap_codart, ap_magaz)
 );
-ALTER TABLE artpro ADD COLUMN IF NOT EXISTS ap_esist DECIMAL(18,3) NOT NULL DEFAULT 0,
-  ADD COLUMN IF NOT EXISTS ap_ordin DECIMAL(18,3) NOT NULL DEFAULT 0;
-ALTER TABLE anagra ADD COLUMN IF NOT EXISTS an_listino SMALLINT NOT NULL DEFAULT 0,
-  ADD COLUMN IF NOT EXISTS an_codpag SMALLINT NOT NULL DEFAULT 0, ADD COLUMN IF NOT EXISTS an_vett INT NOT NULL DEFAULT 0;
-ALTER TABLE actlog MODIFY al_testo TEXT NOT NULL;
+
 CREATE TABLE IF NOT EXISTS tabpaga (
   codditt VARCHAR(12) NOT NULL,
   tb_codpaga SMALLINT NOT NULL,
   tb_despaga VARCHAR(50) NOT NULL DEFAULT ' ',
   PRIMARY KEY (codditt, tb_codpaga)
 );
+
 CREATE TABLE IF NOT EXISTS tabnuma (
   codditt VARCHAR(12) NOT NULL,
   tb_numtipo VARCHAR(3) NOT NULL,
@@ -244,6 +254,7 @@ CREATE TABLE IF NOT EXISTS tabnuma (
   tb_numprog INT NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, tb_numtipo, tb_numserie, tb_numanno)
 );
+
 CREATE TABLE IF NOT EXISTS testord (
   codditt VARCHAR(12) NOT NULL,
   td_tipork VARCHAR(1) NOT NULL DEFAULT ' ',
@@ -265,6 +276,7 @@ CREATE TABLE IF NOT EXISTS testord (
   td_codese SMALLINT NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, td_tipork, td_anno, td_serie, td_numord)
 );
+
 CREATE TABLE IF NOT EXISTS movord (
   codditt VARCHAR(12) NOT NULL,
   mo_tipork VARCHAR(1) NOT NULL DEFAULT ' ',
@@ -299,6 +311,7 @@ CREATE TABLE IF NOT EXISTS movord (
   mo_quant DECIMAL(18,3) NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, mo_tipork, mo_anno, mo_serie, mo_numord, mo_riga)
 );
+
 CREATE TABLE IF NOT EXISTS hhttriapproxneg (
   codditt VARCHAR(12) NOT NULL,
   tt_grupponeg SMALLINT NOT NULL DEFAULT 0,
@@ -335,3 +348,42 @@ CREATE TABLE IF NOT EXISTS hhttriapproxneg (
   tt_totale DECIMAL(18,3) NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, tt_codart, tt_magaz)
 );
+
+CREATE TABLE IF NOT EXISTS tabciva (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codciva SMALLINT NOT NULL,
+  tb_desciva VARCHAR(50) NOT NULL DEFAULT ' ',
+  tb_aliq DECIMAL(6,2) NOT NULL DEFAULT 0,
+  tb_reparto SMALLINT NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, tb_codciva)
+);
+
+CREATE TABLE IF NOT EXISTS listini (
+  codditt VARCHAR(12) NOT NULL,
+  lc_codart VARCHAR(50) NOT NULL,
+  lc_listino SMALLINT NOT NULL,
+  lc_prezzo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, lc_codart, lc_listino)
+);
+
+-- The cash registers: the file the register reads (tb_nomefile, in the Asc folder unless it names one), the
+-- length of the descriptions it prints, and its settings.
+CREATE TABLE IF NOT EXISTS tabregi (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codregi SMALLINT NOT NULL,
+  tb_desregi VARCHAR(50) NOT NULL DEFAULT ' ',
+  tb_nomefile VARCHAR(255) NOT NULL DEFAULT 'SAREMA.TXT',
+  tb_maxchardes SMALLINT NOT NULL DEFAULT 32,
+  tb_cfgchk1 CHAR(1) NOT NULL DEFAULT 'N',
+  tb_saqtaprzdescr CHAR(1) NOT NULL DEFAULT 'N',
+  PRIMARY KEY (codditt, tb_codregi)
+);
+
+CREATE TABLE IF NOT EXISTS tabvalu (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codvalu SMALLINT NOT NULL,
+  tb_desvalu VARCHAR(50) NOT NULL DEFAULT ' ',
+  tb_ndec SMALLINT NOT NULL DEFAULT 2,
+  PRIMARY KEY (codditt, tb_codvalu)
+);
+

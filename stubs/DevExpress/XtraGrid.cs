@@ -63,11 +63,37 @@ namespace DevExpress.XtraGrid
             get { return dataSource; }
             set
             {
+                if (dataSource is BindingSource vecchia) vecchia.ListChanged -= RigheCambiate;
                 dataSource = value;
                 BuildColumns();
                 Table.DataSource = value;
+                if (value is BindingSource nuova) nuova.ListChanged += RigheCambiate;
             }
         }
+
+        /// <summary>
+        /// Mono's DataView tells of a new row again when the row is committed, and the DataGridView then draws it
+        /// twice: where the rows drawn no longer match the list, they are read again.
+        /// </summary>
+        private void RigheCambiate(object sender, ListChangedEventArgs e)
+        {
+            BindingSource bs = (BindingSource)sender;
+            if (e.ListChangedType != ListChangedType.ItemAdded || Table.Rows.Count == bs.Count) return;
+            int col = Table.CurrentCell == null ? -1 : Table.CurrentCell.ColumnIndex;
+            Rilettura = true;
+            try
+            {
+                bs.ResetBindings(false);
+                if (col >= 0 && bs.Position >= 0 && bs.Position < Table.Rows.Count) Table.CurrentCell = Table.Rows[bs.Position].Cells[col];
+            }
+            finally
+            {
+                Rilettura = false;
+            }
+        }
+
+        /// <summary>True while the rows are read again: the focus that moves meanwhile is no user's.</summary>
+        internal bool Rilettura { get; private set; }
 
         public void BeginInit() { }
         public void EndInit() { BuildColumns(); }
@@ -217,9 +243,9 @@ namespace DevExpress.XtraGrid.Views.Base
             g.Table.CurrentCellChanged += (s, e) =>
             {
                 int now = FocusedRowHandle;
-                if (now == lastRow || movingBack) return;
+                if (now == lastRow || movingBack || g.Rilettura) return;
                 int prev = lastRow;
-                if (BeforeLeaveRow != null && RowHasChanges(prev))
+                if (HasLeaveRowHandlers && RowHasChanges(prev))
                 {
                     // The row is left only if the handlers allow it: until then the focus stays on it.
                     movingBack = true;
@@ -237,6 +263,9 @@ namespace DevExpress.XtraGrid.Views.Base
         }
 
         /// <summary>Whether the row holds edits not yet accepted (a new, changed or open row).</summary>
+        /// <summary>Whether anybody waits to hear of the focus leaving a changed row.</summary>
+        protected virtual bool HasLeaveRowHandlers { get { return BeforeLeaveRow != null; } }
+
         public bool RowHasChanges(int rowHandle)
         {
             return RowDiffers(GetDataRow(rowHandle));
@@ -290,6 +319,7 @@ namespace DevExpress.XtraGrid.Views.Base
         }
 
         public DataRow GetFocusedDataRow() { return GetDataRow(FocusedRowHandle); }
+        public object GetFocusedRowCellValue(GridColumn column) { DataRow r = GetFocusedDataRow(); return r == null ? null : r[column.FieldName]; }
         public object GetFocusedRow() { int h = FocusedRowHandle; return h < 0 ? null : Table.Rows[h].DataBoundItem; }
 
         public object EditingValue

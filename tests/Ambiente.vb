@@ -38,6 +38,26 @@ Public Module Ambiente
     Return dtt
   End Function
 
+  <ThreadStatic> Private tmrGuardia As Timer
+
+  ''' <summary>
+  ''' A message box that no test answers is closed after ten seconds, so that a run can't hang on it (the test's own
+  ''' checks then fail).
+  ''' </summary>
+  Private Sub AvviaGuardia()
+    If tmrGuardia IsNot Nothing Then Return
+    Dim visti As New Dictionary(Of Form, Date)
+    tmrGuardia = New Timer With {.Interval = 500}
+    AddHandler tmrGuardia.Tick, Sub()
+                                  For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                    If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible Then Continue For
+                                    If Not visti.ContainsKey(f) Then visti(f) = Now
+                                    If (Now - visti(f)).TotalSeconds > 10 Then f.Close()
+                                  Next
+                                End Sub
+    tmrGuardia.Start()
+  End Sub
+
   ''' <summary>Starts a program as Sub Main does (on oApp, or a new application) and shows its window.</summary>
   Public Function Avvia(ByVal strProgramma As String, Optional ByVal strParam As String = "", Optional ByVal oApp As CLE__APP = Nothing) As Form
     Dim frm As Form = Nothing, strErr As String = ""

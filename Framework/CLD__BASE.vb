@@ -5,7 +5,7 @@ Imports MySqlConnector
 ''' The data layer: reads and writes the company database (MariaDB, through MySqlConnector) for the entities.
 ''' The given SQL runs as it is, but for one change: SELECT TOP n … becomes SELECT … LIMIT n.
 ''' </summary>
-Public Class CLD__BASE
+Partial Public Class CLD__BASE
 
   Public oApp As CLE__APP
 
@@ -39,28 +39,6 @@ Public Class CLD__BASE
     Return cmd
   End Function
 
-  ''' <summary>
-  ''' Runs a query and hands back its rows as a DataTable named strNomeTabella, with the columns' lengths and
-  ''' the keys of the table read. Given a DataSet, the rows go into its table of that name.
-  ''' </summary>
-  Public Overridable Function OpenRecordset(ByVal strSQL As String, Optional ByVal dbTipo As CLE__APP.DBTIPO = CLE__APP.DBTIPO.DBAZI,
-                                            Optional ByVal strNomeTabella As String = "", Optional ByRef ds As DataSet = Nothing,
-                                            Optional ByVal oParams As Object = Nothing) As DataTable
-    If strNomeTabella = "" Then strNomeTabella = "TABLE"
-    Using cn As MySqlConnection = Connessione()
-      Using da As New MySqlDataAdapter(Comando(cn, strSQL, oParams))
-        da.MissingSchemaAction = MissingSchemaAction.AddWithKey
-        If ds Is Nothing Then ds = New DataSet
-        da.Fill(ds, strNomeTabella)
-      End Using
-    End Using
-    Return ds.Tables(strNomeTabella)
-  End Function
-
-  Public Overridable Function OpenRecordset(ByVal strSQL As String, ByVal strNomeTabella As String, Optional ByRef ds As DataSet = Nothing) As DataTable
-    Return OpenRecordset(strSQL, CLE__APP.DBTIPO.DBAZI, strNomeTabella, ds)
-  End Function
-
   ''' <summary>Runs a statement; returns the number of rows it touched.</summary>
   Public Overridable Function Execute(ByVal strSQL As String, Optional ByVal dbTipo As CLE__APP.DBTIPO = CLE__APP.DBTIPO.DBAZI, Optional ByVal oParams As Object = Nothing) As Integer
     Using cn As MySqlConnection = Connessione()
@@ -71,7 +49,7 @@ Public Class CLD__BASE
   ''' <summary>Sets each column's default value to the default that the database gives it.</summary>
   Public Overridable Sub SetTableDefaultValueFromDB(ByVal strTabella As String, ByRef ds As DataSet)
     Dim dtt As DataTable = OpenRecordset("SELECT column_name, column_default FROM information_schema.columns WHERE table_schema = DATABASE() AND table_name = @tabella",
-                                          CLE__APP.DBTIPO.DBAZI, "COLDEF", Nothing, New Dictionary(Of String, Object) From {{"@tabella", strTabella.ToLowerInvariant()}})
+                                          CLE__APP.DBTIPO.DBAZI, "COLDEF", Nothing, New Dictionary(Of String, Object) From {{"@tabella", strTabella.ToLowerInvariant()}}).Tables("COLDEF")
     For Each dtr As DataRow In dtt.Rows
       Dim col As DataColumn = ds.Tables(strTabella).Columns(NTSCStr(dtr("column_name")))
       Dim strDef As String = NTSCStr(dtr("column_default"))
@@ -105,13 +83,6 @@ Public Class CLD__BASE
     Return True
   End Function
 
-  ''' <summary>Writes one line of the activity log: who did what, when, in which program.</summary>
-  Public Overridable Sub ScriviActLog(ByVal strDitta As String, ByVal strProg As String, ByVal strNomOgg As String, ByVal strDesLog As String, ByVal strTesto As String)
-    Execute("INSERT INTO actlog (codditt, al_data, al_opnome, al_prog, al_nomogg, al_deslog, al_testo) VALUES (@ditta, @data, @op, @prog, @ogg, @des, @testo)",
-            CLE__APP.DBTIPO.DBAZI, New Dictionary(Of String, Object) From {{"@ditta", strDitta}, {"@data", Now}, {"@op", oApp.User.Nome}, {"@prog", strProg},
-                                                                           {"@ogg", strNomOgg}, {"@des", strDesLog}, {"@testo", strTesto}})
-  End Sub
-
   ''' <summary>
   ''' An option of a program from the settings table: the company's own value (GetSettingBusDitt) or the
   ''' general one; where none is set, strDefaultRet.
@@ -125,7 +96,7 @@ Public Class CLD__BASE
                                                 ByVal strDefault As String, ByVal strDesc As String, ByVal strDefaultRet As String) As String
     Dim dtt As DataTable = OpenRecordset("SELECT rb_valore FROM regbus WHERE codditt = @ditta AND rb_prog = @prog AND rb_sez = @sez AND rb_subsez = @subsez AND rb_nome = @nome",
                                           CLE__APP.DBTIPO.DBAZI, "REGBUS", Nothing,
-                                          New Dictionary(Of String, Object) From {{"@ditta", strDitta}, {"@prog", strProg}, {"@sez", strSez}, {"@subsez", strSubSez}, {"@nome", strNome}})
+                                          New Dictionary(Of String, Object) From {{"@ditta", strDitta}, {"@prog", strProg}, {"@sez", strSez}, {"@subsez", strSubSez}, {"@nome", strNome}}).Tables("REGBUS")
     If dtt.Rows.Count = 0 Then Return strDefaultRet
     Return NTSCStr(dtt.Rows(0)!rb_valore)
   End Function

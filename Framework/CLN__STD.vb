@@ -117,8 +117,10 @@ Public Module CLN__STD
     Return CInt(Math.Truncate(CDbl(o)))
   End Function
 
+  ''' <summary>A value as text; a date as CStr gives it (without the time when it is midnight).</summary>
   Public Function NTSCStr(ByVal o As Object) As String
     If o Is Nothing OrElse IsDBNull(o) Then Return ""
+    If TypeOf o Is Date Then Return CStr(o)
     Return o.ToString()
   End Function
 

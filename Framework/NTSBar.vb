@@ -51,11 +51,11 @@ Public Class NTSBarMenuItem
   Public NTSIsCheckBox As Boolean
 End Class
 
-Public Class NTSLabel
+Partial Public Class NTSLabel
   Inherits Label
 End Class
 
-Public Class NTSPanel
+Partial Public Class NTSPanel
   Inherits Panel
 End Class
 

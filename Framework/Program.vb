@@ -5,7 +5,7 @@
 Public Module Program
 
   ''' <summary>The programs that can be started by name.</summary>
-  Public ReadOnly Programmi As String() = {"BNARHHCO", "BNARHHTG", "BNARHHSC", "BNARHHNE"}
+  Public ReadOnly Programmi As String() = {"BNARHHCO", "BNARHHTG", "BNARHHSC", "BNARHHNE", "BNARSITD"}
 
   Public Function Main(ByVal args As String()) As Integer
     If args.Length = 0 Then
@@ -13,6 +13,8 @@ Public Module Program
       Console.WriteLine("Programmi: " & String.Join(", ", Programmi))
       Return 1
     End If
+    ' The program is written for Italian regional settings: dates are read and written as dd/MM/yyyy.
+    Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("it-IT")
     Application.EnableVisualStyles()
     Application.SetCompatibleTextRenderingDefault(False)
     Dim oApp As New CLE__APP

@@ -8,3 +8,14 @@ INSERT IGNORE INTO tabhhne (codditt, tb_codhhne, tb_deshhne, tb_contohhne, tb_ma
 INSERT IGNORE INTO valhhne (codditt, ne_codhhne, ne_gruppo, ne_polrio, ne_quant) VALUES ('DEMO', 1, 1, 'S', 10);
 INSERT IGNORE INTO tabmaga (codditt, tb_codmaga, tb_desmaga) VALUES ('DEMO', 1, 'MAGAZZINO SEDE');
 INSERT IGNORE INTO tabgmer (codditt, tb_codgmer, tb_desgmer) VALUES ('DEMO', 1, 'ABBIGLIAMENTO'), ('DEMO', 2, 'CALZATURE');
+-- Invoicing of the stores (BNARSITD): two stores of type X in group 1, their customers, articles and sales.
+INSERT IGNORE INTO tabhhne (codditt, tb_codhhne, tb_deshhne, tb_contohhne, tb_magazhhne, tb_gruppohhne, tb_tiporkhhne) VALUES
+  ('DEMO', 3, 'PUNTO VENDITA LAGO', 1003, 1, 1, 'X'), ('DEMO', 4, 'PUNTO VENDITA MONTE', 1004, 1, 1, 'X');
+INSERT IGNORE INTO anagra (codditt, an_conto, an_descr1, an_listino, an_codpag, an_vett) VALUES
+  ('DEMO', 1003, 'LAGO SRL', 1, 0, 0), ('DEMO', 1004, 'MONTE SNC', 0, 0, 1);
+INSERT IGNORE INTO tabpaga (codditt, tb_codpaga, tb_despaga) VALUES ('DEMO', 1, 'RIMESSA DIRETTA');
+INSERT IGNORE INTO artico (codditt, ar_codart, ar_descr, ar_unmis, ar_blocco) VALUES
+  ('DEMO', 'MAGLIA', 'MAGLIA COTONE', 'PZ', 'N'), ('DEMO', 'PANTALONE', 'PANTALONE LINO', 'PZ', 'N'), ('DEMO', 'GIACCA', 'GIACCA LANA', 'PZ', 'S');
+INSERT IGNORE INTO hhmovmag (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga, mm_codnegozio, mm_datdoc, mm_codart, mm_quant, mm_codiva, mm_prezzo) VALUES
+  ('DEMO', 'S', 2024, ' ', 1, 1, 3, '2024-03-01', 'MAGLIA', 2, 22, 19.90), ('DEMO', 'S', 2024, ' ', 1, 2, 3, '2024-03-01', 'GIACCA', 1, 22, 120),
+  ('DEMO', 'S', 2024, ' ', 2, 1, 4, '2024-03-02', 'PANTALONE', 3, 22, 49.50), ('DEMO', 'S', 2024, ' ', 2, 2, 4, '2024-03-02', 'MAGLIA', 1, 22, 19.90);

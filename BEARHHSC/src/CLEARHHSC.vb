@@ -31,7 +31,7 @@ Public Class CLEARHHSC
   ''' <summary>The colour's description from TABHHCO; "" when there is no such colour.</summary>
   Public Function DescrColore(ByVal oCodice As Object) As String
     Dim dtt As DataTable = ocldBase.OpenRecordset("SELECT tb_deshhco FROM tabhhco WHERE codditt = @ditta AND tb_codhhco = @codice", CLE__APP.DBTIPO.DBAZI, "TABHHCO", Nothing,
-                                                  New Dictionary(Of String, Object) From {{"@ditta", strDittaCorrente}, {"@codice", NTSCInt(oCodice)}})
+                                                  New Dictionary(Of String, Object) From {{"@ditta", strDittaCorrente}, {"@codice", NTSCInt(oCodice)}}).Tables("TABHHCO")
     If dtt.Rows.Count = 0 Then Return ""
     Return NTSCStr(dtt.Rows(0)!tb_deshhco)
   End Function

@@ -182,12 +182,12 @@ namespace DevExpress.XtraBars
             }
         }
 
-        /// <summary>Runs the item whose shortcut is the given key; tells whether one was found.</summary>
+        /// <summary>Runs the item whose shortcut is the given key (of the items a bar shows); tells whether one was found.</summary>
         public bool ProcessShortcut(Keys key)
         {
             foreach (BarItem item in Items)
             {
-                if (item.ItemShortcut != null && item.ItemShortcut.Key == key && item.Enabled && item.Visible)
+                if (item.ItemShortcut != null && item.ItemShortcut.Key == key && item.Enabled && item.Visible && item.Drawn != null)
                 {
                     item.PerformClick();
                     return true;

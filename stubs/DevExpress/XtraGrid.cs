@@ -310,7 +310,7 @@ namespace DevExpress.XtraGrid.Views.Grid
     public class GridOptionsFilter { public bool AllowFilterEditor { get; set; } }
     public class GridOptionsNavigation { public bool EnterMoveNextColumn { get; set; } public bool UseTabKey { get; set; } public bool AutoMoveRowFocus { get; set; } }
     public class GridOptionsSelection { public bool EnableAppearanceFocusedRow { get; set; } public bool EnableAppearanceFocusedCell { get; set; } public bool MultiSelect { get; set; } }
-    public class GridOptionsBehavior { public bool Editable { get; set; } = true; public bool AllowIncrementalSearch { get; set; } }
+    public partial class GridOptionsBehavior { public bool Editable { get; set; } = true; public bool AllowIncrementalSearch { get; set; } }
     public class GridOptionsView
     {
         public bool ColumnAutoWidth { get; set; }
@@ -323,7 +323,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         public bool ShowAutoFilterRow { get; set; }
     }
 
-    public class GridView : ColumnView
+    public partial class GridView : ColumnView
     {
         public bool ActiveFilterEnabled { get; set; }
         public Rectangle CustomizationFormBounds { get; set; }

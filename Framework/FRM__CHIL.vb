@@ -155,8 +155,6 @@ Partial Public Class FRM__CHIL
       If col Is Nothing OrElse col.NTSTabellaZoom() = "" Then Return
       Dim strScelto As String = NTSZOOM.Scegli(col.NTSTabellaZoom(), DittaCorrente, NTSCStr(grv.EditingValue))
       If strScelto IsNot Nothing Then grv.SetFocusedValue(strScelto)
-    ElseIf TypeOf ctl Is NTSTextBoxData Then
-      CType(ctl, NTSTextBoxData).NTSZoom()
     End If
   End Sub
 

@@ -61,7 +61,7 @@ Public Class NTSTextBoxNum
 
 End Class
 
-''' <summary>A text box for a date; its zoom is a calendar.</summary>
+''' <summary>A text box for a date.</summary>
 Public Class NTSTextBoxData
   Inherits NTSTextBoxBase
 
@@ -79,22 +79,5 @@ Public Class NTSTextBoxData
     If Not Date.TryParse(strTesto, CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then Return NTSCaption & ": il valore deve essere una data"
     Return ""
   End Function
-
-  ''' <summary>Shows a calendar on the box's date; the chosen day (Enter or a double click) goes into the box, Esc leaves it.</summary>
-  Public Sub NTSZoom()
-    Using frm As New Form With {.Text = NTSCaption, .Name = "NTSZOOMDATA", .FormBorderStyle = FormBorderStyle.FixedDialog, .StartPosition = FormStartPosition.CenterParent,
-                                .KeyPreview = True, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .MinimizeBox = False, .MaximizeBox = False}
-      Dim cal As New MonthCalendar With {.MaxSelectionCount = 1, .Name = "calZoom"}
-      If NTSValida(Text) = "" AndAlso Text.Trim() <> "" Then cal.SetDate(NTSCDate(Text))
-      frm.Controls.Add(cal)
-      AddHandler cal.DateSelected, Sub(s, e) frm.DialogResult = DialogResult.OK
-      AddHandler frm.KeyDown, Sub(s, e)
-                                If e.KeyCode = Keys.Enter Then frm.DialogResult = DialogResult.OK : e.Handled = True
-                                If e.KeyCode = Keys.Escape Then frm.DialogResult = DialogResult.Cancel : e.Handled = True
-                              End Sub
-      If frm.ShowDialog() <> DialogResult.OK Then Return
-      Text = NTSCStr(cal.SelectionStart.Date)
-    End Using
-  End Sub
 
 End Class

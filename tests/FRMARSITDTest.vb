@@ -146,23 +146,6 @@ Public Class FRMARSITDTest
   End Sub
 
   <Fact>
-  Public Sub ZoomSuUnaDataApreIlCalendario()
-    frm.ActiveControl = frm.edDaData
-    Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-    AddHandler timer.Tick, Sub()
-                             Dim z As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "NTSZOOMDATA" AndAlso f.Visible)
-                             If z Is Nothing Then Return
-                             timer.Stop()
-                             CType(z.Controls("calZoom"), MonthCalendar).SetDate(New Date(2031, 2, 14))
-                             Premi(z, Keys.Enter)
-                           End Sub
-    timer.Start()
-    Premi(frm, Keys.F5)
-    timer.Dispose()
-    Assert.Equal("14/02/2031", frm.edDaData.Text)
-  End Sub
-
-  <Fact>
   Public Sub EsciChiude()
     frm.tlbEsci.PerformClick()
     Assert.False(frm.Visible)

@@ -11,8 +11,9 @@ Public MustInherit Class NTSTextBoxBase
   Public Property NTSDbField As String = ""
   Public Property NTSForzaVisZoom As Boolean
   Public Property NTSOldValue As String = ""
-  ''' <summary>What the box is called in the messages.</summary>
+  ''' <summary>What the box is called in the messages, and the menu that tells them.</summary>
   Public NTSCaption As String = ""
+  Public oMenu As CLE__MENU
 
   ''' <summary>Why the typed text is refused, or "" when it is taken.</summary>
   Public MustOverride Function NTSValida(ByVal strTesto As String) As String
@@ -25,7 +26,7 @@ Public MustInherit Class NTSTextBoxBase
   Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
     Dim strErr As String = NTSValida(Text)
     If strErr <> "" Then
-      MessageBox.Show(strErr, "Errore", MessageBoxButtons.OK, MessageBoxIcon.Error)
+      If oMenu IsNot Nothing Then oMenu.App.MsgBoxErr(strErr) Else MessageBox.Show(strErr)
       e.Cancel = True
       Return
     End If
@@ -45,6 +46,7 @@ Public Class NTSTextBoxNum
   ''' <summary>The box's caption, its format and, where given, its range.</summary>
   Public Sub NTSSetParam(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal strFormato As String,
                          Optional ByVal dMin As Decimal = Decimal.MinValue, Optional ByVal dMax As Decimal = Decimal.MaxValue)
+    oMenu = Menu
     NTSCaption = strCaption
     NTSFormat = strFormato
     NTSMin = dMin
@@ -69,6 +71,7 @@ Public Class NTSTextBoxData
 
   ''' <summary>The box's caption; bAllowEmpty says whether it may stay empty.</summary>
   Public Sub NTSSetParam(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal bAllowEmpty As Boolean)
+    oMenu = Menu
     NTSCaption = strCaption
     NTSAllowEmpty = bAllowEmpty
   End Sub

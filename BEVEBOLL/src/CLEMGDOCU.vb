@@ -6,18 +6,20 @@
 Public Class CLEMGDOCU
   Inherits CLE__BASE
 
-  ''' <summary>The CRM features of the documents, and whether the operator uses them: the licence switches them on.</summary>
+  ''' <summary>The CRM features of the documents and whether the operator uses them: none without a licence (InitExt).</summary>
   Public bModuloCRM As Boolean
   Public bIsCRMUser As Boolean
-  ''' <summary>The document is worked on by a program, not by a user: no questions are asked.</summary>
+  ''' <summary>
+  ''' How the caller works on the document: without a user (bInApriDocSilent), from an order generation
+  ''' (bInCreaDocDaGnor), as a copy (bInDuplicadoc). Held as the callers set them: nothing here asks or copies.
+  ''' </summary>
   Public bInApriDocSilent As Boolean
+  Public bInCreaDocDaGnor As Boolean
+  Public bInDuplicadoc As Boolean
   ''' <summary>The document is a new one: SalvaDocumento gives it its number and writes it as new.</summary>
   Public bNew As Boolean
   ''' <summary>The head has changes to write.</summary>
   Public bHasChangesET As Boolean
-  ''' <summary>The document is being made from an order generation (bInCreaDocDaGnor) or as a copy (bInDuplicadoc).</summary>
-  Public bInCreaDocDaGnor As Boolean
-  Public bInDuplicadoc As Boolean
   ''' <summary>New rows take no values from the head as they are added: the caller fills them.</summary>
   Public bSaltaAfterInsert As Boolean
   ''' <summary>The number was chosen by the caller, not taken from the numbering counter.</summary>
@@ -160,8 +162,8 @@ Public Class CLEMGDOCU
   End Function
 
   ''' <summary>
-  ''' Writes the document: its head into TESTMAG and its rows into MOVMAG. A new one takes the number that LegNuma
-  ''' gives (or, with bProgrCambiato, the one chosen), which must be free, and moves the numbering counter on. With
+  ''' Writes the document: its head (when new or changed) into TESTMAG and its rows into MOVMAG. A new one takes the
+  ''' number that LegNuma gives (or, with bProgrCambiato, the one chosen) and moves the numbering counter on. With
   ''' strAvvisa "S" a message tells that it was saved.
   ''' </summary>
   Public Overridable Function SalvaDocumento(ByVal strAvvisa As String) As Boolean
@@ -171,23 +173,16 @@ Public Class CLEMGDOCU
       Dim strTipork As String = NTSCStr(dtrET!et_tipork)
       Dim nAnno As Integer = NTSCInt(dtrET!et_anno)
       Dim strSerie As String = NTSCStr(dtrET!et_serie)
-      If bNew Then
-        If Not bProgrCambiato Then dtrET!et_numdoc = ocldBase.LegNuma(strDittaCorrente, strTipork, strSerie, nAnno, False)
-        Dim oPar As New Dictionary(Of String, Object) From {{"@ditta", strDittaCorrente}, {"@tipork", strTipork}, {"@anno", nAnno}, {"@serie", strSerie},
-                                                            {"@numdoc", NTSCInt(dtrET!et_numdoc)}}
-        If ocldBase.OpenRecordset("SELECT tm_numdoc FROM testmag WHERE codditt = @ditta AND tm_tipork = @tipork AND tm_anno = @anno AND tm_serie = @serie AND tm_numdoc = @numdoc",
-                                  CLE__APP.DBTIPO.DBAZI, "ESISTE", Nothing, oPar).Tables("ESISTE").Rows.Count > 0 Then
-          ThrowRemoteEvent(New NTSEventArgs("", oApp.Tr(Me, 0, "Il documento |" & strTipork & " " & nAnno & "/" & strSerie.Trim() & " " & NTSCStr(dtrET!et_numdoc) & "| esiste già")))
-          Return False
-        End If
-      End If
+      If bNew AndAlso Not bProgrCambiato Then dtrET!et_numdoc = ocldBase.LegNuma(strDittaCorrente, strTipork, strSerie, nAnno, False)
 
       Dim dttTesta As DataTable = dsShared.Tables("TESTA")
       Dim dttCorpo As DataTable = dsShared.Tables("CORPO")
-      Dim dtrTM As DataRow = If(dttTesta.Rows.Count = 0, dttTesta.NewRow(), dttTesta.Rows(0))
-      Copia(dtrET, dtrTM, "et_", "tm_")
-      dtrTM!codditt = strDittaCorrente
-      If dtrTM.RowState = DataRowState.Detached Then dttTesta.Rows.Add(dtrTM)
+      If bNew OrElse bHasChangesET Then
+        Dim dtrTM As DataRow = If(dttTesta.Rows.Count = 0, dttTesta.NewRow(), dttTesta.Rows(0))
+        Copia(dtrET, dtrTM, "et_", "tm_")
+        dtrTM!codditt = strDittaCorrente
+        If dtrTM.RowState = DataRowState.Detached Then dttTesta.Rows.Add(dtrTM)
+      End If
       For Each dtr As DataRow In dttCorpo.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).ToList()
         dtr.Delete()
       Next

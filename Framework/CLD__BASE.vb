@@ -39,28 +39,6 @@ Partial Public Class CLD__BASE
     Return cmd
   End Function
 
-  ''' <summary>
-  ''' Runs a query and hands back its rows in a DataSet, as its table strNomeTabella, with the columns' lengths
-  ''' and the keys of the table read. Given a DataSet, the rows go into its table of that name.
-  ''' </summary>
-  Public Overridable Function OpenRecordset(ByVal strSQL As String, Optional ByVal dbTipo As CLE__APP.DBTIPO = CLE__APP.DBTIPO.DBAZI,
-                                            Optional ByVal strNomeTabella As String = "", Optional ByRef ds As DataSet = Nothing,
-                                            Optional ByVal oParams As Object = Nothing) As DataSet
-    If strNomeTabella = "" Then strNomeTabella = "TABLE"
-    Using cn As MySqlConnection = Connessione()
-      Using da As New MySqlDataAdapter(Comando(cn, strSQL, oParams))
-        da.MissingSchemaAction = MissingSchemaAction.AddWithKey
-        If ds Is Nothing Then ds = New DataSet
-        da.Fill(ds, strNomeTabella)
-      End Using
-    End Using
-    Return ds
-  End Function
-
-  Public Overridable Function OpenRecordset(ByVal strSQL As String, ByVal strNomeTabella As String, Optional ByRef ds As DataSet = Nothing) As DataSet
-    Return OpenRecordset(strSQL, CLE__APP.DBTIPO.DBAZI, strNomeTabella, ds)
-  End Function
-
   ''' <summary>Runs a statement; returns the number of rows it touched.</summary>
   Public Overridable Function Execute(ByVal strSQL As String, Optional ByVal dbTipo As CLE__APP.DBTIPO = CLE__APP.DBTIPO.DBAZI, Optional ByVal oParams As Object = Nothing) As Integer
     Using cn As MySqlConnection = Connessione()
@@ -104,13 +82,6 @@ Partial Public Class CLD__BASE
     If strActLog = "-1" Then ScriviActLog(strDitta, strActLogProg, strActLogNomOggLog, strActLogDesLog, dttChanges.Rows.Count & " righe salvate")
     Return True
   End Function
-
-  ''' <summary>Writes one line of the activity log: who did what, when, in which program.</summary>
-  Public Overridable Sub ScriviActLog(ByVal strDitta As String, ByVal strProg As String, ByVal strNomOgg As String, ByVal strDesLog As String, ByVal strTesto As String)
-    Execute("INSERT INTO actlog (codditt, al_data, al_opnome, al_prog, al_nomogg, al_deslog, al_testo) VALUES (@ditta, @data, @op, @prog, @ogg, @des, @testo)",
-            CLE__APP.DBTIPO.DBAZI, New Dictionary(Of String, Object) From {{"@ditta", strDitta}, {"@data", Now}, {"@op", oApp.User.Nome}, {"@prog", strProg},
-                                                                           {"@ogg", strNomOgg}, {"@des", strDesLog}, {"@testo", strTesto}})
-  End Sub
 
   ''' <summary>
   ''' An option of a program from the settings table: the company's own value (GetSettingBusDitt) or the

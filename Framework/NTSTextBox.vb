@@ -61,3 +61,47 @@ Public Class NTSTextBoxNum
   End Sub
 
 End Class
+
+''' <summary>A text box for a date: leaving it with a text that is no date (or empty, where it may not be) is refused.</summary>
+Public Class NTSTextBoxData
+  Inherits TextBox
+
+  Public ReadOnly Property Properties As New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+  Public Property NTSDbField As String = ""
+  Public Property NTSForzaVisZoom As Boolean
+  Public Property NTSOldValue As String = ""
+  Public NTSCaption As String = ""
+  Public NTSAllowEmpty As Boolean = True
+  Public oMenu As CLE__MENU
+
+  ''' <summary>The box's caption; bAllowEmpty says whether it may stay empty.</summary>
+  Public Sub NTSSetParam(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal bAllowEmpty As Boolean)
+    oMenu = Menu
+    NTSCaption = strCaption
+    NTSAllowEmpty = bAllowEmpty
+  End Sub
+
+  ''' <summary>Why the typed text is refused, or "" when it is taken.</summary>
+  Public Function NTSValida(ByVal strTesto As String) As String
+    Dim d As Date
+    If strTesto.Trim() = "" Then Return If(NTSAllowEmpty, "", NTSCaption & ": il valore è obbligatorio")
+    If Not Date.TryParse(strTesto, CultureInfo.CurrentCulture, DateTimeStyles.None, d) Then Return NTSCaption & ": il valore deve essere una data"
+    Return ""
+  End Function
+
+  Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+    NTSOldValue = Text
+    MyBase.OnEnter(e)
+  End Sub
+
+  Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
+    Dim strErr As String = NTSValida(Text)
+    If strErr <> "" Then
+      If oMenu IsNot Nothing Then oMenu.App.MsgBoxErr(strErr) Else MessageBox.Show(strErr)
+      e.Cancel = True
+      Return
+    End If
+    MyBase.OnValidating(e)
+  End Sub
+
+End Class

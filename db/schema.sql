@@ -30,6 +30,9 @@ CREATE TABLE IF NOT EXISTS actlog (
   al_nomogg VARCHAR(30) NOT NULL DEFAULT '',
   al_deslog VARCHAR(100) NOT NULL DEFAULT '',
   al_testo TEXT NOT NULL,
+  al_chiave VARCHAR(100) NOT NULL DEFAULT '',
+  al_tipoogg VARCHAR(1) NOT NULL DEFAULT '',
+  al_tipooper VARCHAR(1) NOT NULL DEFAULT '',
   PRIMARY KEY (al_id)
 );
 
@@ -246,6 +249,7 @@ CREATE TABLE IF NOT EXISTS tabpaga (
   PRIMARY KEY (codditt, tb_codpaga)
 );
 
+-- Numbering counters: the last number taken by type, series and year.
 CREATE TABLE IF NOT EXISTS tabnuma (
   codditt VARCHAR(12) NOT NULL,
   tb_numtipo VARCHAR(3) NOT NULL,
@@ -385,5 +389,140 @@ CREATE TABLE IF NOT EXISTS tabvalu (
   tb_desvalu VARCHAR(50) NOT NULL DEFAULT ' ',
   tb_ndec SMALLINT NOT NULL DEFAULT 2,
   PRIMARY KEY (codditt, tb_codvalu)
+);
+
+-- Issue 8 (BNARSITD, invoicing of the stores): the stores' movements and which of them are billed, the work
+-- table of the stores' quantities, articles, customers' terms, payments, the documents (head and rows) and
+-- their numbering counters; the activity log's other columns.
+CREATE TABLE IF NOT EXISTS hhmovmag (
+  codditt VARCHAR(12) NOT NULL,
+  mm_tipork VARCHAR(1) NOT NULL,
+  mm_anno SMALLINT NOT NULL,
+  mm_serie VARCHAR(3) NOT NULL DEFAULT ' ',
+  mm_numdoc INT NOT NULL,
+  mm_riga INT NOT NULL,
+  mm_codnegozio SMALLINT NOT NULL DEFAULT 0,
+  mm_datdoc DATE NOT NULL,
+  mm_codart VARCHAR(50) NOT NULL DEFAULT ' ',
+  mm_quant DECIMAL(18,3) NOT NULL DEFAULT 0,
+  mm_codiva SMALLINT NOT NULL DEFAULT 0,
+  mm_prezzo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  mm_hhscoeff DECIMAL(9,2) NOT NULL DEFAULT 0,
+  mm_hhscopv DECIMAL(9,2) NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga)
+);
+
+-- A store's movement billed: the movement's key, the invoice's date and key (in this order: it is written by position).
+CREATE TABLE IF NOT EXISTS hhmovmagfat (
+  codditt VARCHAR(12) NOT NULL,
+  mm_codnegozio SMALLINT NOT NULL DEFAULT 0,
+  mm_tipork VARCHAR(1) NOT NULL,
+  mm_anno SMALLINT NOT NULL,
+  mm_serie VARCHAR(3) NOT NULL DEFAULT ' ',
+  mm_numdoc INT NOT NULL,
+  mm_riga INT NOT NULL,
+  mm_datfat DATE NOT NULL,
+  mm_tiporkfat VARCHAR(1) NOT NULL,
+  mm_annofat SMALLINT NOT NULL,
+  mm_seriefat VARCHAR(3) NOT NULL DEFAULT ' ',
+  mm_numdocfat INT NOT NULL,
+  PRIMARY KEY (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga, mm_tiporkfat, mm_annofat, mm_seriefat, mm_numdocfat)
+);
+
+-- The quantities to bill: one row per article, one column per store (tt_n<store>esist).
+CREATE TABLE IF NOT EXISTS hhttfatturazione (
+  codditt VARCHAR(12) NOT NULL,
+  instid INT NOT NULL DEFAULT 0,
+  tt_codart VARCHAR(50) NOT NULL,
+  tt_desart VARCHAR(100) NOT NULL DEFAULT ' ',
+  tt_grupponeg SMALLINT NOT NULL DEFAULT 0,
+  tt_dadata DATE NULL,
+  tt_adata DATE NULL,
+  tt_n1esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n2esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n3esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n4esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n5esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n6esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n7esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n8esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n9esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n10esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n11esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n12esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n13esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n14esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n15esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n16esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n17esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n18esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n19esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n20esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n21esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n22esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n23esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n24esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n25esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n26esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n27esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n28esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n29esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n30esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n31esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n32esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n33esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n34esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n35esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n36esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n37esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n38esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n39esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n40esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n41esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n42esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n43esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n44esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n45esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n46esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n47esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n48esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n49esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n50esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n51esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n52esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n53esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n54esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n55esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n56esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n57esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n58esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n59esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n60esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n61esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n62esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n63esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n64esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n65esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n66esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n67esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n68esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n69esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n70esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n71esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n72esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n73esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n74esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n75esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n76esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n77esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n78esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n79esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n80esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n81esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n82esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n83esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n84esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n85esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n86esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n87esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n88esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n89esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n90esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n91esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n92esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n93esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n94esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n95esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n96esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  tt_n97esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n98esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n99esist DECIMAL(18,3) NOT NULL DEFAULT 0, tt_n100esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, instid, tt_codart)
+);
+
+-- Documents: the head (tm_…) and its rows (mm_…).
+CREATE TABLE IF NOT EXISTS testmag (
+  codditt VARCHAR(12) NOT NULL,
+  tm_tipork VARCHAR(1) NOT NULL,
+  tm_anno SMALLINT NOT NULL,
+  tm_serie VARCHAR(3) NOT NULL DEFAULT ' ',
+  tm_numdoc INT NOT NULL,
+  tm_datdoc DATE NULL,
+  tm_conto INT NOT NULL DEFAULT 0,
+  tm_tipobf SMALLINT NOT NULL DEFAULT 0,
+  tm_acuradi VARCHAR(1) NOT NULL DEFAULT ' ',
+  tm_magaz SMALLINT NOT NULL DEFAULT 0,
+  tm_magaz2 SMALLINT NOT NULL DEFAULT 0,
+  tm_magimp SMALLINT NOT NULL DEFAULT 0,
+  tm_valuta SMALLINT NOT NULL DEFAULT 0,
+  tm_codpaga SMALLINT NOT NULL DEFAULT 0,
+  tm_listino SMALLINT NOT NULL DEFAULT 0,
+  tm_controp INT NOT NULL DEFAULT 0,
+  tm_codese SMALLINT NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc)
+);
+
+CREATE TABLE IF NOT EXISTS movmag (
+  codditt VARCHAR(12) NOT NULL,
+  mm_tipork VARCHAR(1) NOT NULL,
+  mm_anno SMALLINT NOT NULL,
+  mm_serie VARCHAR(3) NOT NULL DEFAULT ' ',
+  mm_numdoc INT NOT NULL,
+  mm_riga INT NOT NULL,
+  mm_codart VARCHAR(50) NOT NULL DEFAULT ' ',
+  mm_fase SMALLINT NOT NULL DEFAULT 0,
+  mm_descr VARCHAR(100) NOT NULL DEFAULT ' ',
+  mm_desint VARCHAR(100) NOT NULL DEFAULT ' ',
+  mm_magaz SMALLINT NOT NULL DEFAULT 0,
+  mm_magaz2 SMALLINT NOT NULL DEFAULT 0,
+  mm_flkit VARCHAR(1) NOT NULL DEFAULT ' ',
+  mm_controp INT NOT NULL DEFAULT 0,
+  mm_codiva SMALLINT NOT NULL DEFAULT 0,
+  mm_stasino VARCHAR(1) NOT NULL DEFAULT 'S',
+  mm_codcfam VARCHAR(10) NOT NULL DEFAULT ' ',
+  mm_commeca INT NOT NULL DEFAULT 0,
+  mm_subcommeca VARCHAR(30) NOT NULL DEFAULT ' ',
+  mm_codcena INT NOT NULL DEFAULT 0,
+  mm_lotto INT NOT NULL DEFAULT 0,
+  mm_datini DATE NULL,
+  mm_datfin DATE NULL,
+  mm_misura1 DECIMAL(18,3) NOT NULL DEFAULT 0,
+  mm_misura2 DECIMAL(18,3) NOT NULL DEFAULT 0,
+  mm_misura3 DECIMAL(18,3) NOT NULL DEFAULT 0,
+  mm_unmis VARCHAR(3) NOT NULL DEFAULT ' ',
+  mm_ump VARCHAR(3) NOT NULL DEFAULT ' ',
+  mm_colli DECIMAL(18,3) NOT NULL DEFAULT 0,
+  mm_quant DECIMAL(18,3) NOT NULL DEFAULT 0,
+  mm_prezzo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  mm_scont1 DECIMAL(9,2) NOT NULL DEFAULT 0,
+  mm_scont2 DECIMAL(9,2) NOT NULL DEFAULT 0,
+  mm_flprznet VARCHAR(1) NOT NULL DEFAULT 'N',
+  PRIMARY KEY (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga)
 );
 

@@ -5,7 +5,7 @@
 Public Module Program
 
   ''' <summary>The programs that can be started by name.</summary>
-  Public ReadOnly Programmi As String() = {"BNARHHCO", "BNARHHTG", "BNARHHSC", "BNARHHNE", "BNARSITA", "BNARSITB", "BNARSITD", "BNREGSRE"}
+  Public ReadOnly Programmi As String() = {"BNARHHCO", "BNARHHTG", "BNARHHSC", "BNARHHNE", "BNARSITA", "BNARSITB", "BNARSITC", "BNARSITD", "BNREGSRE"}
 
   Public Function Main(ByVal args As String()) As Integer
     If args.Length = 0 Then

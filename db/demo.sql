@@ -33,3 +33,6 @@ INSERT IGNORE INTO artico (codditt, ar_codart, ar_descr, ar_unmis, ar_blocco) VA
 INSERT IGNORE INTO hhmovmag (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga, mm_codnegozio, mm_datdoc, mm_codart, mm_quant, mm_codiva, mm_prezzo) VALUES
   ('DEMO', 'S', 2024, ' ', 1, 1, 3, '2024-03-01', 'MAGLIA', 2, 22, 19.90), ('DEMO', 'S', 2024, ' ', 1, 2, 3, '2024-03-01', 'GIACCA', 1, 22, 120),
   ('DEMO', 'S', 2024, ' ', 2, 1, 4, '2024-03-02', 'PANTALONE', 3, 22, 49.50), ('DEMO', 'S', 2024, ' ', 2, 2, 4, '2024-03-02', 'MAGLIA', 1, 22, 19.90);
+-- Re-assortment of the stores (BNARSITC): store 2 orders what it sold (rule V) of the clothing group.
+INSERT IGNORE INTO valhhne (codditt, ne_codhhne, ne_gruppo, ne_polrio, ne_quant) VALUES ('DEMO', 2, 1, 'V', 0);
+UPDATE hhartpro SET ap_scacli = 4 WHERE codditt = 'DEMO' AND ap_codnegozio = 2 AND ap_codart = 'MAGLIA01';

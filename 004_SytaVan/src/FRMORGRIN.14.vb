@@ -6,8 +6,8 @@ Partial Public Class FRMORGRIN
 
     Private Sub InitializeComponentPart16()
 
-        tt_n57polrio.SOLNONEXRepositoryItemMemo = Nothing
-        tt_n57polrio.SOLNONEXRepositoryItemText = Nothing
+        tt_n57polrio.NTSRepositoryItemMemo = Nothing
+        tt_n57polrio.NTSRepositoryItemText = Nothing
         Me.tt_n57polrio.OptionsColumn.AllowEdit = False
         Me.tt_n57polrio.OptionsColumn.AllowFocus = False
         Me.tt_n57polrio.OptionsColumn.AllowMove = False
@@ -30,10 +30,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n57esist.FieldName = "tt_n57esist"
         Me.tt_n57esist.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n57esist.Name = "tt_n57esist"
-        Me.tt_n57esist.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n57esist.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n57esist.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n57esist.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n57esist.NTSRepositoryComboBox = Nothing
+        Me.tt_n57esist.NTSRepositoryItemCheck = Nothing
+        Me.tt_n57esist.NTSRepositoryItemMemo = Nothing
+        Me.tt_n57esist.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n57esist.OptionsColumn.AllowEdit = False
@@ -59,10 +59,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n57vend.FieldName = "tt_n57vend"
         Me.tt_n57vend.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n57vend.Name = "tt_n57vend"
-        Me.tt_n57vend.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n57vend.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n57vend.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n57vend.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n57vend.NTSRepositoryComboBox = Nothing
+        Me.tt_n57vend.NTSRepositoryItemCheck = Nothing
+        Me.tt_n57vend.NTSRepositoryItemMemo = Nothing
+        Me.tt_n57vend.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n57vend.OptionsColumn.AllowEdit = False
@@ -87,10 +87,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n57quant.FieldName = "tt_n57quant"
         Me.tt_n57quant.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n57quant.Name = "tt_n57quant"
-        Me.tt_n57quant.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n57quant.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n57quant.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n57quant.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n57quant.NTSRepositoryComboBox = Nothing
+        Me.tt_n57quant.NTSRepositoryItemCheck = Nothing
+        Me.tt_n57quant.NTSRepositoryItemMemo = Nothing
+        Me.tt_n57quant.NTSRepositoryItemText = Nothing
 
         Me.tt_n57quant.OptionsColumn.AllowMove = False
         Me.tt_n57quant.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
@@ -111,10 +111,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n58descr.FieldName = "tt_n58descr"
         Me.tt_n58descr.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n58descr.Name = "tt_n58descr"
-        Me.tt_n58descr.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n58descr.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n58descr.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n58descr.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n58descr.NTSRepositoryComboBox = Nothing
+        Me.tt_n58descr.NTSRepositoryItemCheck = Nothing
+        Me.tt_n58descr.NTSRepositoryItemMemo = Nothing
+        Me.tt_n58descr.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n58descr.OptionsColumn.AllowEdit = False
@@ -140,10 +140,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n58polrio.FieldName = "tt_n58polrio"
         Me.tt_n58polrio.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n58polrio.Name = "tt_n58polrio"
-        Me.tt_n58polrio.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n58polrio.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n58polrio.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n58polrio.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n58polrio.NTSRepositoryComboBox = Nothing
+        Me.tt_n58polrio.NTSRepositoryItemCheck = Nothing
+        Me.tt_n58polrio.NTSRepositoryItemMemo = Nothing
+        Me.tt_n58polrio.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n58polrio.OptionsColumn.AllowEdit = False
@@ -168,10 +168,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n58esist.FieldName = "tt_n58esist"
         Me.tt_n58esist.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n58esist.Name = "tt_n58esist"
-        Me.tt_n58esist.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n58esist.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n58esist.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n58esist.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n58esist.NTSRepositoryComboBox = Nothing
+        Me.tt_n58esist.NTSRepositoryItemCheck = Nothing
+        Me.tt_n58esist.NTSRepositoryItemMemo = Nothing
+        Me.tt_n58esist.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n58esist.OptionsColumn.AllowEdit = False
@@ -197,10 +197,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n58vend.FieldName = "tt_n58vend"
         Me.tt_n58vend.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n58vend.Name = "tt_n58vend"
-        Me.tt_n58vend.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n58vend.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n58vend.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n58vend.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n58vend.NTSRepositoryComboBox = Nothing
+        Me.tt_n58vend.NTSRepositoryItemCheck = Nothing
+        Me.tt_n58vend.NTSRepositoryItemMemo = Nothing
+        Me.tt_n58vend.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n58vend.OptionsColumn.AllowEdit = False
@@ -225,10 +225,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n58quant.FieldName = "tt_n58quant"
         Me.tt_n58quant.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n58quant.Name = "tt_n58quant"
-        Me.tt_n58quant.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n58quant.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n58quant.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n58quant.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n58quant.NTSRepositoryComboBox = Nothing
+        Me.tt_n58quant.NTSRepositoryItemCheck = Nothing
+        Me.tt_n58quant.NTSRepositoryItemMemo = Nothing
+        Me.tt_n58quant.NTSRepositoryItemText = Nothing
 
         Me.tt_n58quant.OptionsColumn.AllowMove = False
         Me.tt_n58quant.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
@@ -249,10 +249,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n59descr.FieldName = "tt_n59descr"
         Me.tt_n59descr.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n59descr.Name = "tt_n59descr"
-        Me.tt_n59descr.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n59descr.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n59descr.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n59descr.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n59descr.NTSRepositoryComboBox = Nothing
+        Me.tt_n59descr.NTSRepositoryItemCheck = Nothing
+        Me.tt_n59descr.NTSRepositoryItemMemo = Nothing
+        Me.tt_n59descr.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n59descr.OptionsColumn.AllowEdit = False
@@ -278,10 +278,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n59polrio.FieldName = "tt_n59polrio"
         Me.tt_n59polrio.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n59polrio.Name = "tt_n59polrio"
-        Me.tt_n59polrio.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n59polrio.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n59polrio.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n59polrio.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n59polrio.NTSRepositoryComboBox = Nothing
+        Me.tt_n59polrio.NTSRepositoryItemCheck = Nothing
+        Me.tt_n59polrio.NTSRepositoryItemMemo = Nothing
+        Me.tt_n59polrio.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n59polrio.OptionsColumn.AllowEdit = False
@@ -306,10 +306,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n59esist.FieldName = "tt_n59esist"
         Me.tt_n59esist.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n59esist.Name = "tt_n59esist"
-        Me.tt_n59esist.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n59esist.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n59esist.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n59esist.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n59esist.NTSRepositoryComboBox = Nothing
+        Me.tt_n59esist.NTSRepositoryItemCheck = Nothing
+        Me.tt_n59esist.NTSRepositoryItemMemo = Nothing
+        Me.tt_n59esist.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n59esist.OptionsColumn.AllowEdit = False
@@ -335,10 +335,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n59vend.FieldName = "tt_n59vend"
         Me.tt_n59vend.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n59vend.Name = "tt_n59vend"
-        Me.tt_n59vend.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n59vend.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n59vend.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n59vend.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n59vend.NTSRepositoryComboBox = Nothing
+        Me.tt_n59vend.NTSRepositoryItemCheck = Nothing
+        Me.tt_n59vend.NTSRepositoryItemMemo = Nothing
+        Me.tt_n59vend.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n59vend.OptionsColumn.AllowEdit = False
@@ -363,10 +363,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n59quant.FieldName = "tt_n59quant"
         Me.tt_n59quant.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n59quant.Name = "tt_n59quant"
-        Me.tt_n59quant.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n59quant.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n59quant.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n59quant.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n59quant.NTSRepositoryComboBox = Nothing
+        Me.tt_n59quant.NTSRepositoryItemCheck = Nothing
+        Me.tt_n59quant.NTSRepositoryItemMemo = Nothing
+        Me.tt_n59quant.NTSRepositoryItemText = Nothing
 
         Me.tt_n59quant.OptionsColumn.AllowMove = False
         Me.tt_n59quant.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
@@ -387,10 +387,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n60descr.FieldName = "tt_n60descr"
         Me.tt_n60descr.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n60descr.Name = "tt_n60descr"
-        Me.tt_n60descr.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n60descr.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n60descr.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n60descr.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n60descr.NTSRepositoryComboBox = Nothing
+        Me.tt_n60descr.NTSRepositoryItemCheck = Nothing
+        Me.tt_n60descr.NTSRepositoryItemMemo = Nothing
+        Me.tt_n60descr.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n60descr.OptionsColumn.AllowEdit = False
@@ -416,10 +416,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n60polrio.FieldName = "tt_n60polrio"
         Me.tt_n60polrio.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n60polrio.Name = "tt_n60polrio"
-        Me.tt_n60polrio.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n60polrio.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n60polrio.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n60polrio.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n60polrio.NTSRepositoryComboBox = Nothing
+        Me.tt_n60polrio.NTSRepositoryItemCheck = Nothing
+        Me.tt_n60polrio.NTSRepositoryItemMemo = Nothing
+        Me.tt_n60polrio.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n60polrio.OptionsColumn.AllowEdit = False
@@ -444,10 +444,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n60esist.FieldName = "tt_n60esist"
         Me.tt_n60esist.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n60esist.Name = "tt_n60esist"
-        Me.tt_n60esist.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n60esist.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n60esist.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n60esist.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n60esist.NTSRepositoryComboBox = Nothing
+        Me.tt_n60esist.NTSRepositoryItemCheck = Nothing
+        Me.tt_n60esist.NTSRepositoryItemMemo = Nothing
+        Me.tt_n60esist.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n60esist.OptionsColumn.AllowEdit = False
@@ -473,10 +473,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n60vend.FieldName = "tt_n60vend"
         Me.tt_n60vend.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n60vend.Name = "tt_n60vend"
-        Me.tt_n60vend.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n60vend.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n60vend.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n60vend.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n60vend.NTSRepositoryComboBox = Nothing
+        Me.tt_n60vend.NTSRepositoryItemCheck = Nothing
+        Me.tt_n60vend.NTSRepositoryItemMemo = Nothing
+        Me.tt_n60vend.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n60vend.OptionsColumn.AllowEdit = False
@@ -501,10 +501,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n60quant.FieldName = "tt_n60quant"
         Me.tt_n60quant.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n60quant.Name = "tt_n60quant"
-        Me.tt_n60quant.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n60quant.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n60quant.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n60quant.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n60quant.NTSRepositoryComboBox = Nothing
+        Me.tt_n60quant.NTSRepositoryItemCheck = Nothing
+        Me.tt_n60quant.NTSRepositoryItemMemo = Nothing
+        Me.tt_n60quant.NTSRepositoryItemText = Nothing
 
         Me.tt_n60quant.OptionsColumn.AllowMove = False
         Me.tt_n60quant.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
@@ -525,10 +525,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n61descr.FieldName = "tt_n61descr"
         Me.tt_n61descr.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n61descr.Name = "tt_n61descr"
-        Me.tt_n61descr.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n61descr.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n61descr.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n61descr.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n61descr.NTSRepositoryComboBox = Nothing
+        Me.tt_n61descr.NTSRepositoryItemCheck = Nothing
+        Me.tt_n61descr.NTSRepositoryItemMemo = Nothing
+        Me.tt_n61descr.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n61descr.OptionsColumn.AllowEdit = False
@@ -554,10 +554,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n61polrio.FieldName = "tt_n61polrio"
         Me.tt_n61polrio.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n61polrio.Name = "tt_n61polrio"
-        Me.tt_n61polrio.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n61polrio.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n61polrio.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n61polrio.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n61polrio.NTSRepositoryComboBox = Nothing
+        Me.tt_n61polrio.NTSRepositoryItemCheck = Nothing
+        Me.tt_n61polrio.NTSRepositoryItemMemo = Nothing
+        Me.tt_n61polrio.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n61polrio.OptionsColumn.AllowEdit = False
@@ -582,10 +582,10 @@ Partial Public Class FRMORGRIN
         Me.tt_n61esist.FieldName = "tt_n61esist"
         Me.tt_n61esist.FilterMode = DevExpress.XtraGrid.ColumnFilterMode.DisplayText
         Me.tt_n61esist.Name = "tt_n61esist"
-        Me.tt_n61esist.SOLNONEXRepositoryComboBox = Nothing
-        Me.tt_n61esist.SOLNONEXRepositoryItemCheck = Nothing
-        Me.tt_n61esist.SOLNONEXRepositoryItemMemo = Nothing
-        Me.tt_n61esist.SOLNONEXRepositoryItemText = Nothing
+        Me.tt_n61esist.NTSRepositoryComboBox = Nothing
+        Me.tt_n61esist.NTSRepositoryItemCheck = Nothing
+        Me.tt_n61esist.NTSRepositoryItemMemo = Nothing
+        Me.tt_n61esist.NTSRepositoryItemText = Nothing
 
         ' Disable column
         Me.tt_n61esist.OptionsColumn.AllowEdit = False

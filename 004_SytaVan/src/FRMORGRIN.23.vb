@@ -64,10 +64,10 @@ Partial Public Class FRMORGRIN
 
             ' These four share one Try: the first missing file skips the icons after it and goes
             ' to the shared error handler.
-            Me.tlbSalva.Glyph = System.Drawing.Image.FromFile(Me.oApp.ChildImageDir & "\save.gif")
-            Me.tlbCancella.Glyph = System.Drawing.Image.FromFile(Me.oApp.ChildImageDir & "\delete.gif")
-            Me.tlbRipristina.Glyph = System.Drawing.Image.FromFile(Me.oApp.ChildImageDir & "\restore.gif")
-            Me.tlbElabora.Glyph = System.Drawing.Image.FromFile(Me.oApp.ChildImageDir & "\elabora.gif")
+            Me.tlbSalva.Glyph = System.Drawing.Image.FromFile(IO.Path.Combine(Me.oApp.ChildImageDir, "save.gif"))
+            Me.tlbCancella.Glyph = System.Drawing.Image.FromFile(IO.Path.Combine(Me.oApp.ChildImageDir, "delete.gif"))
+            Me.tlbRipristina.Glyph = System.Drawing.Image.FromFile(IO.Path.Combine(Me.oApp.ChildImageDir, "restore.gif"))
+            Me.tlbElabora.Glyph = System.Drawing.Image.FromFile(IO.Path.Combine(Me.oApp.ChildImageDir, "elabora.gif"))
         Catch ex As Exception
 
             Dim sErrore As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)

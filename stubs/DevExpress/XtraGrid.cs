@@ -95,8 +95,13 @@ namespace DevExpress.XtraGrid
         /// <summary>True while the rows are read again: the focus that moves meanwhile is no user's.</summary>
         internal bool Rilettura { get; private set; }
 
-        public void BeginInit() { }
-        public void EndInit() { BuildColumns(); }
+        private bool inInit;
+
+        public void BeginInit() { inInit = true; }
+        public void EndInit() { inInit = false; BuildColumns(); }
+
+        /// <summary>A column shown or moved once the grid is built: the grid's columns are built again.</summary>
+        internal void ColonneCambiate() { if (!inInit && Table.Columns.Count > 0) BuildColumns(); }
 
         /// <summary>One DataGridView column for each visible column of the main view, in visible order.</summary>
         public void BuildColumns()
@@ -104,6 +109,7 @@ namespace DevExpress.XtraGrid
             ColumnView view = mainView as ColumnView;
             if (view == null) return;
             Table.Columns.Clear();
+            foreach (GridColumn c in view.Columns) c.TableColumn = null;
             foreach (GridColumn c in view.Columns.Where(c => c.Visible).OrderBy(c => c.VisibleIndex))
             {
                 DataGridViewColumn col = c.CreateTableColumn();
@@ -142,13 +148,22 @@ namespace DevExpress.XtraGrid.Columns
     public class GridColumn : Component
     {
         private bool visible;
+        private int visibleIndex = -1;
         private string caption = "";
 
         public string Name { get; set; }
         public string FieldName { get; set; }
         public string Caption { get { return caption; } set { caption = value; if (TableColumn != null) TableColumn.HeaderText = value; } }
-        public bool Visible { get { return visible; } set { visible = value; if (TableColumn != null) TableColumn.Visible = value; } }
-        public int VisibleIndex { get; set; } = -1;
+        public bool Visible
+        {
+            get { return visible; }
+            set { visible = value; if (TableColumn != null) TableColumn.Visible = value; else if (value) View?.GridControl?.ColonneCambiate(); }
+        }
+        public int VisibleIndex
+        {
+            get { return visibleIndex; }
+            set { if (visibleIndex == value) return; visibleIndex = value; if (TableColumn != null) View?.GridControl?.ColonneCambiate(); }
+        }
         public int Width { get; set; }
         public int MinWidth { get; set; }
         public ColumnFilterMode FilterMode { get; set; }

@@ -117,7 +117,7 @@ Public Class CLEARSITC
     End Try
   End Function
 
-  ''' <summary>A change of the user marks the session changed; a store's quantity gives the row its total again.</summary>
+  ''' <summary>A change of the user marks the session changed and ends the row's edit; a store's quantity gives the row its total again.</summary>
   Public Overrides Sub AfterColUpdate(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
     If strPrevCelValue.IndexOf(e.Column.ColumnName.ToUpper() & ";") > -1 Then
       strPrevCelValue = strPrevCelValue.Remove(strPrevCelValue.IndexOf(e.Column.ColumnName.ToUpper() & ";"), e.Column.ColumnName.Length + 1)
@@ -125,6 +125,7 @@ Public Class CLEARSITC
     End If
     bHasChanges = True
     ThrowRemoteEvent(New NTSEventArgs("GRIAGG", e.Column.Table.TableName & "§" & e.Column.ColumnName))
+    e.Row.EndEdit()
     If e.Column.ColumnName.ToLower() Like "tt_n*quant" Then AfterColUpdate_tt_nxquant(sender, e)
   End Sub
 

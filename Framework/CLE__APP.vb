@@ -26,6 +26,8 @@ Public Class CLE__APP
   Public ChildImageDir As String = ""
   Public AscDir As String = ""
   Public LogDir As String = ""
+  ''' <summary>The print folder: the listings of the reports sent to the printer.</summary>
+  Public StampeDir As String = ""
   Public InfoError As Boolean = True
   Public ErrorLogFile As String = ""
   ''' <summary>Display format of quantities.</summary>
@@ -52,6 +54,7 @@ Public Class CLE__APP
     ChildImageDir = Folder(s("ChildImageDir"), "Images")
     AscDir = Folder(s("AscDir"), "Asc")
     LogDir = Folder(s("LogDir"), "Log")
+    StampeDir = Folder(s("StampeDir"), "Stampe")
     LinguaDir = Folder(s("LinguaDir"), "Lingua")
     InfoError = Not String.Equals(s("InfoError"), "false", StringComparison.OrdinalIgnoreCase)
     ErrorLogFile = Path.Combine(LogDir, "error.log")

@@ -22,8 +22,6 @@ Partial Public Class FRM__CHIL
   ''' <summary>The simplified edition: some forms hide what it does not have.</summary>
   Public FRIENDLY As Boolean = False
   Private bActivatedFirst As Boolean
-  ''' <summary>True while the form is being closed.</summary>
-  Public bChiusura As Boolean
 
   ''' <summary>Raised the first time the form is activated.</summary>
   Public Event ActivatedFirst(ByVal sender As Object, ByVal e As EventArgs)
@@ -37,15 +35,6 @@ Partial Public Class FRM__CHIL
     If bActivatedFirst Then Return
     bActivatedFirst = True
     RaiseEvent ActivatedFirst(Me, e)
-  End Sub
-
-  Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
-    bChiusura = True
-    Try
-      MyBase.OnFormClosing(e)
-    Finally
-      bChiusura = False
-    End Try
   End Sub
 
   ''' <summary>F1 opens the form's help page (Help/FORM.htm in the program's folder), where there is one.</summary>

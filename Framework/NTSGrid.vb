@@ -20,21 +20,13 @@ Public Class NTSGridView
   Private bAllowUpdate As Boolean = True
   Private bEnabled As Boolean = True
   Public NTSMenuContext As ContextMenuStrip
-  Private bUscitaRiga As Boolean
 
   ''' <summary>Raised before the focus leaves a row with changes; e.Allow = False keeps it there.</summary>
   Public Event NTSBeforeRowUpdate(ByVal sender As Object, ByVal e As RowAllowEventArgs)
   Public Event NTSFocusedRowChanged(ByVal sender As Object, ByVal e As FocusedRowChangedEventArgs)
 
   Public Sub New()
-    AddHandler BeforeLeaveRow, Sub(s, e)
-                                 bUscitaRiga = True
-                                 Try
-                                   RaiseEvent NTSBeforeRowUpdate(Me, e)
-                                 Finally
-                                   bUscitaRiga = False
-                                 End Try
-                               End Sub
+    AddHandler BeforeLeaveRow, Sub(s, e) RaiseEvent NTSBeforeRowUpdate(Me, e)
     AddHandler FocusedRowChanged, Sub(s, e) RaiseEvent NTSFocusedRowChanged(Me, e)
   End Sub
 
@@ -103,18 +95,15 @@ Public Class NTSGridView
   End Sub
 
   ''' <summary>
-  ''' Ends the edit of the current row. Abort when there is nothing to save; otherwise Yes (save) for an
-  ''' explicit save, while the user leaving the row or the form (or bChiediSempre) is asked whether to save:
-  ''' Yes: save, No: undo, Cancel: stay.
+  ''' Ends the edit of the current row. Abort when there is nothing to save; otherwise the user is asked whether to
+  ''' save (bSalvaSenzaChiedere: Yes without asking): Yes: save, No: undo, Cancel: stay.
   ''' </summary>
-  Public Function NTSSalvaRigaCorrente(ByVal dc As BindingSource, ByVal bRecordIsChanged As Boolean, ByVal bChiediSempre As Boolean) As DialogResult
+  Public Function NTSSalvaRigaCorrente(ByVal dc As BindingSource, ByVal bRecordIsChanged As Boolean, ByVal bSalvaSenzaChiedere As Boolean) As DialogResult
     PostEditor()
     dc.EndEdit()
     Dim dtt As DataTable = Tabella(dc)
     If Not bRecordIsChanged AndAlso (dtt Is Nothing OrElse Not dtt.Rows.Cast(Of DataRow)().Any(AddressOf RowDiffers)) Then Return DialogResult.Abort
-    Dim frm As FRM__CHIL = TryCast(GridControl.FindForm(), FRM__CHIL)
-    If Not (bChiediSempre OrElse bUscitaRiga OrElse (frm IsNot Nothing AndAlso frm.bChiusura)) Then Return DialogResult.Yes
-    If oMenu IsNot Nothing AndAlso oMenu.App.Batch Then Return DialogResult.Yes
+    If bSalvaSenzaChiedere OrElse (oMenu IsNot Nothing AndAlso oMenu.App.Batch) Then Return DialogResult.Yes
     Return MessageBox.Show(oMenu.App.Tr(Me, 0, "Salvare le modifiche apportate?"), NTSTitolo, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
   End Function
 

@@ -23,6 +23,13 @@ Public Module Ambiente
     Return oApp
   End Function
 
+  ''' <summary>Closes every window a test left open.</summary>
+  Public Sub ChiudiFinestre()
+    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+      f.Dispose()
+    Next
+  End Sub
+
   Public Sub Esegui(ByVal strSQL As String)
     Using cn As New MySqlConnection(NuovaApp().ConnectionString)
       cn.Open()
@@ -108,7 +115,7 @@ Public Module Ambiente
   End Function
 
   ''' <summary>
-  ''' Runs azione while a user works, with agisci, once in the window named strNome that it opens (a modal one); tells
+  ''' Runs azione while a user works, with agisci, once in the window named (or titled) strNome that it opens (a modal one); tells
   ''' whether it did. Where agisci fails, the window is closed (answering No) and the failure is passed on.
   ''' </summary>
   Public Function Usa(ByVal azione As Action, ByVal strNome As String, ByVal agisci As Action(Of Form)) As Boolean
@@ -116,7 +123,7 @@ Public Module Ambiente
     Dim exErrore As Exception = Nothing
     Dim timer As New Timer With {.Interval = 50}
     AddHandler timer.Tick, Sub()
-                             Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Name = strNome AndAlso x.Visible)
+                             Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) (x.Name = strNome OrElse x.Text = strNome) AndAlso x.Visible)
                              If bFatto OrElse f Is Nothing Then Return
                              bFatto = True
                              Try

@@ -37,8 +37,8 @@ Public Class FRMARHHCOTest
     Assert.Equal(2, frm.grvHhco.FocusedRowHandle)
     Scrivi(frm.grvHhco, 2, "tb_codhhco", "7")
     Scrivi(frm.grvHhco, 2, "tb_deshhco", "VERDE")
-    Dim domande = Rispondi(Sub() Premi(frm, Keys.F9))
-    Assert.Empty(domande)
+    Dim domande = Rispondi(Sub() Premi(frm, Keys.F9), "Yes")
+    Assert.Equal({"Salvare le modifiche apportate?"}, domande)
     Assert.Equal("1=BIANCO,2=NERO,7=VERDE", Codici())
     Assert.False(frm.oCleHhco.RecordIsChanged)
   End Sub

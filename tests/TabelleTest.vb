@@ -16,9 +16,7 @@ Public Class TabelleTest
   End Sub
 
   Public Sub Dispose() Implements IDisposable.Dispose
-    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-      f.Dispose()
-    Next
+    ChiudiFinestre()
   End Sub
 
   Private Function Righe(ByVal strSQL As String) As String
@@ -37,7 +35,7 @@ Public Class TabelleTest
     Premi(frm, Keys.F2)
     Scrivi(grv, 2, "tb_codhhtg", "4")
     Scrivi(grv, 2, "tb_deshhtg", "XL")
-    Premi(frm, Keys.F9)
+    Rispondi(Sub() Premi(frm, Keys.F9), "Yes")
     Assert.Equal("1=S,2=M,4=XL", Righe("SELECT tb_codhhtg, tb_deshhtg FROM tabhhtg WHERE codditt = 'TEST' ORDER BY 1"))
     Scrivi(grv, 0, "tb_deshhtg", "XS")
     Rispondi(Sub() Premi(frm, Keys.F8), "Yes")
@@ -71,7 +69,7 @@ Public Class TabelleTest
     Scrivi(grv, 2, "xx_codhhsc", "7")
     Scrivi(grv, 2, "tb_deshhsc", "FUMO")
     Assert.Equal("NERO", grv.GetDataRow(2)("xx_codhhco"))
-    Premi(frm, Keys.F9)
+    Rispondi(Sub() Premi(frm, Keys.F9), "Yes")
     Assert.Equal("101=1=AVORIO,203=2=ANTRACITE,207=2=FUMO", Righe("SELECT tb_codhhsc, tb_codhhco, tb_deshhsc FROM tabhhsc WHERE codditt = 'TEST' ORDER BY 1"))
     Rispondi(Sub() Premi(frm, Keys.F4), "Yes")
     Assert.Equal("101,203", Righe("SELECT tb_codhhsc FROM tabhhsc WHERE codditt = 'TEST' ORDER BY 1"))
@@ -109,11 +107,11 @@ Public Class TabelleTest
     Dim grv As NTSGridView = Vista("grvTvar")
     Premi(frm, Keys.F2)
     Scrivi(grv, 2, "tb_deshhne", "MONTE")
-    Assert.Equal({"Inserire un codice negozio diverso da '0'"}, Rispondi(Sub() Premi(frm, Keys.F9), "OK"))
+    Assert.Equal({"Inserire un codice negozio diverso da '0'"}, Rispondi(Sub() Premi(frm, Keys.F9), "Yes", "OK").Skip(1))
     Assert.Equal({"Il codice negozio inserito è già stato utilizzato. Inserire un codice negozio non utilizzato"}, Rispondi(Sub() Scrivi(grv, 2, "tb_codhhne", "2"), "OK"))
     Assert.Equal(0, grv.GetDataRow(2)("tb_codhhne"))
     Scrivi(grv, 2, "tb_codhhne", "3")
-    Premi(frm, Keys.F9)
+    Rispondi(Sub() Premi(frm, Keys.F9), "Yes")
     Assert.Equal("1,2,3", Righe("SELECT tb_codhhne FROM tabhhne WHERE codditt = 'TEST' ORDER BY 1"))
   End Sub
 
@@ -139,10 +137,10 @@ Public Class TabelleTest
               messaggi.Add(v.Text & ":" & grv.RowCount)
               Premi(v, Keys.F2)
               Scrivi(grv, 1, "ne_quant", "4")
-              messaggi.AddRange(Rispondi(Sub() Premi(v, Keys.F9), "OK"))
+              messaggi.AddRange(Rispondi(Sub() Premi(v, Keys.F9), "Yes", "OK").Skip(1))
               messaggi.AddRange(Rispondi(Sub() Scrivi(grv, 1, "ne_gruppo", "5"), "OK"))
               Scrivi(grv, 1, "ne_gruppo", "6")
-              Premi(v, Keys.F9)
+              Rispondi(Sub() Premi(v, Keys.F9), "Yes")
               Scrivi(grv, 0, "ne_quant", "99")
               messaggi.AddRange(Rispondi(Sub() grv.FocusedRowHandle = 1, "No"))
               dRipristinata = CDec(grv.GetDataRow(0)("ne_quant"))

@@ -154,6 +154,9 @@ Partial Public Class FRM__CHIL
     ElseIf TypeOf ctl Is NTSTextBoxNum AndAlso CType(ctl, NTSTextBoxNum).NTSTabellaZoom() <> "" Then
       Dim strScelto As String = NTSZOOM.Scegli(CType(ctl, NTSTextBoxNum).NTSTabellaZoom(), DittaCorrente, ctl.Text)
       If strScelto IsNot Nothing Then ctl.Text = strScelto
+    ElseIf TypeOf ctl Is NTSTextBoxData Then
+      Dim strScelta As String = NTSZOOM.ScegliData(ctl.Text)
+      If strScelta IsNot Nothing Then ctl.Text = strScelta
     End If
   End Sub
 

@@ -55,4 +55,20 @@ Partial Public Class NTSZOOM
     End Using
   End Function
 
+  ''' <summary>The zoom of a date: the date, set with the arrows or typed; the chosen one as text, Nothing on Esc.</summary>
+  Public Shared Function ScegliData(ByVal strAttuale As String) As String
+    Dim d As Date
+    If Not Date.TryParse(strAttuale, d) Then d = Today
+    Using frm As New Form With {.Text = "Zoom data", .Name = "NTSZOOMDATA", .Size = New Size(240, 90), .StartPosition = FormStartPosition.CenterParent, .KeyPreview = True}
+      Dim dtp As New DateTimePicker With {.Name = "dtpData", .Format = DateTimePickerFormat.Short, .ShowUpDown = True, .Value = d, .Dock = DockStyle.Top}
+      frm.Controls.Add(dtp)
+      AddHandler frm.KeyDown, Sub(s, e)
+                                If e.KeyCode = Keys.Enter Then frm.DialogResult = DialogResult.OK : e.Handled = True
+                                If e.KeyCode = Keys.Escape Then frm.DialogResult = DialogResult.Cancel : e.Handled = True
+                              End Sub
+      If frm.ShowDialog() <> DialogResult.OK Then Return Nothing
+      Return dtp.Value.ToShortDateString()
+    End Using
+  End Function
+
 End Class

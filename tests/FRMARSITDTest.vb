@@ -151,4 +151,16 @@ Public Class FRMARSITDTest
     Assert.False(frm.Visible)
   End Sub
 
+  <Fact>
+  Public Sub ZoomSullaDataNeFaSceglierneUnaEdEscLaLascia()
+    frm.ActiveControl = frm.edDaData
+    Assert.True(Usa(Sub() Premi(frm, Keys.F5), "NTSZOOMDATA", Sub(z)
+                                                               CType(z.Controls("dtpData"), DateTimePicker).Value = New Date(2031, 2, 3)
+                                                               Premi(z, Keys.Enter)
+                                                             End Sub))
+    Assert.Equal("03/02/2031", frm.edDaData.Text)
+    Assert.True(Usa(Sub() Premi(frm, Keys.F5), "NTSZOOMDATA", Sub(z) Premi(z, Keys.Escape)))
+    Assert.Equal("03/02/2031", frm.edDaData.Text)
+  End Sub
+
 End Class

@@ -1,4 +1,4 @@
-''' <summary>The base of the entities that work on a session of their own rather than on a table's rows: CLE__BASE's members.</summary>
+''' <summary>The base that entities such as CLEARSITC name (and their forms cast to): CLE__BASE's members, none added.</summary>
 Partial Public Class CLE__BASN
   Inherits CLE__BASE
 

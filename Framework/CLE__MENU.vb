@@ -14,6 +14,9 @@ Partial Public Class CLE__MENU
     oCldBase = New CLD__BASE
     oCldBase.Init(App)
     NTSZOOM.oApp = App
+    ' The common entity (CLELBMENU), where its DLL is in the program's folder.
+    Dim strErr As String = ""
+    If NTSIstanziaDll(App.ServerDir, App.NetDir, "CLE__MENU", "BELBMENU", oCleComm, strErr) Then oCleComm.Init(App, Nothing, Nothing, "", False, "", "")
   End Sub
 
   ''' <summary>Whether strProg runs on a remote server, and which; here no remote server is set.</summary>

@@ -74,7 +74,7 @@ Partial Public Module CLN__STD
 
   ''' <summary>
   ''' Formats an error, writes it to the error log file (when one is named) and, when the sender is a form
-  ''' and bShow is set, shows it to the user. Returns the text. An NTSException's text is passed on as it is.
+  ''' and bShow is set, shows it to the user (none in batch). Returns the text. An NTSException's text is passed on as it is.
   ''' </summary>
   Public Function GestError(ByVal ex As Exception, ByRef sender As Object, Optional ByVal strExtra As String = "",
                             Optional ByVal bInfoError As Boolean = True, Optional ByVal strLogFile As String = "",
@@ -96,6 +96,8 @@ Partial Public Module CLN__STD
       Catch
       End Try
     End If
+    Dim frm As FRM__CHIL = TryCast(sender, FRM__CHIL)
+    If frm IsNot Nothing AndAlso frm.oApp IsNot Nothing AndAlso frm.oApp.Batch Then bShow = False
     If bShow AndAlso TypeOf sender Is Control Then
       MessageBox.Show(strMsg, "Errore", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End If

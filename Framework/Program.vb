@@ -5,7 +5,7 @@
 Public Module Program
 
   ''' <summary>The programs that can be started by name.</summary>
-  Public ReadOnly Programmi As String() = {"BNARHHCO", "BNARHHTG", "BNARHHSC", "BNARHHNE", "BNARSITA", "BNARSITB", "BNARSITD", "BNREGSRE"}
+  Public ReadOnly Programmi As String() = {"BNARHHCO", "BNARHHTG", "BNARHHSC", "BNARHHNE", "BNARSITA", "BNARSITB", "BNARSITD", "BNARDOCL", "BNREGSRE"}
 
   Public Function Main(ByVal args As String()) As Integer
     If args.Length = 0 Then
@@ -20,6 +20,8 @@ Public Module Program
     Dim oApp As New CLE__APP
     oApp.LoadSettings()
     oApp.AvvioProgrammaParametri = String.Join(" ", args.Skip(1))
+    ' Parameters after the program's name start it in batch: no user at the screen.
+    oApp.Batch = args.Length > 1
     Dim frm As Form = Nothing
     Dim strErr As String = ""
     If Not Avvia(oApp, args(0).ToUpperInvariant(), oApp.AvvioProgrammaParametri, frm, strErr) Then

@@ -33,3 +33,12 @@ INSERT IGNORE INTO artico (codditt, ar_codart, ar_descr, ar_unmis, ar_blocco) VA
 INSERT IGNORE INTO hhmovmag (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga, mm_codnegozio, mm_datdoc, mm_codart, mm_quant, mm_codiva, mm_prezzo) VALUES
   ('DEMO', 'S', 2024, ' ', 1, 1, 3, '2024-03-01', 'MAGLIA', 2, 22, 19.90), ('DEMO', 'S', 2024, ' ', 1, 2, 3, '2024-03-01', 'GIACCA', 1, 22, 120),
   ('DEMO', 'S', 2024, ' ', 2, 1, 4, '2024-03-02', 'PANTALONE', 3, 22, 49.50), ('DEMO', 'S', 2024, ' ', 2, 2, 4, '2024-03-02', 'MAGLIA', 1, 22, 19.90);
+-- Import of received documents (BNARDOCL): the settings that must be filled in, the causal, the options (the FTP
+-- server that the README starts on 127.0.0.1:2121, shop 1, supplier account 1001, price list 1).
+INSERT IGNORE INTO tabpeve (codditt, tb_codpeve) VALUES ('DEMO', 1);
+INSERT IGNORE INTO tabpeac (codditt, tb_codpeac) VALUES ('DEMO', 1);
+INSERT IGNORE INTO tabcaum (codditt, tb_codcaum, tb_descaum, tb_causec) VALUES ('DEMO', 1, 'CARICO DA NEGOZIO', 0);
+INSERT IGNORE INTO regbus (codditt, rb_prog, rb_sez, rb_subsez, rb_nome, rb_valore) VALUES
+  ('', 'BSARDOCL', 'OPZIONI', '.', 'FTPServer', 'ftp://127.0.0.1:2121'), ('', 'BSARDOCL', 'OPZIONI', '.', 'User', 'sytavan'),
+  ('', 'BSARDOCL', 'OPZIONI', '.', 'Password', 'sytavan'), ('', 'BSARDOCL', 'OPZIONI', '.', 'ContoNegozio', '1'),
+  ('', 'BSARDOCL', 'OPZIONI', '.', 'ContoForn', '1001'), ('', 'BSARDOCL', 'OPZIONI', '.', 'Listino', '1');

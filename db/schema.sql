@@ -366,8 +366,12 @@ CREATE TABLE IF NOT EXISTS listini (
   codditt VARCHAR(12) NOT NULL,
   lc_codart VARCHAR(50) NOT NULL,
   lc_listino SMALLINT NOT NULL,
+  lc_conto INT NOT NULL DEFAULT 0,
+  lc_unmis VARCHAR(3) NOT NULL DEFAULT ' ',
+  lc_datagg DATE NOT NULL DEFAULT '1900-01-01',
+  lc_datscad DATE NOT NULL DEFAULT '2099-12-31',
   lc_prezzo DECIMAL(18,4) NOT NULL DEFAULT 0,
-  PRIMARY KEY (codditt, lc_codart, lc_listino)
+  PRIMARY KEY (codditt, lc_codart, lc_listino, lc_conto, lc_unmis, lc_datagg)
 );
 
 -- The cash registers: the file the register reads (tb_nomefile, in the Asc folder unless it names one), the
@@ -485,6 +489,30 @@ CREATE TABLE IF NOT EXISTS testmag (
   tm_listino SMALLINT NOT NULL DEFAULT 0,
   tm_controp INT NOT NULL DEFAULT 0,
   tm_codese SMALLINT NOT NULL DEFAULT 0,
+  tm_conto2 INT NOT NULL DEFAULT 0,
+  tm_riferim VARCHAR(50) NOT NULL DEFAULT ' ',
+  tm_datapag DATE NULL,
+  tm_codagen INT NOT NULL DEFAULT 0,
+  tm_scont1 DECIMAL(9,2) NOT NULL DEFAULT 0,
+  tm_scont2 DECIMAL(9,2) NOT NULL DEFAULT 0,
+  tm_scopag DECIMAL(9,2) NOT NULL DEFAULT 0,
+  tm_bolli DECIMAL(18,2) NOT NULL DEFAULT 0,
+  tm_speinc DECIMAL(18,2) NOT NULL DEFAULT 0,
+  tm_speacc DECIMAL(18,2) NOT NULL DEFAULT 0,
+  tm_speaccv DECIMAL(18,2) NOT NULL DEFAULT 0,
+  tm_cambio DECIMAL(18,6) NOT NULL DEFAULT 0,
+  tm_scorpo VARCHAR(1) NOT NULL DEFAULT 'N',
+  tm_causale SMALLINT NOT NULL DEFAULT 0,
+  tm_opnome VARCHAR(50) NOT NULL DEFAULT ' ',
+  tm_ultagg DATETIME NULL,
+  tm_dtiniz DATE NULL,
+  tm_oriniz SMALLINT NOT NULL DEFAULT 0,
+  tm_annpar SMALLINT NOT NULL DEFAULT 0,
+  tm_alfpar VARCHAR(3) NOT NULL DEFAULT ' ',
+  tm_numpar INT NOT NULL DEFAULT 0,
+  tm_datpar DATE NULL,
+  tm_totdoc DECIMAL(18,2) NOT NULL DEFAULT 0,
+  tm_totcolli DECIMAL(18,3) NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc)
 );
 
@@ -523,6 +551,59 @@ CREATE TABLE IF NOT EXISTS movmag (
   mm_scont1 DECIMAL(9,2) NOT NULL DEFAULT 0,
   mm_scont2 DECIMAL(9,2) NOT NULL DEFAULT 0,
   mm_flprznet VARCHAR(1) NOT NULL DEFAULT 'N',
+  mm_causale SMALLINT NOT NULL DEFAULT 0,
+  mm_causale2 SMALLINT NOT NULL DEFAULT 0,
+  mm_preziva DECIMAL(18,4) NOT NULL DEFAULT 0,
+  mm_prelist DECIMAL(18,4) NOT NULL DEFAULT 0,
+  mm_valore DECIMAL(18,2) NOT NULL DEFAULT 0,
   PRIMARY KEY (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga)
 );
 
+-- Issue 9 (BNARDOCL, import of received documents): the article lists (tablsar, the list; listsar, its rows), the
+-- sales and purchase settings that must be filled in (tabpeve, tabpeac), the warehouse causals with their second
+-- causal (tabcaum) and the production documents' heads (testprb).
+CREATE TABLE IF NOT EXISTS tablsar (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codlsar SMALLINT NOT NULL,
+  PRIMARY KEY (codditt, tb_codlsar)
+);
+
+CREATE TABLE IF NOT EXISTS listsar (
+  codditt VARCHAR(12) NOT NULL,
+  lsa_codlsar SMALLINT NOT NULL,
+  lsa_riga INT NOT NULL,
+  lsa_codart VARCHAR(50) NOT NULL DEFAULT ' ',
+  lsa_fase SMALLINT NOT NULL DEFAULT 0,
+  lsa_lotto INT NOT NULL DEFAULT 0,
+  lsa_esist DECIMAL(18,3) NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, lsa_codlsar, lsa_riga)
+);
+
+CREATE TABLE IF NOT EXISTS tabpeve (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codpeve SMALLINT NOT NULL,
+  PRIMARY KEY (codditt, tb_codpeve)
+);
+
+CREATE TABLE IF NOT EXISTS tabpeac (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codpeac SMALLINT NOT NULL,
+  PRIMARY KEY (codditt, tb_codpeac)
+);
+
+CREATE TABLE IF NOT EXISTS tabcaum (
+  codditt VARCHAR(12) NOT NULL,
+  tb_codcaum SMALLINT NOT NULL,
+  tb_descaum VARCHAR(50) NOT NULL DEFAULT ' ',
+  tb_causec SMALLINT NOT NULL DEFAULT 0,
+  PRIMARY KEY (codditt, tb_codcaum)
+);
+
+CREATE TABLE IF NOT EXISTS testprb (
+  codditt VARCHAR(12) NOT NULL,
+  tm_tipork VARCHAR(1) NOT NULL,
+  tm_anno SMALLINT NOT NULL,
+  tm_serie VARCHAR(3) NOT NULL DEFAULT ' ',
+  tm_numdoc INT NOT NULL,
+  PRIMARY KEY (codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc)
+);

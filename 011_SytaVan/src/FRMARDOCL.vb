@@ -411,7 +411,7 @@ Public Class FRMARDOCL
             ' The log prompt is shown only interactively and only when errors were logged.
             If Not oApp.Batch And oCleDOCL.LogError Then
                 If oApp.MsgBoxInfoYesNo_DefYes(oApp.Tr(Me, 127940796626250000, "Esistono dei messaggi nel file di log. Visualizzare il file?")) = Windows.Forms.DialogResult.Yes Then
-                    System.Diagnostics.Process.Start("notepad", oCleDOCL.LogFileName)
+                    NTSProcessStart("notepad", oCleDOCL.LogFileName)
                 End If
             End If
 

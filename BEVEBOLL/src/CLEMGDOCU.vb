@@ -3,7 +3,7 @@
 ''' dsShared ("TESTA", "CORPO") and works on it in dttET (the head) and dttEC (the rows), which hold the same
 ''' columns named et_… and ec_… instead of tm_… and mm_…; SalvaDocumento writes them back.
 ''' </summary>
-Public Class CLEMGDOCU
+Partial Public Class CLEMGDOCU
   Inherits CLE__BASE
 
   ''' <summary>The CRM features of the documents and whether the operator uses them: none without a licence (InitExt).</summary>

@@ -74,7 +74,11 @@ namespace DevExpress.XtraBars
         }
     }
 
-    public class BarButtonItem : BarItem { }
+    public class BarButtonItem : BarItem
+    {
+        /// <summary>Whether the button opens a drop-down control; none is attached here, so it stays a button.</summary>
+        public bool ActAsDropDown { get; set; }
+    }
 
     public class BarSubItem : BarItem
     {

@@ -36,3 +36,12 @@ INSERT IGNORE INTO hhmovmag (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, m
 -- Re-assortment of the stores (BNARSITC): store 2 orders what it sold (rule V) of the clothing group.
 INSERT IGNORE INTO valhhne (codditt, ne_codhhne, ne_gruppo, ne_polrio, ne_quant) VALUES ('DEMO', 2, 1, 'V', 0);
 UPDATE hhartpro SET ap_scacli = 4 WHERE codditt = 'DEMO' AND ap_codnegozio = 2 AND ap_codart = 'MAGLIA01';
+-- Import of received documents (BNARDOCL): the settings that must be filled in, the causal, the options (the FTP
+-- server that the README starts on 127.0.0.1:2121, shop 1, supplier account 1001, price list 1).
+INSERT IGNORE INTO tabpeve (codditt, tb_codpeve) VALUES ('DEMO', 1);
+INSERT IGNORE INTO tabpeac (codditt, tb_codpeac) VALUES ('DEMO', 1);
+INSERT IGNORE INTO tabcaum (codditt, tb_codcaum, tb_descaum, tb_causec) VALUES ('DEMO', 1, 'CARICO DA NEGOZIO', 0);
+INSERT IGNORE INTO regbus (codditt, rb_prog, rb_sez, rb_subsez, rb_nome, rb_valore) VALUES
+  ('', 'BSARDOCL', 'OPZIONI', '.', 'FTPServer', 'ftp://127.0.0.1:2121'), ('', 'BSARDOCL', 'OPZIONI', '.', 'User', 'sytavan'),
+  ('', 'BSARDOCL', 'OPZIONI', '.', 'Password', 'sytavan'), ('', 'BSARDOCL', 'OPZIONI', '.', 'ContoNegozio', '1'),
+  ('', 'BSARDOCL', 'OPZIONI', '.', 'ContoForn', '1001'), ('', 'BSARDOCL', 'OPZIONI', '.', 'Listino', '1');

@@ -20,8 +20,8 @@ Public Module Program
     Dim oApp As New CLE__APP
     oApp.LoadSettings()
     oApp.AvvioProgrammaParametri = String.Join(" ", args.Skip(1))
-    ' Parameters after the program's name start it in batch: no user at the screen.
-    oApp.Batch = args.Length > 1
+    ' BATCH as the first parameter starts the program in batch: no user at the screen.
+    oApp.Batch = args.Length > 1 AndAlso args(1).ToUpperInvariant() = "BATCH"
     Dim frm As Form = Nothing
     Dim strErr As String = ""
     If Not Avvia(oApp, args(0).ToUpperInvariant(), oApp.AvvioProgrammaParametri, frm, strErr) Then

@@ -32,6 +32,19 @@ Partial Public Class FRM__CHIL
 
   Protected Overrides Sub OnActivated(ByVal e As EventArgs)
     MyBase.OnActivated(e)
+    AttivataPrimaVolta(e)
+  End Sub
+
+  ''' <summary>
+  ''' A form shown where no window manager activates it (a display without one, as under Xvfb) gets its ActivatedFirst
+  ''' once it is shown.
+  ''' </summary>
+  Protected Overrides Sub OnShown(ByVal e As EventArgs)
+    MyBase.OnShown(e)
+    AttivataPrimaVolta(e)
+  End Sub
+
+  Private Sub AttivataPrimaVolta(ByVal e As EventArgs)
     If bActivatedFirst Then Return
     bActivatedFirst = True
     RaiseEvent ActivatedFirst(Me, e)

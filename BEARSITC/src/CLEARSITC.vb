@@ -138,31 +138,6 @@ Public Class CLEARSITC
     e.Row("tt_totale") = dTotale
   End Sub
 
-  ''' <summary>Writes the session's changes (a deletion too) to HHTTRIASSORTXNEG.</summary>
-  Public Overrides Function Salva(ByVal bDelete As Boolean) As Boolean
-    Try
-      If Not ocldBase.ScriviTabellaSemplice(strDittaCorrente, "HHTTRIASSORTXNEG", dsShared.Tables("HHTTRIASSORTXNEG"), "", "", "") Then Return False
-      dsShared.Tables("HHTTRIASSORTXNEG").AcceptChanges()
-      bHasChanges = False
-      Return True
-    Catch ex As Exception
-      If GestErrorCallThrow() Then Throw New NTSException(GestError(ex, Me, "", oApp.InfoError, "", False))
-      ThrowRemoteEvent(New NTSEventArgs("", GestError(ex, Me, "", oApp.InfoError, "", False)))
-      Return False
-    End Try
-  End Function
-
-  ''' <summary>Undoes the changes of row nRow of the rows that strFilter selects.</summary>
-  Public Overrides Function Ripristina(ByVal nRow As Integer, ByVal strFilter As String) As Boolean
-    Try
-      dsShared.Tables("HHTTRIASSORTXNEG").Select(strFilter)(nRow).RejectChanges()
-      bHasChanges = False
-      Return True
-    Catch ex As Exception
-      Return False
-    End Try
-  End Function
-
   ''' <summary>The order entity's messages go to the log; its other events on to the form.</summary>
   Public Overridable Sub GestisciEventiEntityGsor(ByVal sender As Object, ByRef e As NTSEventArgs)
     If e.TipoEvento = "" Then

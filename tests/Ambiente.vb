@@ -85,30 +85,24 @@ Public Module Ambiente
   Public Function Rispondi(ByVal azione As Action, ParamArray risposte As String()) As List(Of String)
     Dim testi As New List(Of String)
     Dim risposti As New HashSet(Of Form)
-    Dim timer As New Timer With {.Interval = 50}
     nRispondi += 1
     Dim nLivello As Integer = nRispondi
-    AddHandler timer.Tick, Sub()
-                             If nLivello <> nRispondi Then Return
-                             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                               If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible OrElse risposti.Contains(f) Then Continue For
-                               risposti.Add(f)
-                               Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                               testi.Add(CStr(fi.GetValue(f)))
-                               Dim strRisposta As String = If(testi.Count <= risposte.Length, risposte(testi.Count - 1), "Cancel")
-                               For Each b As Button In f.Controls.OfType(Of Button)()
-                                 If b.Text.Replace("&", "") = strRisposta Then b.PerformClick() : Exit For
-                               Next
-                               If f.Visible Then f.Close()
-                             Next
-                           End Sub
-    timer.Start()
     Try
-      azione()
-      Application.DoEvents()
+      Mentre(azione, Sub()
+                       If nLivello <> nRispondi Then Return
+                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                         If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible OrElse risposti.Contains(f) Then Continue For
+                         risposti.Add(f)
+                         Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                         testi.Add(CStr(fi.GetValue(f)))
+                         Dim strRisposta As String = If(testi.Count <= risposte.Length, risposte(testi.Count - 1), "Cancel")
+                         For Each b As Button In f.Controls.OfType(Of Button)()
+                           If b.Text.Replace("&", "") = strRisposta Then b.PerformClick() : Exit For
+                         Next
+                         If f.Visible Then f.Close()
+                       Next
+                     End Sub)
     Finally
-      timer.Stop()
-      timer.Dispose()
       nRispondi -= 1
     End Try
     Return testi
@@ -121,18 +115,25 @@ Public Module Ambiente
   Public Function Usa(ByVal azione As Action, ByVal strNome As String, ByVal agisci As Action(Of Form)) As Boolean
     Dim bFatto As Boolean
     Dim exErrore As Exception = Nothing
+    Mentre(azione, Sub()
+                     Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) (x.Name = strNome OrElse x.Text = strNome) AndAlso x.Visible)
+                     If bFatto OrElse f Is Nothing Then Return
+                     bFatto = True
+                     Try
+                       agisci(f)
+                     Catch ex As Exception
+                       exErrore = ex
+                       Rispondi(Sub() f.Close(), "No", "No")
+                     End Try
+                   End Sub)
+    If exErrore IsNot Nothing Then Throw exErrore
+    Return bFatto
+  End Function
+
+  ''' <summary>Runs azione while guarda looks at the screen every 50 ms, as a user who waits for what azione opens.</summary>
+  Public Sub Mentre(ByVal azione As Action, ByVal guarda As Action)
     Dim timer As New Timer With {.Interval = 50}
-    AddHandler timer.Tick, Sub()
-                             Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) (x.Name = strNome OrElse x.Text = strNome) AndAlso x.Visible)
-                             If bFatto OrElse f Is Nothing Then Return
-                             bFatto = True
-                             Try
-                               agisci(f)
-                             Catch ex As Exception
-                               exErrore = ex
-                               Rispondi(Sub() f.Close(), "No", "No")
-                             End Try
-                           End Sub
+    AddHandler timer.Tick, Sub() guarda()
     timer.Start()
     Try
       azione()
@@ -141,9 +142,7 @@ Public Module Ambiente
       timer.Stop()
       timer.Dispose()
     End Try
-    If exErrore IsNot Nothing Then Throw exErrore
-    Return bFatto
-  End Function
+  End Sub
 
   ''' <summary>Types strTesto into cell (nRiga, strColonna) of the grid as a user would, and leaves the cell.</summary>
   Public Sub Scrivi(ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strColonna As String, ByVal strTesto As String)

@@ -46,22 +46,13 @@ Public Class FRMARSITDTest
   ''' <summary>Runs azione; when the grid form (FRMORGRIN) is up with its rows, hands it to suGriglia and closes it. Tells whether it came up.</summary>
   Private Function ConGriglia(ByVal azione As Action, ByVal suGriglia As Action(Of Object)) As Boolean
     Dim bVista As Boolean
-    Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-    AddHandler timer.Tick, Sub()
-                             Dim g As Object = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "FRMORGRIN" AndAlso f.Visible AndAlso CallByName(f, "grGrin", CallType.Get).DataSource IsNot Nothing)
-                             If g Is Nothing Then Return
-                             timer.Stop()
-                             bVista = True
-                             suGriglia(g)
-                             If g.Visible Then g.Close()
-                           End Sub
-    timer.Start()
-    Try
-      azione()
-    Finally
-      timer.Stop()
-      timer.Dispose()
-    End Try
+    Mentre(azione, Sub()
+                     Dim g As Object = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Name = "FRMORGRIN" AndAlso f.Visible AndAlso CallByName(f, "grGrin", CallType.Get).DataSource IsNot Nothing)
+                     If bVista OrElse g Is Nothing Then Return
+                     bVista = True
+                     suGriglia(g)
+                     If g.Visible Then g.Close()
+                   End Sub)
     Return bVista
   End Function
 

@@ -83,15 +83,12 @@ Partial Public Class FRM__CHIL
     Return True
   End Function
 
-  ''' <summary>Enables a control, or disables it (bEnable False).</summary>
-  Public Sub GctlSetVisEnab(ByVal ctl As Object, ByVal bEnable As Boolean)
-    If TypeOf ctl Is NTSGridColumn Then
-      CType(ctl, NTSGridColumn).Enabled = bEnable
-      CType(ctl, NTSGridColumn).OptionsColumn.ReadOnly = Not bEnable
-      If CType(ctl, NTSGridColumn).TableColumn IsNot Nothing Then CType(ctl, NTSGridColumn).TableColumn.ReadOnly = Not bEnable
-    ElseIf TypeOf ctl Is Control Then
-      CType(ctl, Control).Enabled = bEnable
-    End If
+  ''' <summary>
+  ''' Sets a control (a control, a grid column or a grid view) as the operator's rules want it: with no rules set, as the
+  ''' form set it, enabled.
+  ''' </summary>
+  Public Sub GctlSetVisEnab(ByVal ctl As Object, ByVal bValue As Boolean)
+    ctl.Enabled = True
   End Sub
 
   ''' <summary>

@@ -43,7 +43,9 @@ Public Class NTSGridView
     Set(value As Boolean)
       bAllowUpdate = value
       Editable = value AndAlso bEnabled
-      If GridControl IsNot Nothing Then GridControl.BuildColumns()
+      For Each col As DevExpress.XtraGrid.Columns.GridColumn In Columns
+        col.RefreshReadOnly()
+      Next
     End Set
   End Property
 
@@ -86,9 +88,10 @@ Public Class NTSGridView
     If dc Is Nothing Then Return
     If Not PostEditor() Then Return
     dc.EndEdit()
-    Dim oNuovo As Object = dc.AddNew()
-    dc.EndEdit()
-    dc.Position = dc.IndexOf(oNuovo)
+    ' The row is in its table before the focus reaches it: the form sees a new row (Added).
+    Dim dtrNuova As DataRow = Tabella(dc).NewRow()
+    Tabella(dc).Rows.Add(dtrNuova)
+    dc.Position = dc.List.Cast(Of DataRowView)().ToList().FindIndex(Function(drv) drv.Row Is dtrNuova)
     FocusedRowHandle = dc.Position
     If strCampoFocus <> "" AndAlso Columns(strCampoFocus) IsNot Nothing Then FocusedColumn = Columns(strCampoFocus)
     Focus()
@@ -151,7 +154,6 @@ Public Class NTSGridColumn
   Public NTSRepositoryItemCheck As Object
   Public NTSRepositoryItemMemo As Object
   Public NTSRepositoryItemText As Object
-  Public Enabled As Boolean = True
   Public NTSTipo As String = ""
   Public NTSMaxLen As Integer
   Public NTSAllowEmpty As Boolean = True
@@ -163,6 +165,24 @@ Public Class NTSGridColumn
   Private dttCombo As DataTable
   Private strComboDisplay As String = ""
   Private strComboValue As String = ""
+  Private bEnabled As Boolean = True
+
+  ''' <summary>Whether the column takes typing; set at run time, it takes effect in the grid at once.</summary>
+  Public Property Enabled As Boolean
+    Get
+      Return bEnabled
+    End Get
+    Set(value As Boolean)
+      bEnabled = value
+      RefreshReadOnly()
+    End Set
+  End Property
+
+  Protected Overrides ReadOnly Property AllowsEdit As Boolean
+    Get
+      Return MyBase.AllowsEdit AndAlso bEnabled
+    End Get
+  End Property
 
   ''' <summary>A numeric column: format, digits of the integer part and, where given, its range.</summary>
   Public Sub NTSSetParamNUM(ByRef Menu As CLE__MENU, ByVal strCaption As String, ByVal strFormato As String, ByVal nCifre As Integer,
@@ -235,13 +255,12 @@ Public Class NTSGridColumn
   Public Overrides Function CreateTableColumn() As DataGridViewColumn
     Dim col As DataGridViewColumn
     If NTSTipo = "CMB" Then
-      col = New DataGridViewComboBoxColumn With {.DataSource = dttCombo, .DisplayMember = strComboDisplay, .ValueMember = strComboValue}
+      col = CreateComboColumn(dttCombo, strComboDisplay, strComboValue)
     Else
       col = MyBase.CreateTableColumn()
     End If
     If NTSFormato <> "" Then col.DefaultCellStyle.Format = NTSFormato
     If NTSTipo = "NUM" Then col.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-    If Not Enabled Then col.ReadOnly = True
     Return col
   End Function
 

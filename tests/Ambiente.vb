@@ -156,6 +156,17 @@ Public Module Ambiente
     Application.DoEvents()
   End Sub
 
+  ''' <summary>Clicks cell (nRiga, strColonna) of the grid with the mouse, as a user would.</summary>
+  Public Sub Clicca(ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strColonna As String)
+    Dim t As DataGridView = grv.GridControl.Table
+    Dim rct As Rectangle = t.GetCellDisplayRectangle(grv.Columns(strColonna).TableColumn.Index, nRiga, False)
+    Dim e As New MouseEventArgs(MouseButtons.Left, 1, rct.X + rct.Width \ 2, rct.Y + rct.Height \ 2, 0)
+    For Each strEvento As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+      GetType(DataGridView).GetMethod(strEvento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, New Object() {e})
+    Next
+    Application.DoEvents()
+  End Sub
+
   ''' <summary>Presses a key on the form as a user would.</summary>
   Public Sub Premi(ByVal frm As Form, ByVal k As Keys)
     frm.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, New Object() {New KeyEventArgs(k)})

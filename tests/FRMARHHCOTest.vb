@@ -44,6 +44,17 @@ Public Class FRMARHHCOTest
   End Sub
 
   <Fact>
+  Public Sub UnaRigaNuovaLasciataConUnClicSiSalvaEIlFuocoVaSullaRigaCliccata()
+    Premi(frm, Keys.F2)
+    Scrivi(frm.grvHhco, 2, "tb_codhhco", "7")
+    Scrivi(frm.grvHhco, 2, "tb_deshhco", "VERDE")
+    Assert.Single(Rispondi(Sub() Clicca(frm.grvHhco, 0, "tb_deshhco"), "Yes"))
+    Assert.Equal("1=BIANCO,2=NERO,7=VERDE", Codici())
+    Assert.Equal(0, frm.grvHhco.FocusedRowHandle)
+    Assert.Equal(3, frm.grvHhco.RowCount)
+  End Sub
+
+  <Fact>
   Public Sub CancellaConF4TogliLaRigaDopoLaConferma()
     frm.grvHhco.FocusedRowHandle = 1
     Rispondi(Sub() Premi(frm, Keys.F4), "No")

@@ -86,6 +86,9 @@ Public Class TabelleTest
     frm = Avvia("BNARHHSC")
     Dim grv As NTSGridView = Vista("grvHhsc")
     grv.FocusedColumn = grv.Columns("tb_codhhco")
+    ' The user has begun typing in the cell: the pick replaces what was typed.
+    grv.GridControl.Table.BeginEdit(True)
+    grv.GridControl.Table.EditingControl.Text = "1"
     Dim voci As Integer = 0
     Usa(Sub() Premi(frm, Keys.F5), "NTSZOOM",
             Sub(z)
@@ -95,6 +98,7 @@ Public Class TabelleTest
               Premi(z, Keys.Enter)
             End Sub)
     Assert.Equal(2, voci)
+    grv.PostEditor()
     Assert.Equal(2, grv.GetDataRow(0)("tb_codhhco"))
     Assert.Equal("NERO", grv.GetDataRow(0)("xx_codhhco"))
     Usa(Sub() Premi(frm, Keys.F5), "NTSZOOM", Sub(z) Premi(z, Keys.Escape))
@@ -151,6 +155,27 @@ Public Class TabelleTest
     Assert.Equal("Codice gruppo già definito per questo negozio: inserire un diverso codice gruppo", messaggi(2))
     Assert.Equal("5=10.000,6=4.000", Righe("SELECT ne_gruppo, ne_quant FROM valhhne WHERE codditt = 'TEST' ORDER BY 1"))
     Assert.Equal(10D, dRipristinata)
+  End Sub
+
+  <Fact>
+  Public Sub ValoriVariantiBloccanoIlGruppoDelleRigheSalvateEMostranoIlTipo()
+    frm = Avvia("BNARHHNE")
+    Dim strTipo As String = "", bSalvataBloccata, bNuovaBloccata As Boolean, nGruppo As Integer
+    Usa(Sub() Premi(frm, Keys.Control Or Keys.F7), "FRMMGVVAR",
+            Sub(v)
+              Dim grv As NTSGridView = CType(v, FRMMGVVAR).grvVvar
+              strTipo = CStr(grv.GridControl.Table.Rows(0).Cells(grv.Columns("ne_polrio").TableColumn.Index).FormattedValue)
+              bSalvataBloccata = grv.Columns("ne_gruppo").TableColumn.ReadOnly
+              Premi(v, Keys.F2)
+              bNuovaBloccata = grv.Columns("ne_gruppo").TableColumn.ReadOnly
+              Scrivi(grv, 1, "ne_gruppo", "6")
+              nGruppo = CInt(grv.GetDataRow(1)("ne_gruppo"))
+              Rispondi(Sub() v.Close(), "No")
+            End Sub)
+    Assert.Equal("Sottoscorta", strTipo)
+    Assert.True(bSalvataBloccata)
+    Assert.False(bNuovaBloccata)
+    Assert.Equal(6, nGruppo)
   End Sub
 
 End Class

@@ -26,7 +26,7 @@ namespace DevExpress.XtraGrid
 
         public GridControl()
         {
-            Table = new DataGridView
+            Table = new GridTable
             {
                 Dock = DockStyle.Fill,
                 AutoGenerateColumns = false,
@@ -79,6 +79,31 @@ namespace DevExpress.XtraGrid
         {
             BindingSource bs = (BindingSource)sender;
             if (e.ListChangedType != ListChangedType.ItemAdded || Table.Rows.Count == bs.Count) return;
+            // A new row committed while the grid moves its current cell: the rows are read once the move is over.
+            if (((GridTable)Table).MovingCurrentCell) Dopo(() => Rileggi(bs)); else Rileggi(bs);
+        }
+
+        /// <summary>The DataGridView of the grid, which tells whether it is moving its current cell.</summary>
+        private class GridTable : DataGridView
+        {
+            private int moves;
+
+            public bool MovingCurrentCell { get { return moves > 0; } }
+
+            protected override bool SetCurrentCellAddressCore(int columnIndex, int rowIndex, bool setAnchorCellAddress, bool validateCurrentCell, bool throughMouseClick)
+            {
+                moves++;
+                try { return base.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick); }
+                finally { moves--; }
+            }
+        }
+
+        /// <summary>Runs azione once the grid is done with the message it handles (at once where it has no window).</summary>
+        internal void Dopo(Action azione) { if (IsHandleCreated) BeginInvoke(azione); else azione(); }
+
+        /// <summary>Reads the rows again, keeping the focus on the list's position and the current column.</summary>
+        internal void Rileggi(BindingSource bs)
+        {
             int col = Table.CurrentCell == null ? -1 : Table.CurrentCell.ColumnIndex;
             Rilettura = true;
             try
@@ -117,12 +142,12 @@ namespace DevExpress.XtraGrid
                 col.DataPropertyName = c.FieldName;
                 col.HeaderText = c.Caption;
                 col.Width = c.Width > 0 ? c.Width : 75;
-                col.ReadOnly = !c.OptionsColumn.AllowEdit || c.OptionsColumn.ReadOnly || !view.Editable;
                 col.SortMode = DataGridViewColumnSortMode.NotSortable;
                 if (c.AppearanceCell.Options.UseBackColor && !c.AppearanceCell.BackColor.IsEmpty) col.DefaultCellStyle.BackColor = c.AppearanceCell.BackColor;
                 col.DefaultCellStyle.WrapMode = c.AppearanceCell.TextOptions.WordWrap == WordWrap.Wrap ? DataGridViewTriState.True : DataGridViewTriState.False;
                 col.Tag = c;
                 c.TableColumn = col;
+                c.RefreshReadOnly();
                 Table.Columns.Add(col);
             }
         }
@@ -178,6 +203,12 @@ namespace DevExpress.XtraGrid.Columns
         public DataGridViewColumn TableColumn { get; internal set; }
         public int AbsoluteIndex { get { return View == null ? -1 : View.Columns.IndexOf(this); } }
 
+        /// <summary>Whether the column's values may be edited, as far as the column itself goes.</summary>
+        protected virtual bool AllowsEdit { get { return OptionsColumn.AllowEdit && !OptionsColumn.ReadOnly; } }
+
+        /// <summary>The grid's column takes typing where this column and its view allow it.</summary>
+        public void RefreshReadOnly() { if (TableColumn != null) TableColumn.ReadOnly = !AllowsEdit || View == null || !View.Editable; }
+
         /// <summary>The kind of DataGridView column that edits this column's values.</summary>
         public virtual DataGridViewColumn CreateTableColumn()
         {
@@ -187,7 +218,34 @@ namespace DevExpress.XtraGrid.Columns
             items.Columns.Add("Description", typeof(string));
             items.Columns.Add("Value", combo.Items.Count > 0 && combo.Items[0].Value != null ? combo.Items[0].Value.GetType() : typeof(object));
             foreach (var i in combo.Items) items.Rows.Add(i.Description, i.Value);
-            return new DataGridViewComboBoxColumn { DataSource = items, DisplayMember = "Description", ValueMember = "Value" };
+            return CreateComboColumn(items, "Description", "Value");
+        }
+
+        /// <summary>A combo column on the rows of items: it shows their displayMember and stores their valueMember.</summary>
+        protected static DataGridViewColumn CreateComboColumn(DataTable items, string displayMember, string valueMember)
+        {
+            return new DataGridViewComboBoxColumn { CellTemplate = new ComboCell(), DataSource = items, DisplayMember = displayMember, ValueMember = valueMember };
+        }
+
+        /// <summary>A combo cell shows its value by the description of the item that has it, and stores the value of the item chosen.</summary>
+        private class ComboCell : DataGridViewComboBoxCell
+        {
+            protected override object GetFormattedValue(object value, int rowIndex, ref DataGridViewCellStyle cellStyle, TypeConverter valueTypeConverter, TypeConverter formattedValueTypeConverter, DataGridViewDataErrorContexts context)
+            {
+                return base.GetFormattedValue(Item(value, ValueMember, DisplayMember) ?? value, rowIndex, ref cellStyle, valueTypeConverter, formattedValueTypeConverter, context);
+            }
+
+            public override object ParseFormattedValue(object formattedValue, DataGridViewCellStyle cellStyle, TypeConverter formattedValueTypeConverter, TypeConverter valueTypeConverter)
+            {
+                return Item(formattedValue, DisplayMember, ValueMember) ?? base.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter);
+            }
+
+            /// <summary>The member to of the item whose member from is value; null where no item has it.</summary>
+            private object Item(object value, string from, string to)
+            {
+                DataRow r = (DataSource as DataTable)?.Rows.Cast<DataRow>().FirstOrDefault(x => Convert.ToString(x[from]) == Convert.ToString(value));
+                return r?[to];
+            }
         }
     }
 
@@ -262,19 +320,28 @@ namespace DevExpress.XtraGrid.Views.Base
                 int prev = lastRow;
                 if (HasLeaveRowHandlers && RowHasChanges(prev))
                 {
-                    // The row is left only if the handlers allow it: until then the focus stays on it.
+                    // The row is left only if the handlers allow it: until then the focus stays on it. They may ask
+                    // and save, so they run once the grid's own change of its current cell is over.
                     movingBack = true;
                     try { FocusedRowHandle = prev; } finally { movingBack = false; }
-                    RowAllowEventArgs a = new RowAllowEventArgs(prev, true);
-                    BeforeLeaveRow(this, a);
-                    if (!a.Allow) return;
-                    movingBack = true;
-                    try { FocusedRowHandle = Math.Min(now, RowCount - 1); } finally { movingBack = false; }
-                    now = FocusedRowHandle;
+                    g.Dopo(() => LasciaRiga(prev, now));
+                    return;
                 }
                 lastRow = now;
                 FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, now));
             };
+        }
+
+        /// <summary>The focus leaves the changed row prev for row now, where the handlers allow it.</summary>
+        private void LasciaRiga(int prev, int now)
+        {
+            RowAllowEventArgs a = new RowAllowEventArgs(prev, true);
+            BeforeLeaveRow(this, a);
+            if (!a.Allow) return;
+            movingBack = true;
+            try { FocusedRowHandle = Math.Min(now, RowCount - 1); } finally { movingBack = false; }
+            lastRow = FocusedRowHandle;
+            FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, lastRow));
         }
 
         /// <summary>Whether the row holds edits not yet accepted (a new, changed or open row).</summary>
@@ -343,7 +410,15 @@ namespace DevExpress.XtraGrid.Views.Base
             set { if (Table?.CurrentCell != null) Table.CurrentCell.Value = value; }
         }
 
-        public void SetFocusedValue(object value) { if (Table?.CurrentCell != null) Table.CurrentCell.Value = value; }
+        /// <summary>The value into the focused cell; where its editor is open, as typed there, and the edit ends.</summary>
+        public void SetFocusedValue(object value)
+        {
+            if (Table?.CurrentCell == null) return;
+            if (!Table.IsCurrentCellInEditMode) { Table.CurrentCell.Value = value; return; }
+            Table.EditingControl.Text = Convert.ToString(value);
+            Table.NotifyCurrentCellDirty(true);
+            Table.EndEdit();
+        }
 
         /// <summary>Ends the cell edit, handing the typed value to the data row.</summary>
         public bool PostEditor() { return Table == null || !Table.IsCurrentCellInEditMode || Table.EndEdit(); }

@@ -9,7 +9,9 @@ Partial Public Class CLD__BASE
 
   ''' <summary>
   ''' Runs a query and hands back a DataSet with its rows in the table strNomeTabella, with the columns' lengths
-  ''' and the keys of the table read. Given a DataSet, the rows go into its table of that name.
+  ''' read. Given a DataSet, the rows go into its table of that name, where rows read again take the place of the
+  ''' same rows by the table's key. The key is then let go, so that Select hands the rows back in the order they stand
+  ''' in the table, as the grids show them (a new row last); a duplicate code is left to the database's key on save.
   ''' </summary>
   Public Overridable Function OpenRecordset(ByVal strSQL As String, Optional ByVal dbTipo As CLE__APP.DBTIPO = CLE__APP.DBTIPO.DBAZI,
                                             Optional ByVal strNomeTabella As String = "", Optional ByRef ds As DataSet = Nothing,
@@ -20,6 +22,7 @@ Partial Public Class CLD__BASE
         da.MissingSchemaAction = MissingSchemaAction.AddWithKey
         If ds Is Nothing Then ds = New DataSet
         da.Fill(ds, strNomeTabella)
+        ds.Tables(strNomeTabella).PrimaryKey = Nothing
       End Using
     End Using
     Return ds

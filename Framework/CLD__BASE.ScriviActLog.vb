@@ -22,7 +22,7 @@ Partial Public Class CLD__BASE
       Return ""
     Catch ex As Exception
       If bThrow Then Throw
-      Return oApp.Tr(Me, 0, "Log attività non scritto: ") & ex.Message
+      Return oApp.Tr(Me, 639329195990675000, "Log attività non scritto: ") & ex.Message
     End Try
   End Function
 

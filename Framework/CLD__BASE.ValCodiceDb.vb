@@ -17,7 +17,7 @@ Partial Public Class CLD__BASE
     dttOut = OpenRecordset("SELECT * FROM " & c(0) & " WHERE codditt = @ditta AND " & c(1) & " = @codice", CLE__APP.DBTIPO.DBAZI, strTabella, Nothing,
                            New Dictionary(Of String, Object) From {{"@ditta", strDitta}, {"@codice", oCodice}}).Tables(strTabella)
     If dttOut.Rows.Count = 0 Then
-      strDescr = oApp.Tr(Me, 0, "Codice |" & strCodice & "| non trovato in |" & strTabella & "|")
+      strDescr = oApp.Tr(Me, 639329195989112500, "Codice |" & strCodice & "| non trovato in |" & strTabella & "|")
       Return False
     End If
     strDescr = If(dttOut.Columns.Contains(c(2)), NTSCStr(dttOut.Rows(0)(c(2))), "")

@@ -64,7 +64,8 @@ Partial Public Class CLD__BASE
 
   ''' <summary>
   ''' Writes back the added, changed and deleted rows of a table of the database; when strActLog is "-1" it
-  ''' also notes the save in the activity log. True when all were written.
+  ''' also notes the save in the activity log. True when all were written. A row whose key the database already
+  ''' holds is refused, with a message for the user.
   ''' </summary>
   Public Overridable Function ScriviTabellaSemplice(ByVal strDitta As String, ByVal strTabella As String, ByRef dtt As DataTable,
                                                     ByVal strActLog As String, ByVal strActLogProg As String, ByVal strActLogNomOggLog As String,
@@ -75,7 +76,11 @@ Partial Public Class CLD__BASE
       Using da As New MySqlDataAdapter("SELECT * FROM " & strTabella.ToLowerInvariant(), cn)
         Using cb As New MySqlCommandBuilder(da)
           cb.ConflictOption = ConflictOption.OverwriteChanges
-          da.Update(dtt)
+          Try
+            da.Update(dtt)
+          Catch ex As MySqlException When ex.ErrorCode = MySqlErrorCode.DuplicateKeyEntry
+            Throw New NTSException(oApp.Tr(Me, 639329195992237500, "Il codice inserito è già presente: la riga non è stata salvata"))
+          End Try
         End Using
       End Using
     End Using

@@ -71,8 +71,9 @@ Public Class CLE__APP
   End Function
 
   ''' <summary>
-  ''' The text in the operator's language: message lId of the translation file of oCaller's assembly, or
-  ''' strText where there is none (id 0: the framework's own texts). Parts between | are values put into
+  ''' The text in the operator's language: message lId of the translation file of oCaller's assembly
+  ''' (ASSEMBLY_LANGUAGE.int: SytaVan_EN.int for the framework's own messages), or
+  ''' strText where there is none (always with id 0). Parts between | are values put into
   ''' the text: the markers are taken out.
   ''' </summary>
   Public Function Tr(ByRef oCaller As Object, ByVal lId As Long, ByVal strText As String) As String

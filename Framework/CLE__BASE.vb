@@ -44,7 +44,7 @@ Partial Public Class CLE__BASE
     Else
       Dim oDal As Object = Nothing, strErr As String = ""
       If Not NTSIstanziaDll(oApp.ServerDir, oApp.NetDir, Me.GetType().Name, strNomeDal, oDal, strErr, bRemoting, strRemoteServer, strRemotePort) Then
-        Throw New NTSException(oApp.Tr(Me, 0, "ERRORE in fase di creazione Entity:" & vbCrLf & "|" & strErr & "|"))
+        Throw New NTSException(oApp.Tr(Me, 639329195987550000, "ERRORE in fase di creazione Entity:" & vbCrLf & "|" & strErr & "|"))
       End If
       ocldBase = CType(oDal, CLD__BASE)
     End If

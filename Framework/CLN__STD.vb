@@ -21,7 +21,7 @@ Partial Public Module CLN__STD
       strErr = ""
       oObj = Nothing
       If strDllName Is Nothing OrElse strDllName.Length < 3 Then
-        strErr = "Invalid DLL name '" & strDllName & "'"
+        strErr = "Nome di DLL non valido '" & strDllName & "'"
         Return False
       End If
       Dim strKind As String = strDllName.Substring(0, 2).ToUpperInvariant()
@@ -32,7 +32,7 @@ Partial Public Module CLN__STD
         Case "BE" : strPrefix = "CLE" : strCustDll = "BF" & strRest : strCustPrefix = "CLF"
         Case "BD" : strPrefix = "CLD" : strCustDll = "" : strCustPrefix = ""
         Case Else
-          strErr = "Unknown kind of DLL '" & strDllName & "'"
+          strErr = "Tipo di DLL sconosciuto '" & strDllName & "'"
           Return False
       End Select
       Dim strDir As String = If(String.IsNullOrEmpty(strNetDir), AppDomain.CurrentDomain.BaseDirectory, strNetDir)
@@ -45,12 +45,12 @@ Partial Public Module CLN__STD
       End If
       Dim strPath As String = Path.Combine(strDir, strDllName & ".dll")
       If Not File.Exists(strPath) Then
-        strErr = "File not found: " & strPath
+        strErr = "File non trovato: " & strPath
         Return False
       End If
       oObj = CreateFromAssembly(strPath, strPrefix & strRest)
       If oObj Is Nothing Then
-        strErr = "Class " & strPrefix & strRest & " not found in " & strPath
+        strErr = "Classe " & strPrefix & strRest & " non trovata in " & strPath
         Return False
       End If
       Return True

@@ -78,8 +78,25 @@ Partial Public Class FRM__CHIL
   Public Sub GctlApplicaDefaultValue(ByVal bSoloVuoti As Boolean)
   End Sub
 
-  ''' <summary>Whether every control's value passes its check; False after telling the user which one does not.</summary>
+  ''' <summary>
+  ''' Whether the rows to save (new or changed) of the form's grids hold what their shown columns take (NTSValida: a
+  ''' mandatory text is not empty, a number is within its range); False after telling the user which column does not.
+  ''' </summary>
   Public Function GctlControllaOutNotEqual() As Boolean
+    For Each g As NTSGrid In TuttiIControlli(Me).OfType(Of NTSGrid)()
+      Dim grv As NTSGridView = TryCast(g.MainView, NTSGridView)
+      If grv Is Nothing Then Continue For
+      For i As Integer = 0 To grv.RowCount - 1
+        Dim dtr As DataRow = grv.GetDataRow(i)
+        If dtr Is Nothing OrElse (dtr.RowState <> DataRowState.Added AndAlso dtr.RowState <> DataRowState.Modified) Then Continue For
+        For Each col As NTSGridColumn In grv.Columns.OfType(Of NTSGridColumn)().Where(Function(c) c.Visible AndAlso dtr.Table.Columns.Contains(If(c.FieldName, "")))
+          Dim strMess As String = col.NTSValida(NTSCStr(dtr(col.FieldName)))
+          If strMess = "" Then Continue For
+          oApp.MsgBoxErr(strMess)
+          Return False
+        Next
+      Next
+    Next
     Return True
   End Function
 
@@ -130,7 +147,7 @@ Partial Public Class FRM__CHIL
   ''' <summary>Creates the form named strForm from this form's own assembly, handed what this form has.</summary>
   Public Function NTSNewFormModal(ByVal strForm As String) As Form
     Dim t As Type = Me.GetType().Assembly.GetTypes().FirstOrDefault(Function(x) String.Equals(x.Name, strForm, StringComparison.OrdinalIgnoreCase))
-    If t Is Nothing Then Throw New NTSException(oApp.Tr(Me, 0, "Form |" & strForm & "| non trovato"))
+    If t Is Nothing Then Throw New NTSException(oApp.Tr(Me, 639329195985987500, "Form |" & strForm & "| non trovato"))
     Dim frm As Form = CType(Activator.CreateInstance(t), Form)
     Dim child As FRM__CHIL = TryCast(frm, FRM__CHIL)
     If child IsNot Nothing Then

@@ -104,13 +104,13 @@ Public Class NTSGridView
     Dim dtt As DataTable = Tabella(dc)
     If Not bRecordIsChanged AndAlso (dtt Is Nothing OrElse Not dtt.Rows.Cast(Of DataRow)().Any(AddressOf RowDiffers)) Then Return DialogResult.Abort
     If bSalvaSenzaChiedere OrElse (oMenu IsNot Nothing AndAlso oMenu.App.Batch) Then Return DialogResult.Yes
-    Return MessageBox.Show(oMenu.App.Tr(Me, 0, "Salvare le modifiche apportate?"), NTSTitolo, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+    Return MessageBox.Show(oMenu.App.Tr(Me, 639329195981300000, "Salvare le modifiche apportate?"), NTSTitolo, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
   End Function
 
   ''' <summary>Deletes the current row, after asking (bChiedi). True when it was deleted.</summary>
   Public Function NTSDeleteRigaCorrente(ByVal dc As BindingSource, ByVal bChiedi As Boolean, Optional ByRef dtrCancellata As DataRow = Nothing) As Boolean
     If Not NTSAllowDelete OrElse dc.Current Is Nothing Then Return False
-    If bChiedi AndAlso oMenu IsNot Nothing AndAlso oMenu.App.MsgBoxInfoYesNo_DefNo(oMenu.App.Tr(Me, 0, "Cancellare la riga corrente?")) <> DialogResult.Yes Then Return False
+    If bChiedi AndAlso oMenu IsNot Nothing AndAlso oMenu.App.MsgBoxInfoYesNo_DefNo(oMenu.App.Tr(Me, 639329195982862500, "Cancellare la riga corrente?")) <> DialogResult.Yes Then Return False
     Table.CancelEdit()
     dtrCancellata = CType(dc.Current, DataRowView).Row
     dc.RemoveCurrent()
@@ -120,7 +120,7 @@ Public Class NTSGridView
   ''' <summary>Asks (bChiedi) whether to undo the changes of the current row; True to go on and undo them.</summary>
   Public Function NTSRipristinaRigaCorrenteBefore(ByVal dc As BindingSource, ByVal bChiedi As Boolean) As Boolean
     If dc.Current Is Nothing Then Return False
-    If bChiedi AndAlso oMenu IsNot Nothing AndAlso oMenu.App.MsgBoxInfoYesNo_DefNo(oMenu.App.Tr(Me, 0, "Annullare le modifiche della riga corrente?")) <> DialogResult.Yes Then Return False
+    If bChiedi AndAlso oMenu IsNot Nothing AndAlso oMenu.App.MsgBoxInfoYesNo_DefNo(oMenu.App.Tr(Me, 639329195984425000, "Annullare le modifiche della riga corrente?")) <> DialogResult.Yes Then Return False
     Table.CancelEdit()
     dc.CancelEdit()
     Return True

@@ -39,7 +39,7 @@ Public Module Program
     If Not NTSIstanziaDll(oApp.ServerDir, oApp.NetDir, "SytaVan", strProgramma, oForm, strErr, False) Then Return False
     Dim oParam As New CLE__CLDP With {.strParam = strParam}
     If Not CBool(oForm.Init(oMenu, oParam, "")) Then
-      strErr = "Init of " & strProgramma & " failed"
+      strErr = "Inizializzazione di " & strProgramma & " non riuscita"
       Return False
     End If
     frm = CType(oForm, Form)

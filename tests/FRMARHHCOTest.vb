@@ -91,4 +91,29 @@ Public Class FRMARHHCOTest
     Assert.Equal(1, frm.grvHhco.GetDataRow(0)("tb_codhhco"))
   End Sub
 
+  <Fact>
+  Public Sub NoAllaDomandaAnnullaLaRigaCambiataELaNuovaConCodiceZero()
+    Scrivi(frm.grvHhco, 0, "tb_codhhco", "43")
+    Rispondi(Sub() frm.grvHhco.FocusedRowHandle = 1, "No")
+    Assert.Equal(1, frm.grvHhco.GetDataRow(0)("tb_codhhco"))
+    Premi(frm, Keys.F2)
+    Rispondi(Sub() Premi(frm, Keys.F9), "No")
+    Assert.Equal(2, frm.grvHhco.RowCount)
+    Assert.Null(frm.dsHhco.GetChanges())
+  End Sub
+
+  <Fact>
+  Public Sub UnColoreSenzaDescrizioneNonSiSalva()
+    Premi(frm, Keys.F2)
+    Assert.Equal("Descrizione: il valore è obbligatorio", Rispondi(Sub() Premi(frm, Keys.F9), "Yes", "OK")(1))
+    Assert.Equal("1=BIANCO,2=NERO", Codici())
+  End Sub
+
+  <Fact>
+  Public Sub UnCodiceGiaPresenteNonSiSalva()
+    Scrivi(frm.grvHhco, 1, "tb_codhhco", "1")
+    Assert.Equal("Il codice inserito è già presente: la riga non è stata salvata", Rispondi(Sub() Premi(frm, Keys.F9), "Yes", "OK")(1))
+    Assert.Equal("1=BIANCO,2=NERO", Codici())
+  End Sub
+
 End Class

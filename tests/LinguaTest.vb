@@ -51,4 +51,12 @@ Public Class LinguaTest
     Assert.Equal("Nuovo", frm.tlbNuovo.Caption)
   End Sub
 
+  <Fact>
+  Public Sub LaDomandaDellaGrigliaSiTraduceColFileDelFramework()
+    File.WriteAllLines(Path.Combine(oApp.LinguaDir, "SytaVan_EN.int"), {"639329195981300000=Save the changes?"})
+    Apri()
+    Premi(frm, Keys.F2)
+    Assert.Equal({"Save the changes?"}, Rispondi(Sub() Premi(frm, Keys.F9), "No"))
+  End Sub
+
 End Class

@@ -153,4 +153,27 @@ Public Class TabelleTest
     Assert.Equal(10D, dRipristinata)
   End Sub
 
+  <Fact>
+  Public Sub SottoColoreDelColoreInesistente0NonSiSalva()
+    frm = Avvia("BNARHHSC")
+    Dim grv As NTSGridView = Vista("grvHhsc")
+    Premi(frm, Keys.F2)
+    Scrivi(grv, 2, "tb_deshhsc", "FUMO")
+    Assert.Equal("Descr. Colore: il valore è obbligatorio", Rispondi(Sub() Premi(frm, Keys.F9), "Yes", "OK")(1))
+    Assert.Equal("101,203", Righe("SELECT tb_codhhsc FROM tabhhsc WHERE codditt = 'TEST' ORDER BY 1"))
+  End Sub
+
+  <Fact>
+  Public Sub ValoriVariantiNoInUscitaTolgonoLaRigaNuova()
+    frm = Avvia("BNARHHNE")
+    Usa(Sub() Premi(frm, Keys.Control Or Keys.F7), "FRMMGVVAR",
+            Sub(v)
+              Premi(v, Keys.F2)
+              Scrivi(CType(v, FRMMGVVAR).grvVvar, 1, "ne_quant", "4")
+              Rispondi(Sub() CType(v, FRMMGVVAR).tlbEsci.PerformClick(), "No")
+              Assert.False(v.Visible)
+            End Sub)
+    Assert.Equal(1, CType(frm, FRMARHHNE).oCleTvar.dsVvarShared.Tables("VALHHNE").Rows.Count)
+  End Sub
+
 End Class

@@ -8,12 +8,13 @@ Public Class CLECXLAVQTest
   Private ReadOnly dtData As Date = Date.Today.AddDays(-1)
 
   Public Sub New()
-    For Each strTab As String In {"lavmano", "organig", "tabcope", "tabcena"}
+    For Each strTab As String In {"lavmano", "organig", "tabcope", "tabcena", "anagra"}
       Esegui("DELETE FROM " & strTab & " WHERE codditt = 'TEST'")
     Next
     Esegui("INSERT INTO organig VALUES ('TEST', 'test', 7)")
     Esegui("INSERT INTO tabcope VALUES ('TEST', 7, 'ROSSI', 3, 30, 10)")
     Esegui("INSERT INTO tabcena VALUES ('TEST', 10, 'NEGOZI'), ('TEST', 20, 'SEDE')")
+    Esegui("INSERT INTO anagra (codditt, an_conto, an_descr1) VALUES ('TEST', 4010001, 'BIANCHI SRL')")
     Dim o As Object = Nothing, strErr As String = ""
     Assert.True(NTSIstanziaDll("", NuovaApp().NetDir, "TEST", "BECXLAVQ", o, strErr, False), strErr)
     oCle = CType(o, CLECXLAVQ)
@@ -49,6 +50,7 @@ Public Class CLECXLAVQTest
     Dim righe = Leggi("SELECT lcm_codcaca, lcm_quanthhmm, lcm_codcena, lcm_codcenad, lcm_importoda FROM lavmano WHERE codditt = 'TEST' ORDER BY lcm_progr")
     Assert.Equal({"1 2.30 20 0 0.00", "1044 2.30 10 20 75.00"},
                  righe.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(v) Convert.ToString(v, CultureInfo.InvariantCulture)))))
+    Assert.Contains("CLIENTE: 4010001 - BIANCHI SRL;", CStr(Leggi("SELECT lcm_note FROM lavmano WHERE codditt = 'TEST' AND lcm_codcaca = 1044").Rows(0)(0)))
   End Sub
 
   <Fact>

@@ -58,7 +58,7 @@ Public Class FRMARSITDTest
 
   ''' <summary>Report su griglia (F11) and then Genera Fatture (F8) on the grid, not looking at the log.</summary>
   Private Function Genera() As List(Of String)
-    Return Rispondi(Sub() ConGriglia(Sub() Premi(frm, Keys.F11), Sub(g) Premi(g, Keys.F8)), "OK", "Yes", "No", "OK")
+    Return Rispondi(Sub() ConGriglia(Sub() Premi(frm, Keys.F11), Sub(g) Premi(g, Keys.F8)), "Yes", "No", "OK")
   End Function
 
   Private Function Righe(ByVal strSQL As String) As String
@@ -75,7 +75,8 @@ Public Class FRMARSITDTest
                                               bVisibile93 = g.grvGrin.Columns("tt_n93esist").Visible
                                               strRighe = String.Join(",", Enumerable.Range(0, g.grvGrin.RowCount).Select(Function(i) g.grvGrin.GetDataRow(i)).
                                                                      Select(Function(r) r!tt_codart & "=" & CInt(r!tt_n91esist) & "+" & CInt(r!tt_n92esist)).OrderBy(Function(x) x))
-                                            End Sub), "OK")
+                                            End Sub))
+    Assert.Empty(domande)
     Assert.Equal("LAGO", strCaption91)
     Assert.Equal("MONTE", strCaption92)
     Assert.False(bVisibile93)
@@ -85,7 +86,7 @@ Public Class FRMARSITDTest
 
   <Fact>
   Public Sub ConRigheGiaPresentiChiedeSeTenerleEConNoRiapreLaSessione()
-    Rispondi(Sub() ConGriglia(Sub() Premi(frm, Keys.F11), Sub(g) Return), "OK")
+    Rispondi(Sub() ConGriglia(Sub() Premi(frm, Keys.F11), Sub(g) Return))
     frm.edGruppo.Text = "8"
     Dim strGruppo As String = ""
     Dim domande = Rispondi(Sub() ConGriglia(Sub() Premi(frm, Keys.F11), Sub(g) strGruppo = g.lbCodGruppo.Text), "No", "OK")
@@ -97,11 +98,11 @@ Public Class FRMARSITDTest
   <Fact>
   Public Sub GeneraFattureFaUnaFatturaPerNegozioESegnaIMovimenti()
     Dim domande = Genera()
-    Assert.Equal({"Generare le fatture ai punti vendita con i dati presenti in griglia?", "Esistono dei messaggi nel file di log. Visualizzare il file?", "Elaborazione completata."}, domande.Skip(1))
-    Assert.Equal("A/" & nAnno & "/1/9101/1/2/,A/" & nAnno & "/2/9102/3/1/V",
-                 Righe("SELECT tm_tipork, tm_anno, tm_numdoc, tm_conto, tm_codpaga, tm_listino, tm_acuradi FROM testmag WHERE codditt = 'SITD' ORDER BY tm_numdoc"))
-    Assert.Equal("1/1/MAGLIA/2.000/10.0000/5.00,2/1/MAGLIA/1.000/10.0000/0.00,2/2/PANTA/3.000/50.0000/0.00",
-                 Righe("SELECT mm_numdoc, mm_riga, mm_codart, CAST(mm_quant AS CHAR), CAST(mm_prezzo AS CHAR), CAST(mm_scont1 AS CHAR) FROM movmag WHERE codditt = 'SITD' ORDER BY mm_numdoc, mm_riga"))
+    Assert.Equal({"Generare le fatture ai punti vendita con i dati presenti in griglia?", "Esistono dei messaggi nel file di log. Visualizzare il file?", "Elaborazione completata."}, domande)
+    Assert.Equal("A/" & nAnno & "/1/9101/1/2//19.00,A/" & nAnno & "/2/9102/3/1/V/160.00",
+                 Righe("SELECT tm_tipork, tm_anno, tm_numdoc, tm_conto, tm_codpaga, tm_listino, tm_acuradi, CAST(tm_totdoc AS CHAR) FROM testmag WHERE codditt = 'SITD' ORDER BY tm_numdoc"))
+    Assert.Equal("1/1/MAGLIA/2.000/10.0000/5.00/19.00,2/1/MAGLIA/1.000/10.0000/0.00/10.00,2/2/PANTA/3.000/50.0000/0.00/150.00",
+                 Righe("SELECT mm_numdoc, mm_riga, mm_codart, CAST(mm_quant AS CHAR), CAST(mm_prezzo AS CHAR), CAST(mm_scont1 AS CHAR), CAST(mm_valore AS CHAR) FROM movmag WHERE codditt = 'SITD' ORDER BY mm_numdoc, mm_riga"))
     Assert.Equal("1/1/1,1/2/1,2/1/2,2/2/2", Righe("SELECT mm_numdoc, mm_riga, mm_numdocfat FROM hhmovmagfat WHERE codditt = 'SITD' ORDER BY 1, 2"))
     Assert.Equal("0.000/0.000", Righe("SELECT CAST(SUM(tt_n91esist) AS CHAR), CAST(SUM(tt_n92esist) AS CHAR) FROM hhttfatturazione WHERE codditt = 'SITD'"))
     Assert.Equal("2", Righe("SELECT tb_numprog FROM tabnuma WHERE codditt = 'SITD'"))
@@ -130,7 +131,7 @@ Public Class FRMARSITDTest
     Genera()
     Esegui("INSERT INTO hhmovmag (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga, mm_codnegozio, mm_datdoc, mm_codart, mm_quant, mm_codiva, mm_prezzo) VALUES " &
            "('SITD', 'S', 2031, ' ', 4, 1, 91, '2031-04-01', 'MAGLIA', 4, 22, 10)")
-    Dim domande = Rispondi(Sub() ConGriglia(Sub() Premi(frm, Keys.F11), Sub(g) Premi(g, Keys.F8)), "Yes", "OK", "Yes", "No", "OK")
+    Dim domande = Rispondi(Sub() ConGriglia(Sub() Premi(frm, Keys.F11), Sub(g) Premi(g, Keys.F8)), "Yes", "Yes", "No", "OK")
     Assert.Equal("3/MAGLIA/4.000", Righe("SELECT mm_numdoc, mm_codart, CAST(mm_quant AS CHAR) FROM movmag WHERE codditt = 'SITD' AND mm_numdoc > 2"))
     Dim messaggi = Rispondi(Sub() Premi(frm, Keys.F11), "Yes", "OK", "OK")
     Assert.Equal("Non ci sono quantità da fatturare con i parametri selezionati." & vbCrLf, messaggi.Last())

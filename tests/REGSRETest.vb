@@ -129,4 +129,13 @@ Public Class REGSRETest
     Assert.Equal(0, frm.grvRighe.RowCount)
   End Sub
 
+  <Fact>
+  Public Sub UnArticoloInesistenteERifiutatoELoScontrinoSiChiude()
+    Assert.Equal({"Codice NOPE99 non trovato in ARTICO"}, Rispondi(Sub() Articolo("NOPE99"), "OK"))
+    Assert.Equal(0, frm.grvRighe.RowCount)
+    Articolo("REGSCIARPA")
+    frm.cmdChiudi.PerformClick()
+    Assert.Equal("PLUD,CODE[REGSCIARPA        ],n03,P1000,q1,:SCIARPA             ;", File.ReadAllLines(strFile)(0))
+  End Sub
+
 End Class

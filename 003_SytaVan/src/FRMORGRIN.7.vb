@@ -76,10 +76,10 @@ Partial Public Class FRMORGRIN
       End Try
 
       ' From here on, the first failure stops the remaining icons from loading and is logged.
-      tlbSalva.Glyph = Image.FromFile(oApp.ChildImageDir & "\save.gif")
-      tlbCancella.Glyph = Image.FromFile(oApp.ChildImageDir & "\delete.gif")
-      tlbRipristina.Glyph = Image.FromFile(oApp.ChildImageDir & "\restore.gif")
-      tlbElabora.Glyph = Image.FromFile(oApp.ChildImageDir & "\elabora.gif")
+      tlbSalva.Glyph = Image.FromFile(IO.Path.Combine(oApp.ChildImageDir, "save.gif"))
+      tlbCancella.Glyph = Image.FromFile(IO.Path.Combine(oApp.ChildImageDir, "delete.gif"))
+      tlbRipristina.Glyph = Image.FromFile(IO.Path.Combine(oApp.ChildImageDir, "restore.gif"))
+      tlbElabora.Glyph = Image.FromFile(IO.Path.Combine(oApp.ChildImageDir, "elabora.gif"))
 
     Catch e As Exception
       Dim Errore As String

@@ -68,8 +68,9 @@ Partial Public Class CLEMGDOCU
   End Function
 
   ''' <summary>
-  ''' Works out each row's value (quantity by price: the price with VAT where the head says so, et_scorpo "S") and the
-  ''' document's total; with bCalcolaColli also its total of packages.
+  ''' Works out each row's value (quantity by price, the price with VAT where the head says so, et_scorpo "S", less the
+  ''' row's discounts ec_scont1 and ec_scont2 one after the other) and the document's total; with bCalcolaColli also its
+  ''' total of packages. SalvaDocumento runs it.
   ''' </summary>
   Public Overridable Function CalcolaTotali() As Boolean
     Dim dtrET As DataRow = dttET.Rows(0)
@@ -77,7 +78,8 @@ Partial Public Class CLEMGDOCU
     Dim dColli As Decimal = 0
     For Each dtr As DataRow In dttEC.Rows
       If dtr.RowState = DataRowState.Deleted Then Continue For
-      dtr!ec_valore = ArrDbl(NTSCDec(dtr!ec_quant) * NTSCDec(If(NTSCStr(dtrET!et_scorpo) = "S", dtr!ec_preziva, dtr!ec_prezzo)), 2)
+      dtr!ec_valore = ArrDbl(NTSCDec(dtr!ec_quant) * NTSCDec(If(NTSCStr(dtrET!et_scorpo) = "S", dtr!ec_preziva, dtr!ec_prezzo)) *
+                             (100 - NTSCDec(dtr!ec_scont1)) / 100 * (100 - NTSCDec(dtr!ec_scont2)) / 100, 2)
       dTotale += NTSCDec(dtr!ec_valore)
       dColli += NTSCDec(dtr!ec_colli)
     Next

@@ -164,7 +164,8 @@ Partial Public Class CLEMGDOCU
   End Function
 
   ''' <summary>
-  ''' Writes the document: its head (when new or changed) into TESTMAG and its rows into MOVMAG. A new one takes the
+  ''' Writes the document: the rows' values and the totals worked out (CalcolaTotali), its head (when new or changed) into
+  ''' TESTMAG and its rows into MOVMAG. A new one takes the
   ''' number that LegNuma gives (or, with bProgrCambiato, the one chosen) and moves the numbering counter on. With
   ''' strAvvisa "S" a message tells that it was saved.
   ''' </summary>
@@ -172,6 +173,7 @@ Partial Public Class CLEMGDOCU
     Try
       If dttET.Rows.Count = 0 Then Return False
       Dim dtrET As DataRow = dttET.Rows(0)
+      CalcolaTotali()
       Dim strTipork As String = NTSCStr(dtrET!et_tipork)
       Dim nAnno As Integer = NTSCInt(dtrET!et_anno)
       Dim strSerie As String = NTSCStr(dtrET!et_serie)

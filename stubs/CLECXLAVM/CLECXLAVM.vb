@@ -133,6 +133,13 @@ Public Class CLECXLAVM
     If Not CheckData(NTSCDate(e.ProposedValue)) Then e.ProposedValue = e.Row(e.Column.ColumnName)
   End Sub
 
+  ''' <summary>The client of a row: its name (ANAGRA) into xx_codcli; none where there is no such client.</summary>
+  Public Overridable Sub BeforeColUpdate_lcm_codcli(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
+    Dim strDescr As String = ""
+    If Not ocldBase.ValCodiceDb(NTSCStr(e.ProposedValue), strDittaCorrente, "ANAGRA", "N", strDescr) Then strDescr = ""
+    e.Row("xx_codcli") = strDescr
+  End Sub
+
   ''' <summary>The hours in hh.mm also as hours (lcm_quantda): 2.30 is 2.5.</summary>
   Public Overridable Sub AfterColUpdate_lcm_quanthhmm(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
     e.Row("lcm_quantda") = Math.Round(Minuti(NTSCDec(e.Row("lcm_quanthhmm"))) / 60D, 4)

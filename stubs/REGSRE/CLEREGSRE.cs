@@ -119,7 +119,10 @@ namespace SytaVan
             return CLN__STD.NTSCInt(Conversion.Val(oCldGsre.GetSettingBusDitt(strDittaCorrente, "Bsregsre", "Opzioni", oApp.User.Nome, strNome, strDefault, " ", strDefault)));
         }
 
-        /// <summary>An article entering a row that had none makes it a new row of the receipt; a changed quantity, price or discount gives its values again.</summary>
+        /// <summary>
+        /// An article entering a row that had none makes it a new row of the receipt; an article refused (AfterColUpdate_CORPO_ec_codart
+        /// False) gives the row back the one it had; a changed quantity, price or discount gives its values again.
+        /// </summary>
         private void CorpoColumnChanged(object sender, DataColumnChangeEventArgs e)
         {
             if (bInValidazArtico) return;
@@ -127,7 +130,8 @@ namespace SytaVan
             {
                 if (CLN__STD.NTSCStr(e.ProposedValue).Trim() == "") return;
                 if (CLN__STD.NTSCInt(e.Row["ec_riga"]) == 0) CorpoOnAddNewRow(sender, e);
-                AfterColUpdate_CORPO_ec_codart(sender, e);
+                if (!AfterColUpdate_CORPO_ec_codart(sender, e))
+                    e.Row["ec_codart"] = e.Row.HasVersion(DataRowVersion.Current) ? e.Row["ec_codart", DataRowVersion.Current] : "";
             }
             else if (ColonneValori.Contains(e.Column.ColumnName))
                 SettaValoriRiga(e.Row);

@@ -167,7 +167,10 @@ namespace SytaVan
             if (c != Color.Transparent && !c.IsEmpty) e.CellStyle.BackColor = c;
         }
 
-        /// <summary>Enter in edCodart: the article goes into the current row where it has none yet, else into a new row.</summary>
+        /// <summary>
+        /// Enter in edCodart: the article goes into the current row where it has none yet, else into a new row, which joins
+        /// the receipt (RecordSalva) only when the entity takes the article and then has the focus.
+        /// </summary>
         public virtual void edCodart_KeyDown(object sender, KeyEventArgs e)
         {
             if (e.KeyCode != Keys.Enter || edCodart.Text.Trim() == "") return;
@@ -176,13 +179,15 @@ namespace SytaVan
             try
             {
                 DataRow dtr = grvRighe.NTSGetCurrentDataRow();
+                DataRowView drvNuova = null;
                 if (dtr == null || CLN__STD.NTSCStr(dtr["ec_codart"]).Trim() != "")
                 {
-                    grvRighe.NTSNuovo("");
-                    dtr = grvRighe.NTSGetCurrentDataRow();
+                    drvNuova = (DataRowView)dcCorpo.AddNew();
+                    dtr = drvNuova.Row;
                 }
                 dtr["ec_codart"] = edCodart.Text.Trim();
                 if (!oCleGsre.RecordSalva(dcCorpo.Position, false, ref dtr)) return;
+                if (drvNuova != null) grvRighe.FocusedRowHandle = dcCorpo.IndexOf(drvNuova);
                 edCodart.Text = "";
                 AggiornaValoriCampi();
                 grvRighe.RefreshData();

@@ -27,7 +27,7 @@ Public Class LinguaTest
 
   <Fact>
   Public Sub ConIlFileTitoloBottoneEMessaggioSonoTradotti()
-    Apri("FRMARHHCO.Me=COLOURS", "FRMARHHCO.tlbNuovo=New", "128490899410854000=Code")
+    Apri("FRMARHHCO.Me=COLOURS", "FRMARHHCO._tlbNuovo=New", "128490899410854000=Code")
     Assert.Equal("COLOURS", frm.Text)
     Assert.Equal("New", frm.tlbNuovo.Drawn.Text)
     Assert.Equal("New (F2)", frm.tlbNuovo.Hint)

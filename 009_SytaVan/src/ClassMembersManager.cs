@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
 using System.Reflection;
-using System.Runtime.CompilerServices;
 using DevExpress.XtraEditors;
 using DevExpress.XtraEditors.Repository;
 using System.Data;
@@ -140,13 +139,9 @@ namespace SytaVan
 
             foreach (FieldInfo fieldInfo in fldInfoArray)
             {
-                // a control declared WithEvents is held in a field named after its property (_name)
-                AccessedThroughPropertyAttribute atp = (AccessedThroughPropertyAttribute)Attribute.GetCustomAttribute(fieldInfo, typeof(AccessedThroughPropertyAttribute));
-                string fieldName = atp != null ? atp.PropertyName : fieldInfo.Name;
-
-                if (pairsDict.ContainsKey(fieldName))
+                if (pairsDict.ContainsKey(fieldInfo.Name))
                 {
-                    translatedText = pairsDict[fieldName];
+                    translatedText = pairsDict[fieldInfo.Name];
 
                     if (fieldInfo.FieldType.IsSubclassOf(typeof(System.ComponentModel.Component)))
                     {
@@ -173,8 +168,8 @@ namespace SytaVan
                         {
                             // the "Caption" property of the grid is set
                             InvokeMethod(comp, fieldInfo, "Caption", translatedText);
-                            if (pairsDict.ContainsKey(fieldName + I18NConstants.GRID_DATASOURCE_MARKER))
-                                translatedText = pairsDict[fieldName + I18NConstants.GRID_DATASOURCE_MARKER];
+                            if (pairsDict.ContainsKey(fieldInfo.Name + I18NConstants.GRID_DATASOURCE_MARKER))
+                                translatedText = pairsDict[fieldInfo.Name + I18NConstants.GRID_DATASOURCE_MARKER];
                             InvokeMethodForGridCombo(comp, fieldInfo, translatedText, pairsDict);
                         }
                         else

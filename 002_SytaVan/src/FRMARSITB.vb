@@ -235,8 +235,8 @@ Partial Public Class FRMARSITB
           oCleSitb.GetGRUPPONEGOZI(Gruppo)
           ' Imposta i filtri di magazzino e gruppo negozi e sequenza in base all'ultima variazione dell'elaborazione
         Else
-          ' Replacing the session runs the same pre-checks as a first run, and also reloads the
-          ' shop group before Elabora.
+          ' Replacing the session runs the same steps as a first run: the pre-checks, the shop
+          ' group, then Elabora.
           If TestPreElabora() = False Then Exit Sub
           oCleSitb.GetGRUPPONEGOZI(NTSCInt(edGruppo.Text))
           oCleSitb.Elabora(NTSCInt(edMagaz.Text), NTSCInt(edGruppo.Text), strWhereFiar)

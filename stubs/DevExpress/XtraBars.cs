@@ -106,7 +106,6 @@ namespace DevExpress.XtraBars
         public bool DisableClose { get; set; }
         public bool DrawDragBorder { get; set; }
         public bool UseWholeRow { get; set; }
-        public bool MultiLine { get; set; }
     }
 
     public class Bar

@@ -6,8 +6,8 @@ using System.ComponentModel;
 
 namespace DevExpress.XtraEditors.Controls
 {
-    public enum ButtonPredefines { Combo, Ellipsis, Glyph, OK, Close, Delete, Search, Plus, Minus }
-    public enum BorderStyles { Default, NoBorder, Simple, Flat, HotFlat, UltraFlat, Style3D, Office2003 }
+    public enum ButtonPredefines { Combo, Ellipsis }
+    public enum BorderStyles { Default, NoBorder }
 
     public class EditorButton
     {

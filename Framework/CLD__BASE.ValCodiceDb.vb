@@ -12,15 +12,15 @@ Partial Public Class CLD__BASE
                                           Optional ByRef strDescr As String = "", Optional ByRef dttOut As DataTable = Nothing,
                                           Optional ByVal strOpz1 As String = "", Optional ByVal strOpz2 As String = "",
                                           Optional ByVal strOpz3 As String = "") As Boolean
-    Dim c As String() = CampiCodice(strTabella)
+    Dim strCampi As String() = CampiCodice(strTabella)
     Dim oCodice As Object = If(strTipo = "N", CObj(NTSCDec(strCodice)), CObj(strCodice))
-    dttOut = OpenRecordset("SELECT * FROM " & c(0) & " WHERE codditt = @ditta AND " & c(1) & " = @codice", CLE__APP.DBTIPO.DBAZI, strTabella, Nothing,
+    dttOut = OpenRecordset("SELECT * FROM " & strCampi(0) & " WHERE codditt = @ditta AND " & strCampi(1) & " = @codice", CLE__APP.DBTIPO.DBAZI, strTabella, Nothing,
                            New Dictionary(Of String, Object) From {{"@ditta", strDitta}, {"@codice", oCodice}}).Tables(strTabella)
     If dttOut.Rows.Count = 0 Then
       strDescr = oApp.Tr(Me, 0, "Codice |" & strCodice & "| non trovato in |" & strTabella & "|")
       Return False
     End If
-    strDescr = If(dttOut.Columns.Contains(c(2)), NTSCStr(dttOut.Rows(0)(c(2))), "")
+    strDescr = If(dttOut.Columns.Contains(strCampi(2)), NTSCStr(dttOut.Rows(0)(strCampi(2))), "")
     Return True
   End Function
 

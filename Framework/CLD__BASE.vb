@@ -24,9 +24,9 @@ Partial Public Class CLD__BASE
 
   ''' <summary>The statement in this server's dialect: a leading SELECT TOP n becomes SELECT … LIMIT n.</summary>
   Public Shared Function AdattaSQL(ByVal strSQL As String) As String
-    Dim m As Match = rxTop.Match(strSQL)
-    If Not m.Success Then Return strSQL
-    Return "SELECT " & m.Groups(1).Value & m.Groups(3).Value & " LIMIT " & m.Groups(2).Value
+    Dim oMatch As Match = rxTop.Match(strSQL)
+    If Not oMatch.Success Then Return strSQL
+    Return "SELECT " & oMatch.Groups(1).Value & oMatch.Groups(3).Value & " LIMIT " & oMatch.Groups(2).Value
   End Function
 
   Private Function Comando(ByVal cn As MySqlConnection, ByVal strSQL As String, ByVal oParams As Object) As MySqlCommand
@@ -103,12 +103,12 @@ Partial Public Class CLD__BASE
 
   ''' <summary>A code table's name in the database, its code column and its description column (TABxxxx: tb_codxxxx, tb_desxxxx).</summary>
   Public Shared Function CampiCodice(ByVal strTabella As String) As String()
-    Dim t As String = strTabella.ToLowerInvariant()
-    Select Case t
-      Case "artico" : Return {t, "ar_codart", "ar_descr"}
-      Case "anagra" : Return {t, "an_conto", "an_descr1"}
+    Dim strTabDb As String = strTabella.ToLowerInvariant()
+    Select Case strTabDb
+      Case "artico" : Return {strTabDb, "ar_codart", "ar_descr"}
+      Case "anagra" : Return {strTabDb, "an_conto", "an_descr1"}
     End Select
-    If t.StartsWith("tab") Then Return {t, "tb_cod" & t.Substring(3), "tb_des" & t.Substring(3)}
+    If strTabDb.StartsWith("tab") Then Return {strTabDb, "tb_cod" & strTabDb.Substring(3), "tb_des" & strTabDb.Substring(3)}
     Throw New NTSException("Tabella " & strTabella & " sconosciuta")
   End Function
 

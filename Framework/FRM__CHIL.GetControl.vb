@@ -5,17 +5,17 @@ Partial Public Class FRM__CHIL
   ''' a text box or list (its text), a check box or radio button (whether it is checked), a button (its text).
   ''' </summary>
   Public Sub GetControl(ByVal ctl As Control, ByRef strInfo As String)
-    For Each c As Control In ctl.Controls
-      If c.Name <> "" Then
-        If TypeOf c Is CheckBox Then
-          strInfo &= c.Name & ";" & CType(c, CheckBox).Checked.ToString() & vbCrLf
-        ElseIf TypeOf c Is RadioButton Then
-          strInfo &= c.Name & ";" & CType(c, RadioButton).Checked.ToString() & vbCrLf
-        ElseIf TypeOf c Is TextBoxBase OrElse TypeOf c Is ListControl OrElse TypeOf c Is ButtonBase Then
-          strInfo &= c.Name & ";" & c.Text & vbCrLf
+    For Each ctlFiglio As Control In ctl.Controls
+      If ctlFiglio.Name <> "" Then
+        If TypeOf ctlFiglio Is CheckBox Then
+          strInfo &= ctlFiglio.Name & ";" & CType(ctlFiglio, CheckBox).Checked.ToString() & vbCrLf
+        ElseIf TypeOf ctlFiglio Is RadioButton Then
+          strInfo &= ctlFiglio.Name & ";" & CType(ctlFiglio, RadioButton).Checked.ToString() & vbCrLf
+        ElseIf TypeOf ctlFiglio Is TextBoxBase OrElse TypeOf ctlFiglio Is ListControl OrElse TypeOf ctlFiglio Is ButtonBase Then
+          strInfo &= ctlFiglio.Name & ";" & ctlFiglio.Text & vbCrLf
         End If
       End If
-      GetControl(c, strInfo)
+      GetControl(ctlFiglio, strInfo)
     Next
   End Sub
 

@@ -33,8 +33,8 @@ Partial Public Class NTSZOOM
   Public Shared Function Scegli(ByVal strTabella As String, ByVal strDitta As String, ByVal strAttuale As String) As String
     Dim cld As New CLD__BASE
     cld.Init(oApp)
-    Dim c As String() = CLD__BASE.CampiCodice(strTabella)
-    Dim dtt As DataTable = cld.OpenRecordset("SELECT " & c(1) & " AS codice, " & c(2) & " AS descrizione FROM " & c(0) & " WHERE codditt = @ditta ORDER BY 1",
+    Dim strCampi As String() = CLD__BASE.CampiCodice(strTabella)
+    Dim dtt As DataTable = cld.OpenRecordset("SELECT " & strCampi(1) & " AS codice, " & strCampi(2) & " AS descrizione FROM " & strCampi(0) & " WHERE codditt = @ditta ORDER BY 1",
                                              CLE__APP.DBTIPO.DBAZI, strTabella, Nothing, New Dictionary(Of String, Object) From {{"@ditta", strDitta}}).Tables(strTabella)
     Using frm As New Form With {.Text = "Zoom " & strTabella, .Name = "NTSZOOM", .Size = New Size(420, 360), .StartPosition = FormStartPosition.CenterParent, .KeyPreview = True}
       Dim grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect,

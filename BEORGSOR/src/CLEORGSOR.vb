@@ -152,13 +152,13 @@ Public Class CLEORGSOR
 
   ''' <summary>Inserts the rows of dtt into the database table strTabella, each value as a parameter.</summary>
   Private Sub Scrivi(ByVal strTabella As String, ByVal dtt As DataTable)
-    Dim colonne As DataColumn() = dtt.Columns.Cast(Of DataColumn).ToArray()
-    Dim strSQL As String = "INSERT INTO " & strTabella & " (" & String.Join(", ", colonne.Select(Function(c) NomeDb(c.ColumnName))) & ") VALUES (" &
-                           String.Join(", ", colonne.Select(Function(c, i) "@p" & i)) & ")"
+    Dim dtcColonne As DataColumn() = dtt.Columns.Cast(Of DataColumn).ToArray()
+    Dim strSQL As String = "INSERT INTO " & strTabella & " (" & String.Join(", ", dtcColonne.Select(Function(c) NomeDb(c.ColumnName))) & ") VALUES (" &
+                           String.Join(", ", dtcColonne.Select(Function(c, i) "@p" & i)) & ")"
     For Each dtr As DataRow In dtt.Rows
       Dim oParam As New Dictionary(Of String, Object)
-      For i As Integer = 0 To colonne.Length - 1
-        oParam.Add("@p" & i, dtr(colonne(i)))
+      For i As Integer = 0 To dtcColonne.Length - 1
+        oParam.Add("@p" & i, dtr(dtcColonne(i)))
       Next
       ocldBase.Execute(strSQL, CLE__APP.DBTIPO.DBAZI, oParam)
     Next

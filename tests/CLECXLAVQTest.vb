@@ -54,6 +54,7 @@ Public Class CLECXLAVQTest
   <Fact>
   Public Sub UnCentroBeneficiarioInesistenteOQuelloDellaRisorsaERifiutato()
     Dim dtt As DataTable = Apri(1D, 99)
+    Assert.Equal(0, dtt.Rows(0)!xx_codcenaben)
     dtt.Rows(0)!xx_codcenaben = 10
     Assert.Equal(0, dtt.Rows(0)!xx_codcenaben)
   End Sub

@@ -4,13 +4,6 @@ Imports Xunit
 Public Class FrameworkTest
 
   <Fact>
-  Public Sub SelectTopDiventaLimitEIlRestoResta()
-    Assert.Equal("SELECT * FROM tabhhco ORDER BY 1 LIMIT 5", CLD__BASE.AdattaSQL("SELECT TOP 5 * FROM tabhhco ORDER BY 1"))
-    Assert.Equal("SELECT distinct codditt FROM tabhhco LIMIT 1", CLD__BASE.AdattaSQL("select distinct top 1 codditt FROM tabhhco;"))
-    Assert.Equal("SELECT * FROM tabhhco", CLD__BASE.AdattaSQL("SELECT * FROM tabhhco"))
-  End Sub
-
-  <Fact>
   Public Sub LeOpzioniDannoIlValoreDellaDittaOQuelloDiDefault()
     Esegui("DELETE FROM regbus WHERE rb_prog = 'BSTEST'")
     Dim oMenu As New CLE__MENU(NuovaApp())

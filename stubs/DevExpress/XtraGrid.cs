@@ -165,7 +165,6 @@ namespace DevExpress.XtraGrid.Columns
         public bool AllowGroup { get; set; }
         public bool AllowMove { get; set; }
         public bool ShowInCustomizationForm { get; set; }
-        public bool AllowSize { get; set; } = true;
     }
 
     public class OptionsColumnFilter { public bool AllowFilter { get; set; } }
@@ -194,14 +193,12 @@ namespace DevExpress.XtraGrid.Columns
         public ColumnFilterMode FilterMode { get; set; }
         public DevExpress.Data.UnboundColumnType UnboundType { get; set; }
         public AppearanceObject AppearanceCell { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceHeader { get; } = new AppearanceObject();
         public OptionsColumn OptionsColumn { get; } = new OptionsColumn();
         public OptionsColumnFilter OptionsFilter { get; } = new OptionsColumnFilter();
         public DevExpress.XtraEditors.Repository.RepositoryItem ColumnEdit { get; set; }
         public ColumnView View { get; internal set; }
         /// <summary>The DataGridView column that draws this column, once the grid is built.</summary>
         public DataGridViewColumn TableColumn { get; internal set; }
-        public int AbsoluteIndex { get { return View == null ? -1 : View.Columns.IndexOf(this); } }
 
         /// <summary>Whether the column's values may be edited, as far as the column itself goes.</summary>
         protected virtual bool AllowsEdit { get { return OptionsColumn.AllowEdit && !OptionsColumn.ReadOnly; } }
@@ -259,7 +256,6 @@ namespace DevExpress.XtraGrid.Columns
         {
             get { return this.FirstOrDefault(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase)) ?? this.FirstOrDefault(c => c.Name == fieldName); }
         }
-        public GridColumn ColumnByFieldName(string fieldName) { return this[fieldName]; }
     }
 }
 
@@ -278,8 +274,7 @@ namespace DevExpress.XtraGrid.Views.Base
 
     public class FocusedRowChangedEventArgs : EventArgs
     {
-        public FocusedRowChangedEventArgs(int prev, int focused) { PrevFocusedRowHandle = prev; FocusedRowHandle = focused; }
-        public int PrevFocusedRowHandle { get; }
+        public FocusedRowChangedEventArgs(int prev, int focused) { FocusedRowHandle = focused; }
         public int FocusedRowHandle { get; }
     }
 
@@ -344,7 +339,6 @@ namespace DevExpress.XtraGrid.Views.Base
             FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, lastRow));
         }
 
-        /// <summary>Whether the row holds edits not yet accepted (a new, changed or open row).</summary>
         /// <summary>Whether anybody waits to hear of the focus leaving a changed row.</summary>
         protected virtual bool HasLeaveRowHandlers { get { return BeforeLeaveRow != null; } }
 
@@ -402,7 +396,6 @@ namespace DevExpress.XtraGrid.Views.Base
 
         public DataRow GetFocusedDataRow() { return GetDataRow(FocusedRowHandle); }
         public object GetFocusedRowCellValue(GridColumn column) { DataRow r = GetFocusedDataRow(); return r == null ? null : r[column.FieldName]; }
-        public object GetFocusedRow() { int h = FocusedRowHandle; return h < 0 ? null : Table.Rows[h].DataBoundItem; }
 
         public object EditingValue
         {
@@ -422,8 +415,6 @@ namespace DevExpress.XtraGrid.Views.Base
 
         /// <summary>Ends the cell edit, handing the typed value to the data row.</summary>
         public bool PostEditor() { return Table == null || !Table.IsCurrentCellInEditMode || Table.EndEdit(); }
-        public void CloseEditor() { PostEditor(); }
-        public void ShowEditor() { Table?.BeginEdit(true); }
         public void RefreshData() { Table?.Refresh(); }
         public void Focus() { Table?.Focus(); }
     }
@@ -436,11 +427,11 @@ namespace DevExpress.XtraGrid.Views.Grid
     public enum GroupFooterShowMode { Hidden, VisibleIfExpanded, VisibleAlways }
     public enum NewItemRowPosition { None, Top, Bottom }
 
-    public class GridOptionsCustomization { public bool AllowRowSizing { get; set; } public bool AllowFilter { get; set; } public bool AllowSort { get; set; } public bool AllowGroup { get; set; } public bool AllowColumnMoving { get; set; } }
+    public class GridOptionsCustomization { public bool AllowRowSizing { get; set; } public bool AllowFilter { get; set; } public bool AllowSort { get; set; } public bool AllowGroup { get; set; } }
     public class GridOptionsFilter { public bool AllowFilterEditor { get; set; } }
-    public class GridOptionsNavigation { public bool EnterMoveNextColumn { get; set; } public bool UseTabKey { get; set; } public bool AutoMoveRowFocus { get; set; } }
-    public class GridOptionsSelection { public bool EnableAppearanceFocusedRow { get; set; } public bool EnableAppearanceFocusedCell { get; set; } public bool MultiSelect { get; set; } }
-    public partial class GridOptionsBehavior { public bool Editable { get; set; } = true; public bool AllowIncrementalSearch { get; set; } }
+    public class GridOptionsNavigation { public bool EnterMoveNextColumn { get; set; } public bool UseTabKey { get; set; } }
+    public class GridOptionsSelection { public bool EnableAppearanceFocusedRow { get; set; } }
+    public partial class GridOptionsBehavior { public bool Editable { get; set; } = true; }
     public class GridOptionsView
     {
         public bool ColumnAutoWidth { get; set; }
@@ -449,8 +440,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         public NewItemRowPosition NewItemRowPosition { get; set; }
         public ShowFilterPanelMode ShowFilterPanelMode { get; set; }
         public bool ShowGroupPanel { get; set; }
-        public bool ShowFooter { get; set; }
-        public bool ShowAutoFilterRow { get; set; }
     }
 
     public partial class GridView : ColumnView

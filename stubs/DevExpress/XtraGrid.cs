@@ -237,7 +237,7 @@ namespace DevExpress.XtraGrid.Columns
                 return Item(formattedValue, DisplayMember, ValueMember) ?? base.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter);
             }
 
-            /// <summary>The member to of the item whose member from is value; null where no item has it.</summary>
+            /// <summary>Of the item whose column from holds value, its column to; null where no item holds it.</summary>
             private object Item(object value, string from, string to)
             {
                 DataRow r = (DataSource as DataTable)?.Rows.Cast<DataRow>().FirstOrDefault(x => Convert.ToString(x[from]) == Convert.ToString(value));
@@ -342,6 +342,7 @@ namespace DevExpress.XtraGrid.Views.Base
         /// <summary>Whether anybody waits to hear of the focus leaving a changed row.</summary>
         protected virtual bool HasLeaveRowHandlers { get { return BeforeLeaveRow != null; } }
 
+        /// <summary>Whether the row holds edits not yet accepted (a new, changed or open row).</summary>
         public bool RowHasChanges(int rowHandle)
         {
             return RowDiffers(GetDataRow(rowHandle));

@@ -81,13 +81,17 @@ Public Class NTSGridView
     NTSTitolo = strTitolo
   End Sub
 
-  ''' <summary>Adds a new row (with its default values) at the end and puts the focus on it.</summary>
+  ''' <summary>
+  ''' Adds a new row (with its default values) at the end and puts the focus on it, once the current row is left as a
+  ''' click on another row leaves it (the form asks and saves; a refusal keeps the focus there and adds nothing).
+  ''' </summary>
   Public Sub NTSNuovo(Optional ByVal strCampoFocus As String = "")
     If Not NTSAllowInsert Then Return
     Dim dc As BindingSource = TryCast(GridControl.DataSource, BindingSource)
     If dc Is Nothing Then Return
     If Not PostEditor() Then Return
     dc.EndEdit()
+    If Not PuoLasciareRiga(FocusedRowHandle) Then Return
     ' The row is in its table before the focus reaches it: the form sees a new row (Added).
     Dim dtrNuova As DataRow = Tabella(dc).NewRow()
     Tabella(dc).Rows.Add(dtrNuova)

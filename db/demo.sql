@@ -45,3 +45,11 @@ INSERT IGNORE INTO regbus (codditt, rb_prog, rb_sez, rb_subsez, rb_nome, rb_valo
   ('', 'BSARDOCL', 'OPZIONI', '.', 'FTPServer', 'ftp://127.0.0.1:2121'), ('', 'BSARDOCL', 'OPZIONI', '.', 'User', 'sytavan'),
   ('', 'BSARDOCL', 'OPZIONI', '.', 'Password', 'sytavan'), ('', 'BSARDOCL', 'OPZIONI', '.', 'ContoNegozio', '1'),
   ('', 'BSARDOCL', 'OPZIONI', '.', 'ContoForn', '1001'), ('', 'BSARDOCL', 'OPZIONI', '.', 'Listino', '1');
+-- The README's example for 001 and 012: the lines of goods group 5, and the operator admin in the company
+-- structure (organig) with its resource (tabcope: default work, hourly cost, cost centre) and cost centre.
+INSERT IGNORE INTO tabgmer (codditt, tb_codgmer, tb_desgmer) VALUES ('DEMO', 5, 'MAGLIERIA');
+INSERT IGNORE INTO tabling (tb_codling, tb_desling) VALUES (1, 'UOMO'), (2, 'DONNA');
+INSERT IGNORE INTO gmerlin (codditt, tl_codgmer, tl_codling) VALUES ('DEMO', 5, 1), ('DEMO', 5, 2);
+INSERT IGNORE INTO organig (codditt, og_coperat, og_codcope) VALUES ('DEMO', 'admin', 1);
+INSERT IGNORE INTO tabcope (codditt, tb_codcope, tb_descope, tb_ocodlavo, tb_ocosoras, tb_ocodcena) VALUES ('DEMO', 1, 'AMMINISTRATORE', 1, 30, 10);
+INSERT IGNORE INTO tabcena (codditt, tb_codcena, tb_descena) VALUES ('DEMO', 10, 'NEGOZI');

@@ -55,6 +55,31 @@ Public Class FRMARHHCOTest
   End Sub
 
   <Fact>
+  Public Sub DueRigheNuoveUnaDopoLAltraConF2SonoScritteEntrambe()
+    Premi(frm, Keys.F2)
+    Scrivi(frm.grvHhco, 2, "tb_codhhco", "7")
+    Scrivi(frm.grvHhco, 2, "tb_deshhco", "VERDE")
+    Assert.Single(Rispondi(Sub() Premi(frm, Keys.F2), "Yes"))
+    Scrivi(frm.grvHhco, 3, "tb_codhhco", "8")
+    Scrivi(frm.grvHhco, 3, "tb_deshhco", "GIALLO")
+    Assert.Single(Rispondi(Sub() Premi(frm, Keys.F9), "Yes"))
+    Assert.Equal("1=BIANCO,2=NERO,7=VERDE,8=GIALLO", Codici())
+  End Sub
+
+  <Fact>
+  Public Sub F9NellEditorApertoDiUnaCellaSalvaLaRiga()
+    Premi(frm, Keys.F2)
+    Scrivi(frm.grvHhco, 2, "tb_codhhco", "7")
+    Dim t As DataGridView = frm.grvHhco.GridControl.Table
+    t.CurrentCell = t.Rows(2).Cells(frm.grvHhco.Columns("tb_deshhco").TableColumn.Index)
+    t.BeginEdit(True)
+    t.EditingControl.Text = "VERDE"
+    Dim m As Message = Message.Create(t.EditingControl.Handle, &H100, New IntPtr(Keys.F9), IntPtr.Zero)
+    Assert.Single(Rispondi(Sub() t.EditingControl.PreProcessMessage(m), "Yes"))
+    Assert.Equal("1=BIANCO,2=NERO,7=VERDE", Codici())
+  End Sub
+
+  <Fact>
   Public Sub CancellaConF4TogliLaRigaDopoLaConferma()
     frm.grvHhco.FocusedRowHandle = 1
     Rispondi(Sub() Premi(frm, Keys.F4), "No")

@@ -130,6 +130,19 @@ Public Class REGSRETest
   End Sub
 
   <Fact>
+  Public Sub UnResoScontatoHaIlPrezzoNegativo()
+    frm.cmdReso.PerformClick()
+    Articolo("REGMAGLIA")
+    Campo(frm.edSconto, "10")
+    frm.cmdReso.PerformClick()
+    Articolo("REGSCIARPA")
+    frm.cmdChiudi.PerformClick()
+    Dim righe As String() = File.ReadAllLines(strFile)
+    Assert.Equal("PLUD,CODE[REGMAGLIA         ],n03,P-1098,:-1x MAGLIA BLU      ,R;", righe(0))
+    Assert.Equal("PLUD,CODE[REGSCIARPA        ],n03,P-1000,q1,:SCIARPA             ,R;", righe(1))
+  End Sub
+
+  <Fact>
   Public Sub UnArticoloInesistenteERifiutatoELoScontrinoSiChiude()
     Assert.Equal({"Codice NOPE99 non trovato in ARTICO"}, Rispondi(Sub() Articolo("NOPE99"), "OK"))
     Assert.Equal(0, frm.grvRighe.RowCount)

@@ -201,4 +201,24 @@ Public Class TabelleTest
     Assert.Equal(1, CType(frm, FRMARHHNE).oCleTvar.dsVvarShared.Tables("VALHHNE").Rows.Count)
   End Sub
 
+  <Fact>
+  Public Sub ValoriVariantiUnaRigaNuovaLasciataConNoVaViaELaGrigliaProsegue()
+    frm = Avvia("BNARHHNE")
+    Dim domande As New List(Of String), nRighe, nFuoco As Integer
+    Usa(Sub() Premi(frm, Keys.Control Or Keys.F7), "FRMMGVVAR",
+            Sub(v)
+              Dim grv As NTSGridView = CType(v, FRMMGVVAR).grvVvar
+              Premi(v, Keys.F2)
+              Scrivi(grv, 1, "ne_gruppo", "7")
+              CType(v, FRMMGVVAR).dsVvar.Tables("VALHHNE").Rows.Add(CType(v, FRMMGVVAR).dsVvar.Tables("VALHHNE").NewRow())
+              domande.AddRange(Rispondi(Sub() Clicca(grv, 2, "ne_quant"), "No"))
+              Clicca(grv, 1, "ne_polrio")
+              nRighe = grv.RowCount : nFuoco = grv.FocusedRowHandle
+              Rispondi(Sub() v.Close(), "No")
+            End Sub)
+    Assert.Single(domande)
+    Assert.Equal({2, 1}, {nRighe, nFuoco})
+    Assert.Equal("5", Righe("SELECT ne_gruppo FROM valhhne WHERE codditt = 'TEST'"))
+  End Sub
+
 End Class

@@ -145,6 +145,8 @@ namespace DevExpress.XtraBars
 
     public class BarManager : Component, ISupportInitialize
     {
+        /// <summary>The bar managers of the open forms.</summary>
+        private static readonly List<BarManager> managers = new List<BarManager>();
         private Control form;
 
         public BarManager() { }
@@ -181,8 +183,16 @@ namespace DevExpress.XtraBars
             if (f != null)
             {
                 f.KeyPreview = true;
+                managers.Add(this);
+                f.Disposed += (s, e) => managers.Remove(this);
                 f.KeyDown += (s, e) => { if (ProcessShortcut(e.KeyData)) { e.Handled = true; e.SuppressKeyPress = true; } };
             }
+        }
+
+        /// <summary>Runs the item of a bar of form f whose shortcut is the given key; tells whether one was found.</summary>
+        public static bool ProcessShortcut(Form f, Keys key)
+        {
+            return managers.FindAll(m => m.form == f).Exists(m => m.ProcessShortcut(key));
         }
 
         /// <summary>Runs the item whose shortcut is the given key (of the items a bar shows); tells whether one was found.</summary>

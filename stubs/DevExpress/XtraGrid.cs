@@ -96,6 +96,15 @@ namespace DevExpress.XtraGrid
                 try { return base.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick); }
                 finally { moves--; }
             }
+
+            /// <summary>
+            /// A key pressed in an open cell editor, which does not reach the form's KeyDown under Mono, runs the shortcut of
+            /// the form's bars first, as the bar manager catches its shortcuts whichever control has the focus.
+            /// </summary>
+            protected override bool ProcessCmdKey(ref Message msg, Keys keyData)
+            {
+                return IsCurrentCellInEditMode && DevExpress.XtraBars.BarManager.ProcessShortcut(FindForm(), keyData) || base.ProcessCmdKey(ref msg, keyData);
+            }
         }
 
         /// <summary>Runs azione once the grid is done with the message it handles (at once where it has no window).</summary>
@@ -311,7 +320,7 @@ namespace DevExpress.XtraGrid.Views.Base
             g.Table.CurrentCellChanged += (s, e) =>
             {
                 int now = FocusedRowHandle;
-                if (now == lastRow || movingBack || g.Rilettura) return;
+                if (now == lastRow || movingBack || g.Rilettura || Rimozione(g)) return;
                 int prev = lastRow;
                 if (HasLeaveRowHandlers && RowHasChanges(prev))
                 {
@@ -330,13 +339,34 @@ namespace DevExpress.XtraGrid.Views.Base
         /// <summary>The focus leaves the changed row prev for row now, where the handlers allow it.</summary>
         private void LasciaRiga(int prev, int now)
         {
-            RowAllowEventArgs a = new RowAllowEventArgs(prev, true);
-            BeforeLeaveRow(this, a);
-            if (!a.Allow) return;
+            if (!PuoLasciareRiga(prev)) return;
             movingBack = true;
             try { FocusedRowHandle = Math.Min(now, RowCount - 1); } finally { movingBack = false; }
             lastRow = FocusedRowHandle;
             FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, lastRow));
+        }
+
+        /// <summary>
+        /// Whether the focus may leave row: where it holds changes, the handlers are asked (they may ask and save, or
+        /// take the row away, as the undo of a new row does: the focus that follows is then a new one).
+        /// </summary>
+        protected bool PuoLasciareRiga(int row)
+        {
+            if (!HasLeaveRowHandlers || !RowHasChanges(row)) return true;
+            RowAllowEventArgs a = new RowAllowEventArgs(row, true);
+            BeforeLeaveRow(this, a);
+            if (a.Allow) lastRow = -1;
+            return a.Allow;
+        }
+
+        /// <summary>
+        /// Whether the grid is taking away rows that its list no longer holds: the current cell that it moves meanwhile
+        /// is no user's, and holding the focus on a row being taken away would leave the grid on a cell it no longer has.
+        /// </summary>
+        private static bool Rimozione(GridControl g)
+        {
+            BindingSource bs = g.DataSource as BindingSource;
+            return bs != null && g.Table.Rows.Count > bs.Count;
         }
 
         /// <summary>Whether anybody waits to hear of the focus leaving a changed row.</summary>

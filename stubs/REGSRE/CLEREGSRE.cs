@@ -336,7 +336,7 @@ namespace SytaVan
                 {
                     bool bNetto = dMoltiplicatoreScontiTestata != 1 || CLN__STD.NTSCDec(dtrT["ec_scontv"]) != 0
                                   || new[] { "ec_scont1", "ec_scont2", "ec_scont3", "ec_scont4", "ec_scont5", "ec_scont6", "ec_scontp" }.Any(c => CLN__STD.NTSCDec(dtrT[c]) != 0);
-                    if (!GeneraFileSarema_ScriviArticolo(dtrT, nMaxCharDesArt, bNetto, CLN__STD.NTSCDec(dtrT["ec_quant"]), false, ref w1)) return false;
+                    if (!GeneraFileSarema_ScriviArticolo(dtrT, nMaxCharDesArt, bNetto, Math.Abs(CLN__STD.NTSCDec(dtrT["ec_quant"])), false, ref w1)) return false;
                 }
                 return GeneraFileSarema_StampaScontrinoNonFiscale(nMaxCharDesArt, w1);
             }
@@ -346,10 +346,13 @@ namespace SytaVan
             }
         }
 
-        /// <summary>The line of an article: its code, price in cents, quantity and description (bEsponiValoreNetto: its net value).</summary>
+        /// <summary>
+        /// The line of an article: its code, price in cents, quantity and description (bEsponiValoreNetto: its net value).
+        /// dQuant is the quantity without its sign; a return's row (ec_quant below 0) signs its price itself.
+        /// </summary>
         public virtual bool GeneraFileSarema_ScriviArticolo(DataRow dtrT, int nMaxCharDesArt, bool bEsponiValoreNetto, decimal dQuant, bool bNoFisc, ref StreamWriter w1)
         {
-            decimal dPrezzo = bNoFisc ? 0 : CLN__STD.ArrDbl(CLN__STD.NTSCDec(dtrT["ec_preziva"]) * 100, 0);
+            decimal dPrezzo = bNoFisc ? 0 : CLN__STD.ArrDbl(CLN__STD.NTSCDec(dtrT["ec_preziva"]) * (CLN__STD.NTSCDec(dtrT["ec_quant"]) < 0 ? -100 : 100), 0);
             w1.WriteLine("PLUD,CODE[" + CLN__STD.NTSCStr(dtrT["ec_codart"]).PadRight(18).Substring(0, 18) + "],P" + dPrezzo + ",q" + CLN__STD.CDblSQL(dQuant)
                          + ",:" + CLN__STD.NTSCStr(dtrT["ec_descr"]).PadRight(nMaxCharDesArt).Substring(0, nMaxCharDesArt) + ";");
             return true;

@@ -210,7 +210,9 @@ Public Class TabelleTest
               Dim grv As NTSGridView = CType(v, FRMMGVVAR).grvVvar
               Premi(v, Keys.F2)
               Scrivi(grv, 1, "ne_gruppo", "7")
-              CType(v, FRMMGVVAR).dsVvar.Tables("VALHHNE").Rows.Add(CType(v, FRMMGVVAR).dsVvar.Tables("VALHHNE").NewRow())
+              ' a row after the new one, so that taking the new one away moves the rows below it
+              Dim dtt As DataTable = CType(v, FRMMGVVAR).dsVvar.Tables("VALHHNE")
+              dtt.Rows.Add(dtt.NewRow())
               domande.AddRange(Rispondi(Sub() Clicca(grv, 2, "ne_quant"), "No"))
               Clicca(grv, 1, "ne_polrio")
               nRighe = grv.RowCount : nFuoco = grv.FocusedRowHandle

@@ -223,4 +223,64 @@ Public Class TabelleTest
     Assert.Equal("5", Righe("SELECT ne_gruppo FROM valhhne WHERE codditt = 'TEST'"))
   End Sub
 
+  <Fact>
+  Public Sub ValoriVariantiF4NellEditorApertoToglieLaRigaELaGrigliaProsegue()
+    Esegui("INSERT INTO valhhne VALUES ('TEST', 1, 6, 'V', 0)")
+    frm = Avvia("BNARHHNE")
+    Dim messaggi As New List(Of String), strRimasta As String = ""
+    Usa(Sub() Premi(frm, Keys.Control Or Keys.F7), "FRMMGVVAR",
+            Sub(v)
+              Dim grv As NTSGridView = CType(v, FRMMGVVAR).grvVvar
+              Dim t As DataGridView = grv.GridControl.Table
+              t.CurrentCell = t.Rows(1).Cells(grv.Columns("ne_quant").TableColumn.Index)
+              t.BeginEdit(True)
+              t.EditingControl.Text = "9"
+              Dim m As Message = Message.Create(t.EditingControl.Handle, &H100, New IntPtr(Keys.F4), IntPtr.Zero)
+              messaggi.AddRange(Rispondi(Sub() t.EditingControl.PreProcessMessage(m)))
+              messaggi.AddRange(Rispondi(Sub() Clicca(grv, 0, "ne_polrio")))
+              strRimasta = String.Join("=", grv.GetDataRow(0).ItemArray.Skip(2)) & ":" & grv.GetDataRow(0).RowState.ToString()
+              v.Close()
+            End Sub)
+    Assert.Empty(messaggi)
+    Assert.Equal("5=S=10.000:Unchanged", strRimasta)
+    Assert.Equal("5", Righe("SELECT ne_gruppo FROM valhhne WHERE codditt = 'TEST'"))
+  End Sub
+
+  <Fact>
+  Public Sub ValoriVariantiF4SullaTendinaToglieLaRigaSenzaAprirneAltre()
+    Esegui("INSERT INTO valhhne VALUES ('TEST', 1, 4, 'V', 0)")
+    frm = Avvia("BNARHHNE")
+    Dim messaggi As New List(Of String), bApertoDaF4, bApertoDalClic As Boolean
+    Usa(Sub() Premi(frm, Keys.Control Or Keys.F7), "FRMMGVVAR",
+            Sub(v)
+              Dim grv As NTSGridView = CType(v, FRMMGVVAR).grvVvar
+              Dim t As DataGridView = grv.GridControl.Table
+              Clicca(grv, 1, "ne_polrio")
+              Dim wndProc As Reflection.MethodInfo = GetType(DataGridView).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+              For Each nMsg As Integer In {&H100, &H101}
+                wndProc.Invoke(t, New Object() {Message.Create(t.Handle, nMsg, New IntPtr(Keys.F4), IntPtr.Zero)})
+              Next
+              bApertoDaF4 = t.IsCurrentCellInEditMode
+              Clicca(grv, 0, "ne_polrio")
+              bApertoDalClic = t.IsCurrentCellInEditMode
+              messaggi.AddRange(Rispondi(Sub() Premi(v, Keys.F9), "Yes"))
+              v.Close()
+            End Sub)
+    Assert.Equal({False, True}, {bApertoDaF4, bApertoDalClic})
+    Assert.Empty(messaggi)
+    Assert.Equal("4=V", Righe("SELECT ne_gruppo, ne_polrio FROM valhhne WHERE codditt = 'TEST'"))
+  End Sub
+
+  <Fact>
+  Public Sub NegoziEscNellEditorLasciaLaTastieraAllaGriglia()
+    frm = Avvia("BNARHHNE")
+    Dim t As DataGridView = Vista("grvTvar").GridControl.Table
+    t.Focus()
+    t.CurrentCell = t.Rows(0).Cells(Vista("grvTvar").Columns("tb_deshhne").TableColumn.Index)
+    t.BeginEdit(True)
+    t.EditingControl.Focus()
+    t.EditingControl.PreProcessMessage(Message.Create(t.EditingControl.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero))
+    Assert.True(t.Focused)
+  End Sub
+
 End Class

@@ -92,9 +92,28 @@ namespace DevExpress.XtraGrid
 
             protected override bool SetCurrentCellAddressCore(int columnIndex, int rowIndex, bool setAnchorCellAddress, bool validateCurrentCell, bool throughMouseClick)
             {
+                // The grid moves off a row that its list took away: the row's open editor closes without handing its
+                // value on, as the row no longer holds it and no other row may take it.
+                if (IsCurrentCellInEditMode && Parent is GridControl g && g.Rimozione) CancelEdit();
                 moves++;
                 try { return base.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick); }
                 finally { moves--; }
+            }
+
+            /// <summary>
+            /// Mono's grid opens the editor of a cell on the release of a key that opens it (F4 in a combo cell) even where the
+            /// key's press ran a shortcut, as Cancella does: an editor opens on a key's press only.
+            /// </summary>
+            protected override bool ProcessKeyEventArgs(ref Message m)
+            {
+                return m.Msg != 0x101 && base.ProcessKeyEventArgs(ref m); // WM_KEYUP
+            }
+
+            /// <summary>An editor that closes with the keyboard (Escape, a row taken away) hands it back to the grid, as Enter does.</summary>
+            protected override void OnControlRemoved(ControlEventArgs e)
+            {
+                base.OnControlRemoved(e);
+                if (e.Control.Focused) Focus();
             }
 
             /// <summary>
@@ -128,6 +147,12 @@ namespace DevExpress.XtraGrid
 
         /// <summary>True while the rows are read again: the focus that moves meanwhile is no user's.</summary>
         internal bool Rilettura { get; private set; }
+
+        /// <summary>
+        /// Whether the grid is taking away rows that its list no longer holds: the current cell that it moves meanwhile
+        /// is no user's, and holding the focus on a row being taken away would leave the grid on a cell it no longer has.
+        /// </summary>
+        internal bool Rimozione { get { return dataSource is BindingSource bs && Table.Rows.Count > bs.Count; } }
 
         private bool inInit;
 
@@ -246,6 +271,14 @@ namespace DevExpress.XtraGrid.Columns
                 return Item(formattedValue, DisplayMember, ValueMember) ?? base.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter);
             }
 
+            /// <summary>The editor opens on the item that the cell shows (Mono's looks for it among the rows of items, not their descriptions).</summary>
+            public override void InitializeEditingControl(int rowIndex, object initialFormattedValue, DataGridViewCellStyle dataGridViewCellStyle)
+            {
+                base.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle);
+                ComboBox editor = (ComboBox)DataGridView.EditingControl;
+                editor.SelectedIndex = editor.FindStringExact(Convert.ToString(initialFormattedValue));
+            }
+
             /// <summary>Of the item whose column from holds value, its column to; null where no item holds it.</summary>
             private object Item(object value, string from, string to)
             {
@@ -320,7 +353,7 @@ namespace DevExpress.XtraGrid.Views.Base
             g.Table.CurrentCellChanged += (s, e) =>
             {
                 int now = FocusedRowHandle;
-                if (now == lastRow || movingBack || g.Rilettura || Rimozione(g)) return;
+                if (now == lastRow || movingBack || g.Rilettura || g.Rimozione) return;
                 int prev = lastRow;
                 if (HasLeaveRowHandlers && RowHasChanges(prev))
                 {
@@ -357,16 +390,6 @@ namespace DevExpress.XtraGrid.Views.Base
             BeforeLeaveRow(this, a);
             if (a.Allow) lastRow = -1;
             return a.Allow;
-        }
-
-        /// <summary>
-        /// Whether the grid is taking away rows that its list no longer holds: the current cell that it moves meanwhile
-        /// is no user's, and holding the focus on a row being taken away would leave the grid on a cell it no longer has.
-        /// </summary>
-        private static bool Rimozione(GridControl g)
-        {
-            BindingSource bs = g.DataSource as BindingSource;
-            return bs != null && g.Table.Rows.Count > bs.Count;
         }
 
         /// <summary>Whether anybody waits to hear of the focus leaving a changed row.</summary>

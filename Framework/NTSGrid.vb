@@ -118,7 +118,6 @@ Public Class NTSGridView
   Public Function NTSDeleteRigaCorrente(ByVal dc As BindingSource, ByVal bChiedi As Boolean, Optional ByRef dtrCancellata As DataRow = Nothing) As Boolean
     If Not NTSAllowDelete OrElse dc.Current Is Nothing Then Return False
     If bChiedi AndAlso oMenu IsNot Nothing AndAlso oMenu.App.MsgBoxInfoYesNo_DefNo(oMenu.App.Tr(Me, 639329195982862500, "Cancellare la riga corrente?")) <> DialogResult.Yes Then Return False
-    Table.CancelEdit()
     dtrCancellata = CType(dc.Current, DataRowView).Row
     dc.RemoveCurrent()
     Return True

@@ -146,15 +146,29 @@ Public Module Ambiente
 
   ''' <summary>Types strTesto into cell (nRiga, strColonna) of the grid as a user would, and leaves the cell.</summary>
   Public Sub Scrivi(ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strColonna As String, ByVal strTesto As String)
+    Dim t As DataGridView = ApriEditor(grv, nRiga, strColonna, strTesto)
+    t.NotifyCurrentCellDirty(True)
+    t.EndEdit()
+    Application.DoEvents()
+  End Sub
+
+  ''' <summary>Types strTesto into cell (nRiga, strColonna) of the grid and presses k while its editor is open, as a user would.</summary>
+  Public Sub PremiNellEditor(ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strColonna As String, ByVal strTesto As String, ByVal k As Keys)
+    Dim t As DataGridView = ApriEditor(grv, nRiga, strColonna, strTesto)
+    t.EditingControl.Focus()
+    t.EditingControl.PreProcessMessage(Message.Create(t.EditingControl.Handle, &H100, New IntPtr(k), IntPtr.Zero))
+    Application.DoEvents()
+  End Sub
+
+  ''' <summary>Opens the editor of cell (nRiga, strColonna) of the grid and types strTesto there; hands back the grid's table.</summary>
+  Private Function ApriEditor(ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strColonna As String, ByVal strTesto As String) As DataGridView
     Dim t As DataGridView = grv.GridControl.Table
     t.Focus()
     t.CurrentCell = t.Rows(nRiga).Cells(grv.Columns(strColonna).TableColumn.Index)
     t.BeginEdit(True)
     t.EditingControl.Text = strTesto
-    t.NotifyCurrentCellDirty(True)
-    t.EndEdit()
-    Application.DoEvents()
-  End Sub
+    Return t
+  End Function
 
   ''' <summary>Clicks cell (nRiga, strColonna) of the grid with the mouse, as a user would.</summary>
   Public Sub Clicca(ByVal grv As NTSGridView, ByVal nRiga As Integer, ByVal strColonna As String)

@@ -70,12 +70,7 @@ Public Class FRMARHHCOTest
   Public Sub F9NellEditorApertoDiUnaCellaSalvaLaRiga()
     Premi(frm, Keys.F2)
     Scrivi(frm.grvHhco, 2, "tb_codhhco", "7")
-    Dim t As DataGridView = frm.grvHhco.GridControl.Table
-    t.CurrentCell = t.Rows(2).Cells(frm.grvHhco.Columns("tb_deshhco").TableColumn.Index)
-    t.BeginEdit(True)
-    t.EditingControl.Text = "VERDE"
-    Dim m As Message = Message.Create(t.EditingControl.Handle, &H100, New IntPtr(Keys.F9), IntPtr.Zero)
-    Assert.Single(Rispondi(Sub() t.EditingControl.PreProcessMessage(m), "Yes"))
+    Assert.Single(Rispondi(Sub() PremiNellEditor(frm.grvHhco, 2, "tb_deshhco", "VERDE", Keys.F9), "Yes"))
     Assert.Equal("1=BIANCO,2=NERO,7=VERDE", Codici())
   End Sub
 

@@ -231,12 +231,7 @@ Public Class TabelleTest
     Usa(Sub() Premi(frm, Keys.Control Or Keys.F7), "FRMMGVVAR",
             Sub(v)
               Dim grv As NTSGridView = CType(v, FRMMGVVAR).grvVvar
-              Dim t As DataGridView = grv.GridControl.Table
-              t.CurrentCell = t.Rows(1).Cells(grv.Columns("ne_quant").TableColumn.Index)
-              t.BeginEdit(True)
-              t.EditingControl.Text = "9"
-              Dim m As Message = Message.Create(t.EditingControl.Handle, &H100, New IntPtr(Keys.F4), IntPtr.Zero)
-              messaggi.AddRange(Rispondi(Sub() t.EditingControl.PreProcessMessage(m)))
+              messaggi.AddRange(Rispondi(Sub() PremiNellEditor(grv, 1, "ne_quant", "9", Keys.F4)))
               messaggi.AddRange(Rispondi(Sub() Clicca(grv, 0, "ne_polrio")))
               strRimasta = String.Join("=", grv.GetDataRow(0).ItemArray.Skip(2)) & ":" & grv.GetDataRow(0).RowState.ToString()
               v.Close()
@@ -274,13 +269,8 @@ Public Class TabelleTest
   <Fact>
   Public Sub NegoziEscNellEditorLasciaLaTastieraAllaGriglia()
     frm = Avvia("BNARHHNE")
-    Dim t As DataGridView = Vista("grvTvar").GridControl.Table
-    t.Focus()
-    t.CurrentCell = t.Rows(0).Cells(Vista("grvTvar").Columns("tb_deshhne").TableColumn.Index)
-    t.BeginEdit(True)
-    t.EditingControl.Focus()
-    t.EditingControl.PreProcessMessage(Message.Create(t.EditingControl.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero))
-    Assert.True(t.Focused)
+    PremiNellEditor(Vista("grvTvar"), 0, "tb_deshhne", "LAGO", Keys.Escape)
+    Assert.True(Vista("grvTvar").GridControl.Table.Focused)
   End Sub
 
 End Class

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports Xunit
 
 ''' <summary>BNARHHCO, the colours table, as the start creates it.</summary>
@@ -83,6 +84,19 @@ Public Class FRMARHHCOTest
     Assert.Single(domande)
     Assert.Equal("1=BIANCO", Codici())
     Assert.Equal(1, frm.grvHhco.RowCount)
+  End Sub
+
+  <Fact>
+  Public Sub DueCancellaDiFilaTolgonoDueRigheVicineELaFrecciaMuoveDallaRigaRimasta()
+    Esegui("INSERT INTO tabhhco VALUES ('TEST', 3, 'ROSSO', 'RED'), ('TEST', 4, 'VERDE', 'GREEN')")
+    Using frmCo As FRMARHHCO = CType(Avvia("BNARHHCO"), FRMARHHCO)
+      Rispondi(Sub() Premi(frmCo, Keys.F4), "Yes")
+      Rispondi(Sub() Premi(frmCo, Keys.F4), "Yes")
+      Assert.Equal("3=ROSSO,4=VERDE", Codici())
+      GetType(DataGridView).GetMethod("ProcessDataGridViewKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frmCo.grvHhco.GridControl.Table, New Object() {New KeyEventArgs(Keys.Down)})
+      Assert.Equal("VERDE", frmCo.grvHhco.GetFocusedDataRow()("tb_deshhco"))
+      Assert.Equal("VERDE", CType(frmCo.dcHhco.Current, DataRowView)("tb_deshhco"))
+    End Using
   End Sub
 
   <Fact>

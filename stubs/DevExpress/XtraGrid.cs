@@ -109,6 +109,18 @@ namespace DevExpress.XtraGrid
                 return m.Msg != 0x101 && base.ProcessKeyEventArgs(ref m); // WM_KEYUP
             }
 
+            /// <summary>
+            /// Mono's grid moves its current cell off a row being taken away to the row after it, and keeps that row's old
+            /// address (and list position) once the row has moved up: the row that now stands in the place is current.
+            /// </summary>
+            protected override void OnRowsRemoved(DataGridViewRowsRemovedEventArgs e)
+            {
+                base.OnRowsRemoved(e);
+                if (CurrentCell == null || CurrentCellAddress.Y == CurrentCell.RowIndex) return;
+                SetCurrentCellAddressCore(CurrentCell.ColumnIndex, CurrentCell.RowIndex, true, false, false);
+                if (DataSource != null) BindingContext[DataSource, DataMember].Position = CurrentCell.RowIndex;
+            }
+
             /// <summary>An editor that closes with the keyboard (Escape, a row taken away) hands it back to the grid, as Enter does.</summary>
             protected override void OnControlRemoved(ControlEventArgs e)
             {

@@ -258,7 +258,7 @@ namespace SytaVan
                                                         null,
                                                         typeOfObj,
                                                         null);
-                if (ferpItem != null)
+                if (ferpItem != null && ferpItem.DataSource != null)
                 {
                     dt = (DataTable)ferpItem.DataSource;
 

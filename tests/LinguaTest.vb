@@ -52,6 +52,12 @@ Public Class LinguaTest
   End Sub
 
   <Fact>
+  Public Sub UnaTraduzioneVuotaNonPrendeLaVoceDiUnAltroTesto()
+    Apri("128490899411166000=", "100000000000000000=Other")
+    Assert.Equal("", oApp.Tr(frm, 128490899411166000, "Entity: |x|"))
+  End Sub
+
+  <Fact>
   Public Sub LaDomandaDellaGrigliaSiTraduceColFileDelFramework()
     File.WriteAllLines(Path.Combine(oApp.LinguaDir, "SytaVan_EN.int"), {"639329195981300000=Save the changes?"})
     Apri()

@@ -61,7 +61,7 @@ namespace SytaVan
                 if (rows.Length > 0)
                 {
                     messageFromDs = Conversions.ToString(rows[0]["trans"]);
-                    if (messageFromDs.Equals( Regex.Match(messageFromDs, I18NConstants.DIGIT18_PATTERN).ToString()))
+                    if (messageFromDs.Length > 0 && messageFromDs.Equals( Regex.Match(messageFromDs, I18NConstants.DIGIT18_PATTERN).ToString()))
                         messageFromDs = ReadMessageFromFile(resourceFileName,messageFromDs,message);
                     else
                     {

@@ -143,6 +143,15 @@ Public Class REGSRETest
   End Sub
 
   <Fact>
+  Public Sub IlMoltiplicatoreFrazionarioDelPrezzoEntraNelValoreNetto()
+    Articolo("REGMAGLIA")
+    Campo(frm.edSconto, "10")
+    frm.grvRighe.GetDataRow(0)("ec_perqta") = 0.5D
+    frm.cmdChiudi.PerformClick()
+    Assert.Equal("PLUD,CODE[REGMAGLIA         ],n03,P549,:MAGLIA BLU          ;", File.ReadAllLines(strFile)(0))
+  End Sub
+
+  <Fact>
   Public Sub UnArticoloInesistenteERifiutatoELoScontrinoSiChiude()
     Assert.Equal({"Codice NOPE99 non trovato in ARTICO"}, Rispondi(Sub() Articolo("NOPE99"), "OK"))
     Assert.Equal(0, frm.grvRighe.RowCount)

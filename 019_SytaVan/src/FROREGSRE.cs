@@ -366,7 +366,8 @@ namespace SytaVan
                     }
 
                     //verifica disponibilità dell'articolo
-                    this.LeggiDisponibilitaArticolo(((object)grvRighe.GetFocusedRowCellValue(ec_codart)).ToString(), CLN__STD.NTSCInt(((object)grvRighe.GetFocusedRowCellValue(ec_magaz)).ToString()), CLN__STD.NTSCInt(((object)grvRighe.GetFocusedRowCellValue(ec_fase)).ToString()), CLN__STD.NTSCInt(((object)grvRighe.GetFocusedRowCellValue(ec_commeca)).ToString()), "?");
+                    if (grvRighe.NTSGetCurrentDataRow() != null)
+                        this.LeggiDisponibilitaArticolo(CLN__STD.NTSCStr(grvRighe.GetFocusedRowCellValue(ec_codart)), CLN__STD.NTSCInt(CLN__STD.NTSCStr(grvRighe.GetFocusedRowCellValue(ec_magaz))), CLN__STD.NTSCInt(CLN__STD.NTSCStr(grvRighe.GetFocusedRowCellValue(ec_fase))), CLN__STD.NTSCInt(CLN__STD.NTSCStr(grvRighe.GetFocusedRowCellValue(ec_commeca))), "?");
 
                     this.GrvRighe_RowColChange();
                 }

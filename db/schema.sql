@@ -397,7 +397,7 @@ CREATE TABLE IF NOT EXISTS tabvalu (
   PRIMARY KEY (codditt, tb_codvalu)
 );
 
--- Issue 8 (BNARSITD, invoicing of the stores): the stores' movements and which of them are billed, the work
+-- BNARSITD (invoicing of the stores): the stores' movements and which of them are billed, the work
 -- table of the stores' quantities, articles, customers' terms, payments, the documents (head and rows) and
 -- their numbering counters; the activity log's other columns.
 CREATE TABLE IF NOT EXISTS hhmovmag (
@@ -561,7 +561,7 @@ CREATE TABLE IF NOT EXISTS movmag (
   PRIMARY KEY (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga)
 );
 
--- Issue 9 (BNARDOCL, import of received documents): the article lists (tablsar, the list; listsar, its rows), the
+-- BNARDOCL (import of received documents): the article lists (tablsar, the list; listsar, its rows), the
 -- sales and purchase settings that must be filled in (tabpeve, tabpeac), the warehouse causals with their second
 -- causal (tabcaum) and the production documents' heads (testprb).
 CREATE TABLE IF NOT EXISTS tablsar (
@@ -610,7 +610,7 @@ CREATE TABLE IF NOT EXISTS testprb (
   PRIMARY KEY (codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc)
 );
 
--- BNARSITC (issue 7): the work table of the re-assortment (HHTTRIASSORTXNEG: the company's session, for store n its
+-- BNARSITC: the work table of the re-assortment (HHTTRIASSORTXNEG: the company's session, for store n its
 -- order rule tt_nNpolrio, group quantity, stock, sold and quantity) and the stores' history of what they sold (hhartprostorias).
 CREATE TABLE IF NOT EXISTS hhttriassortxneg (
   codditt VARCHAR(12) NOT NULL,

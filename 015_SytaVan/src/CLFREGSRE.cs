@@ -157,12 +157,12 @@ namespace SytaVan
 			}
 			else
 			{
-				dtrEC["ec_hhprznet"] = CLN__STD.ArrDbl(CLN__STD.ArrDbl((Decimal) CLN__STD.NTSCDec(dtrEC["ec_prezzo"]) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont1"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont2"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont3"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont4"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont5"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont6"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scontp"])) / 100)) - ScorporaIva(CLN__STD.NTSCDec(dtrEC["ec_scontv"]), CLN__STD.NTSCInt(dtrEC["ec_codiva"]), ref dPerqta), oCldCore.TrovaNdec(0)) * (Decimal) dMoltiplicatoreScontiTestata, oCldCore.TrovaNdec(0));
-				dtrEC["ec_hhprznetiva"] = CLN__STD.ArrDbl(CLN__STD.ArrDbl((Decimal) CLN__STD.NTSCDec(dtrEC["ec_preziva"]) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont1"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont2"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont3"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont4"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont5"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont6"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrEC["ec_scontp"])) / 100)) - CLN__STD.NTSCDec(dtrEC["ec_scontv"]), oCldCore.TrovaNdec(0)) * (Decimal) dMoltiplicatoreScontiTestata, oCldCore.TrovaNdec(0));
+				dtrEC["ec_hhprznet"] = CLN__STD.ArrDbl(CLN__STD.ArrDbl(CLN__STD.NTSCDec(dtrEC["ec_prezzo"]) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont1"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont2"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont3"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont4"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont5"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont6"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scontp"])) / 100) - ScorporaIva(CLN__STD.NTSCDec(dtrEC["ec_scontv"]), CLN__STD.NTSCInt(dtrEC["ec_codiva"]), ref dPerqta), oCldCore.TrovaNdec(0)) * (Decimal) dMoltiplicatoreScontiTestata, oCldCore.TrovaNdec(0));
+				dtrEC["ec_hhprznetiva"] = CLN__STD.ArrDbl(CLN__STD.ArrDbl(CLN__STD.NTSCDec(dtrEC["ec_preziva"]) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont1"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont2"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont3"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont4"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont5"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scont6"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrEC["ec_scontp"])) / 100) - CLN__STD.NTSCDec(dtrEC["ec_scontv"]), oCldCore.TrovaNdec(0)) * (Decimal) dMoltiplicatoreScontiTestata, oCldCore.TrovaNdec(0));
 				nTmpPrzScIva = 0;
 				dPerqta = 0;
-				nPrzScIVA = ScorporaIva((decimal) CLN__STD.NTSCDec(dtrEC["ec_prelist"]),CLN__STD.NTSCInt(dtrEC["ec_codiva"]), ref dPerqta);
-				dtrEC["ec_hhscoeff"] = CLN__STD.ArrDbl((decimal) (((nPrzScIVA - CLN__STD.NTSCDec(dtrEC["ec_hhprznet"])) / nPrzScIVA) * 100), 1).ToString();
+				nPrzScIVA = ScorporaIva(CLN__STD.NTSCDec(dtrEC["ec_prelist"]),CLN__STD.NTSCInt(dtrEC["ec_codiva"]), ref dPerqta);
+				dtrEC["ec_hhscoeff"] = CLN__STD.ArrDbl(((nPrzScIVA - CLN__STD.NTSCDec(dtrEC["ec_hhprznet"])) / nPrzScIVA) * 100, 1).ToString();
 				nPerScOfferta = 0;
 				if (CLN__STD.NTSCDec(dtrEC["ec_hhscoeff"]) <= 50)
 				{
@@ -170,9 +170,9 @@ namespace SytaVan
 				}
 				else
 				{
-					nTmpPrzScIva = CLN__STD.ArrDbl((Decimal) CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]) - ( Decimal) ((CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]) / 2) - ( Decimal) ((CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]) / 2) * (( Decimal) 0.5 - (CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]) / nPrzScIVA)))), oCldCore.TrovaNdec(0));
-					nPerScOfferta = (decimal) CLN__STD.ArrDbl((decimal) ((1 - (nTmpPrzScIva / CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]))) * 100), oCldCore.TrovaNdec(0));
-					nPerScOfferta = (decimal) CLN__STD.ArrDbl((decimal) (((CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]) - nTmpPrzScIva) / CLN__STD.NTSCDec(dtrEC["ec_hhprznet"])) * 100), 1);
+					nTmpPrzScIva = CLN__STD.ArrDbl(CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]) - ((CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]) / 2) - ((CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]) / 2) * (0.5m - (CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]) / nPrzScIVA)))), oCldCore.TrovaNdec(0));
+					nPerScOfferta = CLN__STD.ArrDbl((1 - (nTmpPrzScIva / CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]))) * 100, oCldCore.TrovaNdec(0));
+					nPerScOfferta = CLN__STD.ArrDbl(((CLN__STD.NTSCDec(dtrEC["ec_hhprznet"]) - nTmpPrzScIva) / CLN__STD.NTSCDec(dtrEC["ec_hhprznet"])) * 100, 1);
 				}
 				dtrEC["ec_hhscoPV"] = nPerScOfferta;
 			}
@@ -484,7 +484,7 @@ namespace SytaVan
 				dr = GetTabcivaRow(CLN__STD.NTSCInt(dtrT["ec_codiva"]));
 				if ((CLN__STD.NTSCInt(dr["tb_reparto"]) != 0))
 				{
-					nIndex = Convert.ToInt32(CLN__STD.NTSCInt(dr["tb_reparto"]));
+					nIndex = CLN__STD.NTSCInt(dr["tb_reparto"]);
 					strCoreparto = nIndex.ToString("00");
 				}
 				else
@@ -520,9 +520,9 @@ namespace SytaVan
 					{
 						if ((bEsponiValoreNetto == true) || (CLN__STD.NTSCDec(dtrT["ec_quant"]) < 0 && Operators.CompareString(CLN__STD.NTSCStr(dttRegistratore.Rows[0]["tb_cfgchk1"]), "S", false) == 0) || (Operators.CompareString(CLN__STD.NTSCStr(dtrT["ec_stasino"]), "X", false) == 0) || (Operators.CompareString(CLN__STD.NTSCStr(dtrT["ec_stasino"]), "O", false) == 0) || (Operators.CompareString(CLN__STD.NTSCStr(dtrT["ec_stasino"]), "M", false) == 0) || (Operators.CompareString(CLN__STD.NTSCStr(dtrT["ec_stasino"]), "P", false) == 0))
 						{
-							nPrezzoVboll = CLN__STD.ArrDbl(CLN__STD.ArrDbl(CLN__STD.ArrDbl(CLN__STD.NTSCDec(dtrT["ec_preziva"]) * (Decimal) dQuant * CLN__STD.NTSCDec(dtrT["ec_perqta"]) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrT["ec_scont1"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrT["ec_scont2"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrT["ec_scont3"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrT["ec_scont4"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrT["ec_scont5"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrT["ec_scont6"])) / 100)) * ((decimal) ((100 - CLN__STD.NTSCDec(dtrT["ec_scontp"])) / 100)) - CLN__STD.NTSCDec(dtrT["ec_scontv"]), 2) * (Decimal) dMoltiplicatoreScontiTestata, 2) * 100, 0);
+							nPrezzoVboll = CLN__STD.ArrDbl(CLN__STD.ArrDbl(CLN__STD.ArrDbl(CLN__STD.NTSCDec(dtrT["ec_preziva"]) * dQuant * CLN__STD.NTSCDec(dtrT["ec_perqta"]) * ((100 - CLN__STD.NTSCDec(dtrT["ec_scont1"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrT["ec_scont2"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrT["ec_scont3"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrT["ec_scont4"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrT["ec_scont5"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrT["ec_scont6"])) / 100) * ((100 - CLN__STD.NTSCDec(dtrT["ec_scontp"])) / 100) - CLN__STD.NTSCDec(dtrT["ec_scontv"]), 2) * (Decimal) dMoltiplicatoreScontiTestata, 2) * 100, 0);
 							if ((CLN__STD.NTSCDec(dtrT["ec_quant"]) < 0))
-								nPrezzoVboll = (decimal) (0 - nPrezzoVboll);
+								nPrezzoVboll = 0 - nPrezzoVboll;
 							strPlu = strPlu + (",P" + Convert.ToString(nPrezzoVboll));
 							if ((Operators.CompareString(CLN__STD.NTSCStr(dttRegistratore.Rows[0]["tb_saqtaprzdescr"]), "S", false) == 0))
 							{
@@ -538,7 +538,7 @@ namespace SytaVan
 						}
 						else
 						{
-							nIndex = CLN__STD.NTSCInt(Convert.ToInt32(CLN__STD.ArrDbl((Decimal) (CLN__STD.NTSCDec(dtrT["ec_preziva"]) * (Decimal) 100), 0)));
+							nIndex = Convert.ToInt32(CLN__STD.ArrDbl(CLN__STD.NTSCDec(dtrT["ec_preziva"]) * 100, 0));
 							if ((CLN__STD.NTSCDec(dtrT["ec_quant"]) < 0))
 								nIndex = 0 - nIndex;
 							strPlu = strPlu + (",P" + Convert.ToString(nIndex) + ",q" + CLN__STD.CDblSQL(dQuant));

@@ -475,7 +475,7 @@ namespace SytaVan
 			string strCoreparto;
 			string err;
 			err = "";
-			bool Logical;
+			bool bScriviRiga;
 			System.Data.DataRow dr;
 			int nIndex;
 			try
@@ -497,20 +497,20 @@ namespace SytaVan
 				dttTmpArt.Clear();
 				if (CLN__STD.NTSCInt(dtrT["ec_acnum"]) != 0)
 				{
-					Logical = false;
+					bScriviRiga = false;
 				}
 				else
 				{
 					if (Operators.CompareString(CLN__STD.NTSCStr(dtrT["xxo_gift"]), "N", false) != 0 & !bVenditaGiftCardSarema)
 					{
-						Logical = false;
+						bScriviRiga = false;
 					}
 					else
 					{
-						Logical = true;
+						bScriviRiga = true;
 					}
 				}
-				if (Logical)
+				if (bScriviRiga)
 				{
 					if (bNoFisc == true)
 					{

@@ -274,7 +274,7 @@ namespace SytaVan
                         if (CLN__STD.NTSCInt(grvRighe.NTSGetCurrentDataRow()["xxo_listpromo"]) == 0)
                         {
                             //verifica nel file di configurazione se attivare o no la modifica del prezzo
-                            if (((CLERECORE)this.oCleGsre).LeggiPers("RetailPrezzoEnab", ref rsDati))
+                            if (this.oCleGsre.LeggiPers("RetailPrezzoEnab", ref rsDati))
                             {
                                 if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(rsDati.Rows[0]["val"]) == true)
                                 {
@@ -297,7 +297,7 @@ namespace SytaVan
                             edPrezzo.Enabled = false;
                         }
 
-                        if (((CLERECORE)this.oCleGsre).LeggiPers("RetailPrezzo0Enab", ref rsDati))
+                        if (this.oCleGsre.LeggiPers("RetailPrezzo0Enab", ref rsDati))
                         {
                             if (Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(rsDati.Rows[0]["val"]) == true)
                             {
@@ -367,7 +367,7 @@ namespace SytaVan
 
                     //verifica disponibilità dell'articolo
                     if (grvRighe.NTSGetCurrentDataRow() != null)
-                        this.LeggiDisponibilitaArticolo(CLN__STD.NTSCStr(grvRighe.GetFocusedRowCellValue(ec_codart)), CLN__STD.NTSCInt(CLN__STD.NTSCStr(grvRighe.GetFocusedRowCellValue(ec_magaz))), CLN__STD.NTSCInt(CLN__STD.NTSCStr(grvRighe.GetFocusedRowCellValue(ec_fase))), CLN__STD.NTSCInt(CLN__STD.NTSCStr(grvRighe.GetFocusedRowCellValue(ec_commeca))), "?");
+                        this.LeggiDisponibilitaArticolo(CLN__STD.NTSCStr(grvRighe.GetFocusedRowCellValue(ec_codart)), CLN__STD.NTSCInt(grvRighe.GetFocusedRowCellValue(ec_magaz)), CLN__STD.NTSCInt(grvRighe.GetFocusedRowCellValue(ec_fase)), CLN__STD.NTSCInt(grvRighe.GetFocusedRowCellValue(ec_commeca)), "?");
 
                     this.GrvRighe_RowColChange();
                 }

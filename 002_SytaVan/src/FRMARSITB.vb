@@ -358,7 +358,7 @@ Partial Public Class FRMARSITB
 
       ' Group 0 means all shops. Any other value is only labelled with its number and is not
       ' looked up here.
-      If edGruppo.Text = "0" Then
+      If NTSCInt(edGruppo.Text) = 0 Then
         edGruppo.Text = "0"
         lbDesGruppo.Text = "Tutti i negozi"
       Else

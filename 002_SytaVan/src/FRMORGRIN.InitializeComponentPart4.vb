@@ -376,7 +376,7 @@ Partial Public Class FRMORGRIN
         Me.tt_n100esist.OptionsColumn.AllowGroup = DevExpress.Utils.DefaultBoolean.[True]
         Me.tt_n100esist.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
         Me.tt_n100esist.Visible = True
-        Me.tt_n100esist.VisibleIndex = 105
+        Me.tt_n100esist.VisibleIndex = 104
 
         Me.tt_totale.AppearanceCell.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.tt_totale.AppearanceCell.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
@@ -396,7 +396,7 @@ Partial Public Class FRMORGRIN
         Me.tt_totale.OptionsColumn.AllowSort = DevExpress.Utils.DefaultBoolean.[True]
         Me.tt_totale.OptionsColumn.ReadOnly = True
         Me.tt_totale.Visible = True
-        Me.tt_totale.VisibleIndex = 104
+        Me.tt_totale.VisibleIndex = 105
         ' 
         ' lbDesMagaz
         ' 

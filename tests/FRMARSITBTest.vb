@@ -119,12 +119,12 @@ Public Class FRMARSITBTest
     Assert.Equal("A1=5/3/0/8", Sessione())
   End Sub
 
-  ''' <summary>Genera Impegni on the session: store 1 has 5 of A1, store 2 nothing.</summary>
+  ''' <summary>Genera Impegni (F7) on the session: store 1 has 5 of A1, store 2 nothing.</summary>
   Private Function Genera() As List(Of String)
     Thread.CurrentThread.CurrentCulture = CultureInfo.GetCultureInfo("it-IT")
     frm.strWhereFiar = "ar_codart >= ''"
     Dim domande As List(Of String) = Nothing
-    Griglia(Sub(g) domande = Rispondi(Sub() g.tlbElabora.PerformClick(), "Yes", "No", "OK"))
+    Griglia(Sub(g) domande = Rispondi(Sub() Premi(g, Keys.F7), "Yes", "No", "OK"))
     Return domande
   End Function
 

@@ -254,20 +254,24 @@ Fine:
                 Case Windows.Forms.DialogResult.Yes
                     Me.Cursor = Cursors.WaitCursor
                     If oCleGrin.LogStart("BNORSITB", "GENERA RI-APPROVVIGIONAMENTI NEGOZI") = False Then
+                        Me.Cursor = Cursors.Default
                         Return False
                     End If
-                    If oCleGrin.GeneraImpegni(strMsg) = False Then
-                        ret = False
-                        GoTo Fine
-                    End If
-                    ' The message returned by generation goes to the log before the user is
-                    ' offered the log file.
-                    Call oCleGrin.LogWrite(strMsg, True)
-                    If oApp.MsgBoxInfoYesNo_DefYes(oApp.Tr(Me, 129151177987128906, "Esistono dei messaggi nel file di log. Visualizzare il file?")) = Windows.Forms.DialogResult.Yes Then
-                        Call NTSProcessStart("notepad", oCleGrin.LogFileName)
-                    End If
-                    Me.Cursor = Cursors.Default
-                    Call oCleGrin.LogStop()
+                    Try
+                        If oCleGrin.GeneraImpegni(strMsg) = False Then
+                            ret = False
+                            GoTo Fine
+                        End If
+                        ' The message returned by generation goes to the log before the user is
+                        ' offered the log file.
+                        Call oCleGrin.LogWrite(strMsg, True)
+                        If oApp.MsgBoxInfoYesNo_DefYes(oApp.Tr(Me, 129151177987128906, "Esistono dei messaggi nel file di log. Visualizzare il file?")) = Windows.Forms.DialogResult.Yes Then
+                            Call NTSProcessStart("notepad", oCleGrin.LogFileName)
+                        End If
+                    Finally
+                        Me.Cursor = Cursors.Default
+                        Call oCleGrin.LogStop()
+                    End Try
 
                     'ricarica i dati nella griglia
                     Call oCleGrin.ApriGriglia(dsGrin)

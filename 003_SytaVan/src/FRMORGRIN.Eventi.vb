@@ -181,6 +181,7 @@ Partial Public Class FRMORGRIN
 
   Public Overridable Function GeneraFatture() As Boolean
     Dim strRetMsg As String = ""
+    Dim bLogAperto As Boolean = False
     Try
       ' An empty grid also returns True, so the caller still reports completion.
       If dcGrin.Position < 0 Then Return True
@@ -195,8 +196,11 @@ Partial Public Class FRMORGRIN
             Me.Cursor = Cursors.Default
             Return False
           End If
+          bLogAperto = True
           If oCleGrin.GeneraFatture(strRetMsg) = False Then
             Me.Cursor = Cursors.Default
+            bLogAperto = False
+            oCleGrin.LogStop()
             Return False
           End If
           oCleGrin.LogWrite(strRetMsg, True)
@@ -205,6 +209,7 @@ Partial Public Class FRMORGRIN
             NTSProcessStart("notepad", oCleGrin.LogFileName)
           End If
           Me.Cursor = Cursors.Default
+          bLogAperto = False
           oCleGrin.LogStop()
           ''
           oCleGrin.ApriGriglia(dsGrin)
@@ -224,6 +229,7 @@ Partial Public Class FRMORGRIN
     Catch ex As Exception
       ' After an error the function returns False.
       Me.Cursor = Cursors.Default
+      If bLogAperto Then oCleGrin.LogStop()
       Dim strRit As String = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
     End Try
   End Function

@@ -447,7 +447,7 @@ Partial Class FRMORGRIN
         Me.tt_n78descr.OptionsColumn.ShowInCustomizationForm = False
         Me.tt_n78descr.UnboundType = DevExpress.Data.UnboundColumnType.[String]
         Me.tt_n78descr.Visible = True
-        Me.tt_n78descr.VisibleIndex = 507
+        Me.tt_n78descr.VisibleIndex = 392
         Me.tt_n78polrio.AppearanceCell.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.tt_n78polrio.AppearanceCell.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.tt_n78polrio.AppearanceCell.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical

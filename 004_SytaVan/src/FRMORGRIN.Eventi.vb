@@ -361,6 +361,7 @@ Partial Public Class FRMORGRIN
         Dim ex As Exception
         Dim strErrore As String
         Dim strMexLog As String = ""
+        Dim bLogAperto As Boolean = False
 
         Try
 
@@ -393,6 +394,7 @@ Partial Public Class FRMORGRIN
                     If Not oCleGrin.LogStart("BNORSITC", "GENERA RI-ASSORTIMENTO NEGOZI") Then
                         Return False
                     End If
+                    bLogAperto = True
                     If Not oCleGrin.GeneraImpegni(strMexLog) Then
                         Return False
                     End If
@@ -403,6 +405,7 @@ Partial Public Class FRMORGRIN
                     End If
                     Me.Cursor = Cursors.Default
                     oCleGrin.LogStop()
+                    bLogAperto = False
 
                     ' Rilettura della griglia
                     oCleGrin.ApriGriglia(dsGrin)
@@ -422,6 +425,9 @@ Partial Public Class FRMORGRIN
 
         Catch ex
             strErrore = GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
+        Finally
+            Me.Cursor = Cursors.Default
+            If bLogAperto Then oCleGrin.LogStop()
         End Try
 
     End Function

@@ -99,12 +99,12 @@ Public Class FRMARSITCTest
     Assert.StartsWith("A1=S/10/4/0/6 V/0/3/7/2 8,", Sessione())
   End Sub
 
-  ''' <summary>Genera Impegni on the session, store 1's quantity first cleared: only store 2 has one (7 of A1).</summary>
+  ''' <summary>Genera Impegni (F7) on the session, store 1's quantity first cleared: only store 2 has one (7 of A1).</summary>
   Private Function Genera() As List(Of String)
     Dim domande As List(Of String) = Nothing
     Griglia(Sub(g)
               Scrivi(g.grvGrin, 0, "tt_n1quant", "0")
-              domande = Rispondi(Sub() g.tlbElabora.PerformClick(), "Yes", "No", "OK")
+              domande = Rispondi(Sub() Premi(g, Keys.F7), "Yes", "No", "OK")
             End Sub)
     Return domande
   End Function

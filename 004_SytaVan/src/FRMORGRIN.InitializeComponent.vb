@@ -712,7 +712,7 @@ Partial Class FRMORGRIN
         '
         Me.tlbElabora.Caption = "Genera Impegni"
         Me.tlbElabora.Id = 4
-        Me.tlbElabora.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F8)
+        Me.tlbElabora.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F7)
         Me.tlbElabora.Name = "tlbElabora"
         Me.tlbElabora.Visible = True
         '

@@ -67,6 +67,8 @@ Public Class FRMARSITDTest
 
   <Fact>
   Public Sub ReportSuGrigliaMostraLeQuantitaDeiNegozi()
+    Esegui("DELETE FROM hhmovmag WHERE codditt = 'ALTRA'")
+    Esegui("INSERT INTO hhmovmag (codditt, mm_tipork, mm_anno, mm_serie, mm_numdoc, mm_riga, mm_codnegozio, mm_datdoc, mm_codart, mm_quant) VALUES ('ALTRA', 'S', 2031, ' ', 1, 1, 91, '2031-03-01', 'MAGLIA', 9)")
     Dim strCaption91 As String = "", strCaption92 As String = "", bVisibile93 As Boolean = True, strRighe As String = ""
     Dim domande = Rispondi(Sub() ConGriglia(Sub() Premi(frm, Keys.F11),
                                             Sub(g)
@@ -133,6 +135,7 @@ Public Class FRMARSITDTest
            "('SITD', 'S', 2031, ' ', 4, 1, 91, '2031-04-01', 'MAGLIA', 4, 22, 10)")
     Dim domande = Rispondi(Sub() ConGriglia(Sub() Premi(frm, Keys.F11), Sub(g) Premi(g, Keys.F8)), "Yes", "Yes", "No", "OK")
     Assert.Equal("3/MAGLIA/4.000", Righe("SELECT mm_numdoc, mm_codart, CAST(mm_quant AS CHAR) FROM movmag WHERE codditt = 'SITD' AND mm_numdoc > 2"))
+    Assert.Equal("1/1/1,1/2/1,2/1/2,2/2/2,4/1/3", Righe("SELECT mm_numdoc, mm_riga, mm_numdocfat FROM hhmovmagfat WHERE codditt = 'SITD' ORDER BY 1, 2"))
     Dim messaggi = Rispondi(Sub() Premi(frm, Keys.F11), "Yes", "OK", "OK")
     Assert.Equal("Non ci sono quantità da fatturare con i parametri selezionati." & vbCrLf, messaggi.Last())
   End Sub

@@ -26,6 +26,8 @@ Public Class CLDARSITD
                 dtAData = NTSCDate(dtrGruppo("tt_adata"))
             Next
 
+            Return True
+
         Catch ex As Exception
             Throw New NTSException(GestError(ex, Me, strSQL, oApp.InfoError))
         End Try
@@ -190,7 +192,8 @@ Public Class CLDARSITD
                             "hhmovmagfat.mm_tipork = hhmovmag.mm_tipork AND " & _
                             "hhmovmagfat.mm_anno = hhmovmag.mm_anno AND hhmovmagfat.mm_serie = hhmovmag.mm_serie AND " & _
                             "hhmovmagfat.mm_numdoc = hhmovmag.mm_numdoc AND hhmovmagfat.mm_riga = hhmovmag.mm_riga " & _
-                            "WHERE hhmovmag.mm_codnegozio = " & NumeroNegozio & " AND " & _
+                            "WHERE hhmovmag.codditt = " & CStrSQL(strDitta) & " AND " & _
+                            "hhmovmag.mm_codnegozio = " & NumeroNegozio & " AND " & _
                             "hhmovmag.mm_datdoc >= " & CDataSQL(dtDaData) & _
                             " AND hhmovmag.mm_datdoc <= " & CDataSQL(dtAData) & _
                             " AND hhmovmagfat.mm_datfat is null " & _
@@ -288,9 +291,9 @@ Public Class CLDARSITD
     End Sub
 
     ''' <summary>
-    ''' Records every movement of the store in the date range in hhmovmagfat, against the given
-    ''' invoice. Once a row carries a date there, the "mm_datfat is null" filters in the other
-    ''' queries exclude that movement.
+    ''' Records every movement of the store in the date range that no invoice holds yet in
+    ''' hhmovmagfat, against the given invoice. Once a row carries a date there, the
+    ''' "mm_datfat is null" filters here and in the other queries exclude that movement.
     ''' </summary>
     Public Overridable Sub SalvaStoricoFatNegozio(ByVal strDitta As String, ByVal nNeg As Integer, ByVal dtDaData As Date, ByVal dtAData As Date, _
                                                   ByVal et_tipork As String, ByVal et_anno As Integer, ByVal et_serie As String, ByVal et_numdoc As Integer, ByVal et_datdoc As Date)
@@ -299,11 +302,18 @@ Public Class CLDARSITD
         Dim strSQL As String = ""
         Dim dtrRows As DataRow
 
-        strSQL = "SELECT *  FROM hhmovmag" & _
+        strSQL = "SELECT hhmovmag.*  FROM hhmovmag" & _
+                " LEFT JOIN hhmovmagfat ON hhmovmagfat.codditt = hhmovmag.codditt AND" & _
+                " hhmovmagfat.mm_tipork = hhmovmag.mm_tipork AND" & _
+                " hhmovmagfat.mm_anno = hhmovmag.mm_anno AND" & _
+                " hhmovmagfat.mm_serie = hhmovmag.mm_serie AND" & _
+                " hhmovmagfat.mm_numdoc = hhmovmag.mm_numdoc AND" & _
+                " hhmovmagfat.mm_riga = hhmovmag.mm_riga" & _
                 " WHERE hhmovmag.codditt = " & CStrSQL(strDitta) & " AND" & _
                 " hhmovmag.mm_codnegozio = " & nNeg & " AND" & _
                 " hhmovmag.mm_datdoc >= " & CDataSQL(dtDaData) & " AND" & _
-                " hhmovmag.mm_datdoc <= " & CDataSQL(dtAData)
+                " hhmovmag.mm_datdoc <= " & CDataSQL(dtAData) & " AND" & _
+                " hhmovmagfat.mm_datfat is null"
         dttRows = OpenRecordset(strSQL)
 
         For Each dtrRows In dttRows.Rows

@@ -139,7 +139,10 @@ Public Class FRMARHHCO
 
             Dim bActive As Boolean
             bActive = oCleHhco.Apri(DittaCorrente, dsHhco)
-            If Not bActive Then Me.Close()
+            If Not bActive Then
+                Me.Close()
+                Exit Sub
+            End If
 
             Me.dcHhco.DataSource = dsHhco.Tables("TABHHCO")
             ' Marks the loaded rows unchanged, so only later edits count as pending changes.

@@ -129,8 +129,14 @@ Public Class FRMARDOCLTest
     Assert.Equal("7_120_A_05032031.txt,8_9_A_05032031.txt", SulServer())
   End Sub
 
+  ''' <summary>The controls saved for batch runs, as Ctrl+Alt+F5 writes them.</summary>
+  Private Sub ScriviBUB()
+    File.WriteAllText(Path.Combine(strAsc, "BNARDOCL.BUB"), "cmdElabora;Importa Documenti" & vbCrLf)
+  End Sub
+
   <Fact>
   Public Sub AvviatoInBatchImportaSenzaChiedereESiChiude()
+    ScriviBUB()
     Dim domande = Rispondi(Sub() Apri(True))
     Assert.Empty(domande)
     Assert.True(frm.IsDisposed)
@@ -141,10 +147,21 @@ Public Class FRMARDOCLTest
   <Fact>
   Public Sub InBatchUnErroreNonAttendeNessunoESiChiude()
     File.WriteAllText(Path.Combine(strFtp, "7_120_A_05032031.txt"), "MAGLIA" & vbLf)
+    ScriviBUB()
     Dim domande = Rispondi(Sub() Apri(True))
     Assert.Empty(domande)
     Assert.True(frm.IsDisposed)
     Assert.Equal("7_120_A_05032031.txt,8_9_A_05032031.txt", SulServer())
+  End Sub
+
+  <Fact>
+  Public Sub InBatchSenzaIlFileBUBNonImportaNullaESiChiude()
+    Dim domande = Rispondi(Sub() Apri(True))
+    Assert.Empty(domande)
+    Assert.True(frm.IsDisposed)
+    Assert.Equal("", Righe("SELECT tm_numdoc FROM testmag WHERE codditt = 'DOCL'"))
+    Assert.Equal("7_120_A_05032031.txt,8_9_A_05032031.txt", SulServer())
+    Assert.Contains("Elaborazione interrotta", File.ReadAllText(frm.oCleDOCL.LogFileName))
   End Sub
 
   <Fact>

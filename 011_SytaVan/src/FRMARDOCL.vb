@@ -154,7 +154,10 @@ Public Class FRMARDOCL
 
                 'Carica controlli da file
                 If oApp.Batch = True Then
-                    CaricaControlli()
+                    If Not CaricaControlli() Then
+                        Me.Close()
+                        Exit Sub
+                    End If
                 End If
 
                 'esegue l'elaborazione senza visualizzare il form
@@ -251,10 +254,10 @@ Public Class FRMARDOCL
 #Region " Gestione dell'elaborazione "
 
     Private Sub Elabora()
+        Dim reader As System.IO.StreamReader = Nothing
         Try
             Me.Cursor = Cursors.WaitCursor
             Dim ftpRequestSoli, ftpRequestDocl As FtpWebRequest
-            Dim reader As System.IO.StreamReader
             Dim richiesta As FtpWebRequest
             Dim lineFile() As String
             Dim lineDocc As Integer
@@ -361,20 +364,23 @@ Public Class FRMARDOCL
                             'Parte docl
                             cont = 1
                             Dim readerdocl As New IO.StreamReader(src)
-
-                            lineDocl = readerdocl.ReadLine()
-                            Do While Not lineDocl Is Nothing
-                                ' Each line must be "code;quantity". A line without ";" or with a
-                                ' non-numeric quantity throws and ends the whole run. cont is the
-                                ' 1-based row number within the file.
-                                oCleDOCL.InsertListsar(cont, Split(lineDocl, ";")(0), CDec(Split(lineDocl, ";")(1)))
+                            Try
                                 lineDocl = readerdocl.ReadLine()
-                                cont = cont + 1
-                            Loop
+                                Do While Not lineDocl Is Nothing
+                                    ' Each line must be "code;quantity". A line without ";" or with a
+                                    ' non-numeric quantity throws and ends the whole run. cont is the
+                                    ' 1-based row number within the file.
+                                    oCleDOCL.InsertListsar(cont, Split(lineDocl, ";")(0), CDec(Split(lineDocl, ";")(1)))
+                                    lineDocl = readerdocl.ReadLine()
+                                    cont = cont + 1
+                                Loop
+                            Finally
+                                readerdocl.Close()
+                                src.Close()
+                                risposta.Close()
+                            End Try
 
                             'Genera Documenti
-                            src.Close()
-                            risposta.Close()
 
                             ' If generation throws, the Catch ends the run before the delete
                             ' below, so the file stays on the server and is offered again next
@@ -423,6 +429,9 @@ Public Class FRMARDOCL
             Dim strError As String = CLN__STD.GestError(ex, Me, "", oApp.InfoError, oApp.ErrorLogFile, True)
 
         Finally
+            If reader IsNot Nothing Then
+                reader.Close()
+            End If
             Me.Cursor = Cursors.Default
         End Try
     End Sub

@@ -65,6 +65,13 @@ Public Class FRMARSITCTest
   End Sub
 
   <Fact>
+  Public Sub UnGruppoSenzaNegoziApreLaGrigliaConITotali()
+    frm.edGruppo.Text = "9"
+    Griglia(Sub(g) Return)
+    Assert.Equal("A1=S/10/4/0/0 V/0/3/7/0 0,B1=/0/0/0/0 /0/0/0/0 0", Sessione())
+  End Sub
+
+  <Fact>
   Public Sub LaQuantitaDiUnNegozioAggiornaIlTotaleESalvaF9LaScrive()
     Dim domande As List(Of String) = Nothing
     Griglia(Sub(g)

@@ -233,7 +233,7 @@ Public Class CLDARSITC
 
 
             'impegno quantita per negozio host
-            Dim aryWhereNegozio() As String = Split(strWhereNegozi, ",")
+            Dim aryWhereNegozio() As String = strWhereNegozi.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
 
             Dim e As String
 
@@ -357,6 +357,8 @@ Public Class CLDARSITC
                         End If
                 End Select
             Next
+
+            GetMAGAZGRUPPO = True
 
         Catch ex As Exception
             Throw New NTSException(GestError(ex, Me, sSQL, oApp.InfoError, "", False))

@@ -223,6 +223,7 @@ Public Class CLEARSITD
             Dim aNegozi() As String = Split(strWhereNegozi, ",")
             For Each strNegozio As String In aNegozi
                 ' A store missing from TABHHNE is skipped without any message.
+                dttConto.Clear()
                 If ocldBase.ValCodiceDb(NTSCStr(strNegozio), strDittaCorrente, "TABHHNE", "N", "", dttConto, "", "", "") Then
                     If dttConto.Rows.Count > 0 Then
                         nConto = NTSCInt(dttConto.Rows(0).Item("tb_contohhne"))
@@ -240,7 +241,7 @@ Public Class CLEARSITD
                                 ' only when its invoice was generated.
                                 oCldSitd.AzzeraNegozio(strDittaCorrente, NTSCInt(strNegozio))
                             Else
-                                strError += "Errore Generazione fattura immediata x " & nConto
+                                strError += "Errore Generazione fattura immediata x " & nConto & vbCrLf
                             End If
                             ' dttRows is reused for every store; clearing it keeps this store's
                             ' rows out of the next store's invoice.
@@ -251,6 +252,7 @@ Public Class CLEARSITD
             Next
             ' The activity log is written once, after all stores, with the text built up by each
             ' GeneraDoc.
+            strDesogglog &= strError
             strDesogglog &= vbCrLf & oCldSitd.ScriviActLog(strDittaCorrente, "BSORSITD", "BSORSITD", "", "", "M", "E", strDesogglog, False)
             Return True
         Catch ex As Exception
@@ -332,6 +334,7 @@ Public Class CLEARSITD
                 ' Articles flagged "S" in ar_blocco are logged and left off the invoice.
                 If NTSCStr(dttArticoli.Rows(0).Item("ar_blocco")) = "S" Then
                     LogWrite(oApp.Tr(Me, 129527095357530696, "L'articolo '|" & NTSCStr(drp("mm_codart")) & "|' risulta bloccato e sarà ignorato"), True)
+                    dttArticoli.Clear()
                     Continue For
                 End If
                 '------------------------------------------------------

@@ -190,6 +190,7 @@ Partial Public Class FRMARHHNE
             ''--------------------------------------------------------
             If Not oCleTvar.Apri(DittaCorrente, dsTvar) Then
                 Me.Close()
+                Exit Sub
             End If
 
             dcTvar.DataSource = dsTvar.Tables("TABHHNE")

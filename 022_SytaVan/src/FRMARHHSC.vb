@@ -181,7 +181,7 @@ Public Class FRMARHHSC
 
             InitControls()
 
-            If Not oCleHhsc.Apri(DittaCorrente, dsHhsc) Then Close()
+            If Not oCleHhsc.Apri(DittaCorrente, dsHhsc) Then Close() : Exit Sub
 
             dcHhsc.DataSource = dsHhsc.Tables("TABHHSC")
 

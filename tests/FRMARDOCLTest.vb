@@ -129,6 +129,16 @@ Public Class FRMARDOCLTest
     Assert.Equal("7_120_A_05032031.txt,8_9_A_05032031.txt", SulServer())
   End Sub
 
+  <Fact>
+  Public Sub SenzaLaPersonalizzazioneVenditeNonPrendeUnNumeroELasciaIlFile()
+    Apri()
+    Esegui("DELETE FROM tabpeve WHERE codditt = 'DOCL'")
+    Dim domande = Rispondi(Sub() Premi(frm, Keys.F2), "Yes", "OK", "No")
+    Assert.Equal("Tabella 'Personalizzazione Vendite' non compilata. Impostarla prima di proseguire", domande(1))
+    Assert.Equal("", Righe("SELECT tb_numprog FROM tabnuma WHERE codditt = 'DOCL'"))
+    Assert.Equal("7_120_A_05032031.txt,8_9_A_05032031.txt", SulServer())
+  End Sub
+
   ''' <summary>The controls saved for batch runs, as Ctrl+Alt+F5 writes them.</summary>
   Private Sub ScriviBUB()
     File.WriteAllText(Path.Combine(strAsc, "BNARDOCL.BUB"), "cmdElabora;Importa Documenti" & vbCrLf)

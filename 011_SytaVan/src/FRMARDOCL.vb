@@ -383,9 +383,9 @@ Public Class FRMARDOCL
                             'Genera Documenti
 
                             ' If generation throws, the Catch ends the run before the delete
-                            ' below, so the file stays on the server and is offered again next
-                            ' time.
-                            oCleDOCL.GeneraDocumenti(lineDocc, lsData, lsDatadocx)
+                            ' below; if it fails, the next file is taken. Either way the file
+                            ' stays on the server and is offered again next time.
+                            If Not oCleDOCL.GeneraDocumenti(lineDocc, lsData, lsDatadocx) Then Continue Do
 
                             ftpRequestSoli = DirectCast(WebRequest.Create(oCleDOCL.strFTPServer), FtpWebRequest)
 

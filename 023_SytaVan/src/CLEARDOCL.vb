@@ -287,7 +287,9 @@ Public Class CLEARDOCL
 				nCausaleSec = NTSCInt(dttAggData.Rows(0).Item("tb_causec").ToString)
 			End If
 
-			InitExtVeboll(strDittaCorrente, strTipork, oCleVeboll)
+			If InitExtVeboll(strDittaCorrente, strTipork, oCleVeboll) = False Then
+				Return False
+			End If
 
 			Dim ds As New DataSet
 			' An empty list counts as success, so GeneraDocumenti still clears list 0 and creates

@@ -343,7 +343,7 @@ Public Class FRMARSITD
             End If
 
             ' Group 0 stands for all shops.
-            If edGruppo.Text = "0" Then
+            If NTSCInt(edGruppo.Text) = 0 Then
                 edGruppo.Text = "0"
                 lbDesGruppo.Text = "Tutti i negozi"
             Else

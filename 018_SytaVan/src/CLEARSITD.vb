@@ -93,7 +93,7 @@ Public Class CLEARSITD
             oCleBoll = tmp
             ' The handler is attached before Init, so messages the invoice entity raises while
             ' initialising are already logged.
-            AddHandler CType(oCleBoll, CLEVEBOLL).RemoteEvent, New NTSEventHandler(AddressOf GestisciEventiEntityBoll)
+            AddHandler oCleBoll.RemoteEvent, New NTSEventHandler(AddressOf GestisciEventiEntityBoll)
             If oCleBoll.Init(oApp, oScript, oCleComm, "", False, "", "") = False Then Return False
             If oCleBoll.InitExt() = False Then Return False
             ' Invoices are generated with the CRM features of the invoice entity turned off.

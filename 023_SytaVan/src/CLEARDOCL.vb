@@ -125,14 +125,14 @@ Public Class CLEARDOCL
 
 		Try
 
-			If CType(oCldDOCL, CLDARDOCL).ValCodiceDb( _
+			If oCldDOCL.ValCodiceDb( _
 						"1", strDittaCorrente, "TABPEVE", "N", _
 						 "", Nothing, "", "", "") = False Then
 				ThrowRemoteEvent(New NTSEventArgs("", oApp.Tr(Me, 127791222101093750, "Tabella 'Personalizzazione Vendite' non compilata. Impostarla prima di proseguire")))
 				Return False
 			End If
 
-			If CType(oCldDOCL, CLDARDOCL).ValCodiceDb( _
+			If oCldDOCL.ValCodiceDb( _
 						"1", strDittaCorrente, "TABPEAC", "N", _
 						 "", Nothing, "", "", "") = False Then
 				ThrowRemoteEvent(New NTSEventArgs("", oApp.Tr(Me, 127791222101250000, "Tabella 'Personalizzazione Acquisti' non compilata. Impostarla prima di proseguire")))
@@ -150,7 +150,7 @@ Public Class CLEARDOCL
 				Return False
 			End If
 
-			If CType(oCleBoll, CLEMGDOCU).InitExt() = False Then
+			If oCleBoll.InitExt() = False Then
 				Return False
 			End If
 
@@ -159,8 +159,8 @@ Public Class CLEARDOCL
 			oCleBoll.ApriDoc(strDittaCorrente, True, "B", 0, " ", 0, dsParam)
 			oCleBoll.ResetVar()
 
-			CType(oCleBoll, CLEMGDOCU).bModuloCRM = False
-			CType(oCleBoll, CLEMGDOCU).bIsCRMUser = False
+			oCleBoll.bModuloCRM = False
+			oCleBoll.bIsCRMUser = False
 
 			Return True
 		Catch err As Exception
@@ -322,63 +322,63 @@ Public Class CLEARDOCL
 
 			' The header and rows are filled directly, so silent mode is on and colli and weight
 			' totals are not recalculated from the rows.
-			CType(oCleVeboll, CLEMGDOCU).bInNuovoDocSilent = True
-			CType(oCleVeboll, CLEMGDOCU).bCalcolaColli = False               ' Non ricalcolo il totale colli
-			CType(oCleVeboll, CLEMGDOCU).bCalcolaPesoLordo = False           ' Non ricalcolo il peso lordo
-			CType(oCleVeboll, CLEMGDOCU).bCalcolaPesoNetto = False           ' Non ricalcolo il peso netto
+			oCleVeboll.bInNuovoDocSilent = True
+			oCleVeboll.bCalcolaColli = False               ' Non ricalcolo il totale colli
+			oCleVeboll.bCalcolaPesoLordo = False           ' Non ricalcolo il peso lordo
+			oCleVeboll.bCalcolaPesoNetto = False           ' Non ricalcolo il peso netto
 
 			'salvo la data del doc che volevo caricare
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_datdoc") = dDatadoc.Date
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_conto") = lContoForn
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_tipobf") = nTipobf
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_magaz") = nMagaz1
+			oCleVeboll.dttET.Rows(0).Item("et_datdoc") = dDatadoc.Date
+			oCleVeboll.dttET.Rows(0).Item("et_conto") = lContoForn
+			oCleVeboll.dttET.Rows(0).Item("et_tipobf") = nTipobf
+			oCleVeboll.dttET.Rows(0).Item("et_magaz") = nMagaz1
 			' The header's second warehouse stays 0. Each row gets nMagaz2 as its unloading
 			' warehouse further down.
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_magaz2") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_conto2") = lContoForn
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_codese") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_riferim") = ""
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_datapag") = dDatadoc
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_codagen") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_listino") = nListino
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_scont1") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_scont2") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_scopag") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_bolli") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_speinc") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_speacc") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_speaccv") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_valuta") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_cambio") = 0
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_scorpo") = "S"
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_causale") = nCausale
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_controp") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_magaz2") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_conto2") = lContoForn
+			oCleVeboll.dttET.Rows(0).Item("et_codese") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_riferim") = ""
+			oCleVeboll.dttET.Rows(0).Item("et_datapag") = dDatadoc
+			oCleVeboll.dttET.Rows(0).Item("et_codagen") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_listino") = nListino
+			oCleVeboll.dttET.Rows(0).Item("et_scont1") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_scont2") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_scopag") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_bolli") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_speinc") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_speacc") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_speaccv") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_valuta") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_cambio") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_scorpo") = "S"
+			oCleVeboll.dttET.Rows(0).Item("et_causale") = nCausale
+			oCleVeboll.dttET.Rows(0).Item("et_controp") = 0
 
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_opnome") = oApp.User.Nome
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_ultagg") = Now
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_dtiniz") = dDatadoc
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_oriniz") = 0
+			oCleVeboll.dttET.Rows(0).Item("et_opnome") = oApp.User.Nome
+			oCleVeboll.dttET.Rows(0).Item("et_ultagg") = Now
+			oCleVeboll.dttET.Rows(0).Item("et_dtiniz") = dDatadoc
+			oCleVeboll.dttET.Rows(0).Item("et_oriniz") = 0
 
 			' Aggiungo anno & numero e data del documento di origine
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_annpar") = Year(NTSCDate(dtDatadocOrig))
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_alfpar") = strSerieOrig
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_numpar") = nNumdocOrig
-			CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_datpar") = NTSCDate(dtDatadocOrig)
+			oCleVeboll.dttET.Rows(0).Item("et_annpar") = Year(NTSCDate(dtDatadocOrig))
+			oCleVeboll.dttET.Rows(0).Item("et_alfpar") = strSerieOrig
+			oCleVeboll.dttET.Rows(0).Item("et_numpar") = nNumdocOrig
+			oCleVeboll.dttET.Rows(0).Item("et_datpar") = NTSCDate(dtDatadocOrig)
 
 			'RIPORTO SU CORPO LE RIGHE DELL'ORDINE
 			nCounter = 1
 			' The import flag stays on for the whole loop. The Finally block clears it on success,
 			' early return and exception alike.
-			CType(oCleVeboll, CLEMGDOCU).bInImportRigheOrd = True
+			oCleVeboll.bInImportRigheOrd = True
 			For Each dtRowRighe In ds.Tables("LISTSAR").Rows
 				' The article data is loaded before AggiungiRigaCorpo adds the row for that
 				' article.
-				CType(oCleVeboll, CLEMGDOCU).GetMemDttArti(dtRowRighe.Item("lsa_codart").ToString)
+				oCleVeboll.GetMemDttArti(dtRowRighe.Item("lsa_codart").ToString)
 
-				CType(oCleVeboll, CLEMGDOCU).AggiungiRigaCorpo(False, NTSCStr(dtRowRighe.Item("lsa_codart")), NTSCInt(dtRowRighe.Item("lsa_fase")), nCounter, NTSCInt(nCausale), NTSCInt(nMagaz1))
+				oCleVeboll.AggiungiRigaCorpo(False, NTSCStr(dtRowRighe.Item("lsa_codart")), NTSCInt(dtRowRighe.Item("lsa_fase")), nCounter, NTSCInt(nCausale), NTSCInt(nMagaz1))
 
 				' RIPORTO 1 A 1
-				dtRow = CType(oCleVeboll, CLEMGDOCU).dttEC.Rows(CType(oCleVeboll, CLEMGDOCU).dttEC.Rows.Count - 1)
+				dtRow = oCleVeboll.dttEC.Rows(oCleVeboll.dttEC.Rows.Count - 1)
 
 				' dPrezzo, dPrezzoList and strFlPrzNet are read after this call for the current
 				' row. They are not reset between rows.
@@ -416,7 +416,7 @@ Public Class CLEARDOCL
 
 				' With et_scorpo set to "S" in the header above, the price goes into ec_preziva
 				' rather than ec_prezzo.
-				If CType(oCleVeboll, CLEMGDOCU).dttET.Rows(0).Item("et_scorpo").ToString = "S" Then
+				If oCleVeboll.dttET.Rows(0).Item("et_scorpo").ToString = "S" Then
 					dtRow.Item("ec_preziva") = dPrezzo
 				Else
 					dtRow.Item("ec_prezzo") = dPrezzo
@@ -427,7 +427,7 @@ Public Class CLEARDOCL
 
 
 				' Provo a salvarel la riga
-				If CType(oCleVeboll, CLEMGDOCU).RecordSalva(CType(oCleVeboll, CLEMGDOCU).dttEC.Rows.Count - 1, False, Nothing) = False Then
+				If oCleVeboll.RecordSalva(oCleVeboll.dttEC.Rows.Count - 1, False, Nothing) = False Then
 					LogWrite(oApp.Tr(Me, 128843594045134000, "Errore nella riga " & dtRowRighe.Item("lsa_riga").ToString & " della lista articoli " & dtRowRighe.Item("lsa_codlsar").ToString), True)
 					Return False
 				End If
@@ -437,7 +437,7 @@ Public Class CLEARDOCL
 			Next
 
 			'CHIUDO IL DOCUMENTO
-			CType(oCleVeboll, CLEMGDOCU).CalcolaTotali()
+			oCleVeboll.CalcolaTotali()
 			If oCleVeboll.SalvaDocumento("N") = False Then
 				LogWrite(oApp.Tr(Me, 128843594045134000, "Documento non salvato." & vbCr), True)
 				Return False
@@ -458,7 +458,7 @@ Public Class CLEARDOCL
 			End If
 		Finally
 			If oCleVeboll IsNot Nothing Then
-				CType(oCleVeboll, CLEMGDOCU).bInImportRigheOrd = False
+				oCleVeboll.bInImportRigheOrd = False
 			End If
 		End Try
 
@@ -501,7 +501,7 @@ Public Class CLEARDOCL
 				Return False
 			End If
 
-			If CType(oCleBoll, CLEMGDOCU).InitExt() = False Then
+			If oCleBoll.InitExt() = False Then
 				Return False
 			End If
 
@@ -510,8 +510,8 @@ Public Class CLEARDOCL
 			oCleBoll.ApriDoc(strDittaCorrente, True, strTipork, 0, " ", 0, dsParam)
 			oCleBoll.ResetVar()
 
-			CType(oCleBoll, CLEMGDOCU).bModuloCRM = False
-			CType(oCleBoll, CLEMGDOCU).bIsCRMUser = False
+			oCleBoll.bModuloCRM = False
+			oCleBoll.bIsCRMUser = False
 
 			Return True
 		Catch err As Exception

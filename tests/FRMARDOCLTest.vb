@@ -109,13 +109,22 @@ Public Class FRMARDOCLTest
 
   <Fact>
   Public Sub UnDocumentoGiaImportatoNonSiRifa()
-    Esegui("INSERT INTO testmag (codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc, tm_alfpar, tm_numpar) VALUES ('DOCL', 'M', 2031, ' ', 50, 'A', 120)")
+    Esegui("INSERT INTO testmag (codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc, tm_alfpar, tm_numpar, tm_datpar) VALUES ('DOCL', 'M', 2031, ' ', 50, 'A', 120, '2031-03-05')")
     Apri()
     Dim domande = Rispondi(Sub() Premi(frm, Keys.F2), "Yes")
     Assert.Single(domande)
     Assert.Equal("50", Righe("SELECT tm_numdoc FROM testmag WHERE codditt = 'DOCL'"))
     Assert.Equal("8_9_A_05032031.txt", SulServer())
     Assert.Equal("", Righe("SELECT lsa_codart FROM listsar WHERE codditt = 'DOCL'"))
+  End Sub
+
+  <Fact>
+  Public Sub UnDocumentoConLoStessoNumeroDiUnAltraDataSiImporta()
+    Esegui("INSERT INTO testmag (codditt, tm_tipork, tm_anno, tm_serie, tm_numdoc, tm_alfpar, tm_numpar, tm_datpar) VALUES ('DOCL', 'M', 2030, ' ', 50, 'A', 120, '2030-03-05')")
+    Apri()
+    Rispondi(Sub() Premi(frm, Keys.F2), "Yes", "No")
+    Assert.Equal("50/2030-03-05,1/2031-03-05", Righe("SELECT tm_numdoc, DATE_FORMAT(tm_datpar, '%Y-%m-%d') FROM testmag WHERE codditt = 'DOCL' ORDER BY tm_datpar"))
+    Assert.Equal("8_9_A_05032031.txt", SulServer())
   End Sub
 
   <Fact>

@@ -139,14 +139,14 @@ Public Class CLDARDOCL
         Dim dt As New DataTable
 
         Try
-            ' The counterpart document is matched only by company, series and number.
+            ' The counterpart document is matched by company, series, number and date.
             sFiltro = "(tm_alfpar = " & CLN__STD.CStrSQL(strSerieOrig) & _
-            " AND tm_numpar = " & nNumdocOrig & ")"
+            " AND tm_numpar = " & nNumdocOrig & " AND tm_datpar = @datpar)"
 
             sSQL = "SELECT top 1 tm_tipork FROM testmag WHERE codditt = " & CLN__STD.CStrSQL(strDitta) & _
                 " AND " & sFiltro
 
-            dt = Me.OpenRecordset(sSQL)
+            dt = Me.OpenRecordset(sSQL, , , , New Dictionary(Of String, Object) From {{"@datpar", dtDatadocOrig.Date}}).Tables("TABLE")
 
             If dt.Rows.Count > 0 Then
                 bEsiste = True
